@@ -1,0 +1,10 @@
+Namespace AutoConversion
+Public Class NoTrialItemsToConvertException
+    Inherits Exception
+
+    Public Sub New(message As String)
+        MyBase.New(message)
+    End Sub
+
+End Class
+End Namespace

@@ -1,0 +1,23 @@
+<Serializable()> Public Class PresaleValidationMessage
+    Inherits cValidationMessage
+
+    Private _DeferralDate As Date
+    Public Property DeferralDate As Date
+        Get
+            Return _DeferralDate
+        End Get
+        Set(ByVal value As Date)
+            _DeferralDate = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' The base message is used as a format string. Placeholder {0} receives DeferralDate in the
+    ''' current culture's short date format.
+    ''' </summary>
+    Public Overrides ReadOnly Property Message As String
+        Get
+            Return String.Format(MyBase.Message, DeferralDate.ToShortDateString)
+        End Get
+    End Property
+End Class

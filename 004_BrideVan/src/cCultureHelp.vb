@@ -1,0 +1,33 @@
+Imports System.Globalization
+Imports System.Threading
+
+Public Class cCultureHelp
+    Public Shared Function GetUSCulture() As CultureInfo
+        Dim cultureInfo As CultureInfo = New CultureInfo("EN-US", False)
+        Return cultureInfo
+    End Function
+    Public Shared Function GetAbbrMonthDayFormat(ByVal p_TwoDigitDays As Boolean) As String
+        Dim sFormat As String
+        Dim df As DateTimeFormatInfo
+        df = Thread.CurrentThread.CurrentCulture.DateTimeFormat
+        sFormat = df.MonthDayPattern
+        sFormat = sFormat.Replace("MMMM", "MMM")
+
+        If p_TwoDigitDays Then
+            If sFormat.Contains("d") AndAlso Not sFormat.Contains("dd") Then
+                sFormat = sFormat.Replace("d", "dd")
+            End If
+        End If
+        Return sFormat
+    End Function
+    Public Shared Function GetAbbrMonthYearFormat() As String
+        Dim sFormat As String
+        Dim df As DateTimeFormatInfo
+
+        df = Thread.CurrentThread.CurrentCulture.DateTimeFormat
+        sFormat = df.YearMonthPattern
+        sFormat = sFormat.Replace("MMMM", "MMM")
+
+        Return sFormat
+    End Function
+End Class

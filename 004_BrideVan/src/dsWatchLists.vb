@@ -1,0 +1,6 @@
+Partial Class dsWatchLists
+    Partial Class WatchListsDataTable
+
+    End Class
+
+End Class
