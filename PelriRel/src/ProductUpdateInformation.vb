@@ -1,0 +1,7 @@
+''' <summary>What the login service answers when a newer version of a product is out.</summary>
+Public Class ProductUpdateInformation
+    Public Property Message As String
+    Public Property UpdateUrl As String
+    ''' <summary>True when the running version is still allowed to run.</summary>
+    Public Property IsRequiredMinimumVersion As Boolean
+End Class
