@@ -48,7 +48,7 @@ Public Class MinuteTick
     ''' Accepts 5-byte messages (type and minute ID) as well as the 6-byte form. With 5 bytes, the
     ''' closed flag keeps its earlier value.
     ''' </summary>
-    Public Sub Update(data() As Byte)
+    Public Overrides Sub Update(data() As Byte)
         _messageType = data(0)
         _minuteId = BitConverter.ToInt32(data, 1)
 

@@ -35,7 +35,7 @@ Public Class cMTITick
         Unchangeds = 0
     End Sub
 
-    Public Sub Update(p_MSofDay As Long, p_MTI As Decimal, p_VVCPrice As Decimal, p_VVCRT As Decimal, p_Buys As Integer, p_Sells As Integer, p_Holds As Integer,
+    Public Overloads Sub Update(p_MSofDay As Long, p_MTI As Decimal, p_VVCPrice As Decimal, p_VVCRT As Decimal, p_Buys As Integer, p_Sells As Integer, p_Holds As Integer,
                       p_CGPrice As Char, p_CGRT As Char, p_CGBSR As Char, p_Trend As String, p_Advances As Integer, p_Declines As Integer, p_Unchangeds As Integer)
         MessageType = NewMessageTypes.MTIData
         MsOfDay = p_MSofDay
@@ -59,7 +59,7 @@ Public Class cMTITick
     ''' Accepts 37-byte messages without the counts section and 49-byte messages with it. With 37
     ''' bytes, Advances, Declines and Unchangeds keep their earlier values.
     ''' </summary>
-    Public Sub Update(p_SerializedData() As Byte)
+    Public Overrides Sub Update(p_SerializedData() As Byte)
         Dim pMessageType As NewMessageTypes = p_SerializedData(0)
         MsOfDay = BitConverter.ToInt64(p_SerializedData, 1)
         ' Byte 9 is not read: MsOfDay fills 1-8 and MTI starts at 10.
