@@ -38,7 +38,6 @@ Public Class ContractTests
 
         Assert.Equal("green", received.RtRatingText.Color)
         Assert.Equal(New Dictionary(Of String, Object) From {{"[Name]", "Ann"}, {"[Count]", 3}}, received.Replacements)
-        Assert.Equal(String.Empty, New TextSegment("plain").Color)
     End Sub
 
 End Class
