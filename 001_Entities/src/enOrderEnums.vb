@@ -127,7 +127,7 @@ Public Enum PayPalTransType
 End Enum
 
 ''' <summary>
-''' Values are sparse and 9 is unused. 702, 705 and 706 end in the same digit as Annual,
+''' Values are sparse. 702, 705 and 706 end in the same digit as Annual,
 ''' ThirteenMonthEZ and AnnualEZ.
 ''' </summary>
 Public Enum PaymentFrequency
@@ -139,6 +139,7 @@ Public Enum PaymentFrequency
     AnnualEZ = 6
     TwoWeekTrial = 7
     ThirtyDayTrial = 8
+    LegacyNewMemberOrReminder = 9
     FiveWeekTrial = 10
     EliteAnnual = 702
     EliteThirteenMonthEZ = 705
@@ -206,6 +207,7 @@ Public Enum enSubscriptionStatus
     Suspended = 3
     NoSubscription = 7
     CancelledPendingRefund = 6
+    TrialActive = 8
 End Enum
 
 #Region "Plugin Enums"
