@@ -9,4 +9,5 @@ Public Enum AccessMethodType
     RealTime
     IntraDay
     Newsletter
+    Streaming
 End Enum

@@ -98,7 +98,7 @@ Public Class BuildOrderRules
 
         If p_Custinfo.MyData.CustomerInfo(0).Prodbit = 0 Then ' account doesn't have a level-1 account => OPTi is being purchased 
             If p_Custinfo.SubInfo IsNot Nothing Then
-                If p_Custinfo.SubInfo.AccessType = PelriRel.Commerce.DiscountSelectors.enSubAccessType.None Then
+                If p_Custinfo.SubInfo.AccessType = enSubAccessType.None Then
                     ' I have NO OPTI, so this deal does not apply => EXIT without checking for DEAL
                     Return False
                 End If
@@ -119,7 +119,7 @@ Public Class BuildOrderRules
 
         ' one of the order items HAS to be a roadshow.  It is probably (at this point) the only order item
         For Each currentItem As OrderItem In p_ORderInfo.OrderItems
-            If currentItem.CategoryID = ProductCategoryEnum.Class_Tour Then
+            If currentItem.CategoryID = enProductCategories.vvEvent Then
                 Dim productTypeId As Integer = currentItem.ProductTypeID
                 ' The product type must exist in the catalog, since FindByProductTypeID returns
                 ' Nothing for a missing key.
@@ -211,7 +211,7 @@ Public Class BuildOrderRules
                 ' "OPT-i - Enterprise Rep Toolkit Purchase"
                 ' see if customer previously purchased a seminar
                 Dim purchasedSeminars As IEnumerable(Of OrderItem) = From item As OrderItem In p_OrderItems _
-                                                                     Where item.CategoryID = ProductCategoryEnum.Class_Tour _
+                                                                     Where item.CategoryID = enProductCategories.vvEvent _
                                                                      Select item
                 Dim oPurchasedSeminar As Boolean
                 ' The For Each casts every Class_Tour item to SeminarOrderItem, so any other item
@@ -1094,7 +1094,7 @@ Public Class BuildOrderRules
             ' taking out checking for any Opti purchases, since
             ' any service calls to branded or higher level accounts DO NOT require username/pass.
             For Each item As OrderItem In p_Order.OrderItems
-                If item.CategoryID = ProductCategoryEnum.Training_Package_Common Or item.CategoryID = ProductCategoryEnum.Services Then
+                If item.CategoryID = enProductCategories.Education Or item.CategoryID = enProductCategories.Subscription Then
                     required = True
                 End If
 

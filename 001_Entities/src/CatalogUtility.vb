@@ -8,6 +8,13 @@ Imports Entities.CustCatalog
 ''' </summary>
 Public Class CatalogUtility
     ''' <summary>
+    ''' What an OrderCorrespondence row (RTTypeID) sends: an email or a printed letter.
+    ''' </summary>
+    Public Enum enumRetentionActionType
+        email = 1
+        Letter = 2
+    End Enum
+    ''' <summary>
     ''' A DiscountTypeID equal to this value means the Discount column holds the final price rather
     ''' than an amount off.
     ''' </summary>

@@ -497,10 +497,10 @@ Imports System.Xml
         Return Not ItemIsNotDiscount(p_oItem)
     End Function
     Private Function ItemIsSalesTax(ByVal p_oItem As OrderItem) As Boolean
-        Return p_oItem.ProductTypeID = OrderItem.enumProductType.SalesTax
+        Return p_oItem.ProductTypeID = enStaticProductTypes.SalesTax
     End Function
     Private Function ItemIsShipping(ByVal p_oItem As OrderItem) As Boolean
-        Return p_oItem.ProductTypeID = OrderItem.enumProductType.Shipping
+        Return p_oItem.ProductTypeID = enStaticProductTypes.Shipping
     End Function
     Private Function ItemIsNormalProduct(ByVal p_oItem As OrderItem) As Boolean
         Return Not (ItemIsShipping(p_oItem) Or ItemIsSalesTax(p_oItem) Or ItemIsDiscount(p_oItem))
@@ -508,13 +508,13 @@ Imports System.Xml
     Private Function ItemIsActionableSubscription(ByVal p_Item As OrderItem) As Boolean
         ' Second-country discount products also count as subscription items, but only when the
         ' item's BuildActions flag is set.
-        If p_Item.CategoryID = OrderItem.enumCategory.Subscription OrElse p_Item.CategoryID = OrderItem.enumCategory.DigitalMembershipKit OrElse DiscountSelector.IsSecondCountryDiscount(p_Item.ProductTypeID) Then
+        If p_Item.CategoryID = enProductCategories.Subscription OrElse p_Item.CategoryID = enProductCategories.DigitalMembershipKit OrElse DiscountSelector.IsSecondCountryDiscount(p_Item.ProductTypeID) Then
             If p_Item.BuildActions Then Return True
         End If
         Return False
     End Function
     Private Function ItemIsActionableTrial(ByVal p_Item As OrderItem) As Boolean
-        Return (p_Item.CategoryID = OrderItem.enumCategory.Trial AndAlso p_Item.BuildActions = True)
+        Return (p_Item.CategoryID = enProductCategories.Trials AndAlso p_Item.BuildActions = True)
     End Function
 
     Private Sub ensureOrderItemsExists()
@@ -532,7 +532,7 @@ Imports System.Xml
         p_oOrderItem.OrderItemID = Guid.NewGuid
         ' Seminar items are replaced by a SeminarOrderItem copy. Because the parameter is ByRef,
         ' the caller's variable ends up pointing at the copy.
-        If p_oOrderItem.CategoryID = OrderItem.enumCategory.Seminar _
+        If p_oOrderItem.CategoryID = enProductCategories.vvEvent _
         Then
             Dim p_oSeminarItem As New SeminarOrderItem
 
@@ -613,7 +613,7 @@ Imports System.Xml
         Return Not IsTaxItem(p_Item)
     End Function
     Private Function IsTaxItem(ByVal p_Item As OrderItem) As Boolean
-        Dim p_Value As Integer = OrderItem.enumProductType.SalesTax
+        Dim p_Value As Integer = enStaticProductTypes.SalesTax
         Return p_Item.ProductTypeID = p_Value
     End Function
     ''' <summary>
@@ -898,7 +898,7 @@ Imports System.Xml
             'When a different payment method is selected, the cc fields will be
             'blanked and set to zero, respectively.
             Select Case m_OrderPaymentInfo.PaymentTypeID
-                Case OrderInfo.OrderPaymentsRow.enumPMethods.CreditCard
+                Case enPaymentTypes.CreditCard
                     If Not .CCExpire = m_OrderPaymentInfo.CCExpire Then .CCExpire = m_OrderPaymentInfo.CCExpire
                     If Not .CCTypeID = m_OrderPaymentInfo.CCTypeID Then .CCTypeID = m_OrderPaymentInfo.CCTypeID
                     If Not .PaymentInfo = m_OrderPaymentInfo.Paymentinfo Then .PaymentInfo = m_OrderPaymentInfo.Paymentinfo
@@ -984,11 +984,11 @@ Imports System.Xml
                             ' Among rows added since the last save, a non-tax row matches only if
                             ' its FinalPrice matches too. The sales tax row instead takes the
                             ' item's FinalPrice.
-                            If .RowState = DataRowState.Added AndAlso .SubItemTypeID <> OrderItem.enumProductType.SalesTax Then
+                            If .RowState = DataRowState.Added AndAlso .SubItemTypeID <> enStaticProductTypes.SalesTax Then
                                 If .SubItemTypeID = p_oOrderItem.ProductTypeID And .PaymentFrequencyID = p_oOrderItem.PaymentFrequencyID And .FinalPrice = p_oOrderItem.FinalPrice Then
                                     p_found = True
                                 End If
-                            ElseIf .RowState = DataRowState.Added AndAlso .SubItemTypeID = OrderItem.enumProductType.SalesTax Then
+                            ElseIf .RowState = DataRowState.Added AndAlso .SubItemTypeID = enStaticProductTypes.SalesTax Then
                                 If .SubItemTypeID = p_oOrderItem.ProductTypeID And .PaymentFrequencyID = p_oOrderItem.PaymentFrequencyID And .FinalPrice <> p_oOrderItem.FinalPrice Then
                                     .FinalPrice = p_oOrderItem.FinalPrice
                                     p_found = True
@@ -1256,8 +1256,8 @@ Imports System.Xml
         End If
         ' Orders paid by Refer or ReferWhenFinalized get no retention mail or letters.
         Select Case m_OrderInfo._OrderInfo(0).PMethodTypeID
-            Case OrderInfo.OrderPaymentsRow.enumPMethods.ReferWhenFinalized, _
-                 OrderInfo.OrderPaymentsRow.enumPMethods.Refer
+            Case enPaymentTypes.ReferWhenFinalized, _
+                 enPaymentTypes.Refer
                 Return
         End Select
         If Not _catalog.OrderCorrespondence Is Nothing Then
@@ -1388,7 +1388,7 @@ Imports System.Xml
             .CCExpire = OrderPaymentPref.CCExpire
             .CCTypeID = OrderPaymentPref.CCTypeID
             .Comments = GetBillingComments()
-            .CurrencyID = OrderItem.enumCurrency.DollarsUS  'always USD for new orders
+            .CurrencyID = enCurrencies.USD  'always USD for new orders
         End With
         Return p_oBillingAction
     End Function
@@ -1479,8 +1479,8 @@ Imports System.Xml
         p_oAction.CopyFrom(p_Item)
         p_oAction.SubItemTypeID = p_Item.ProductTypeID
         If p_oAction.ListPrice <> 0 AndAlso p_oAction.FinalPrice >= 0 Then
-            p_oAction.CurrencyID = OrderItem.enumCurrency.DollarsUS
-            p_oAction.USDEquiv = p_Item.ListPrice * (CType(1, Decimal) / p_ComboData.typCurrency.FindByCurrencyID(CurrencyItem.enumCurrencyID.DollarsUS).ConversionRate)
+            p_oAction.CurrencyID = enCurrencies.USD
+            p_oAction.USDEquiv = p_Item.ListPrice * (CType(1, Decimal) / p_ComboData.typCurrency.FindByCurrencyID(enCurrencies.USD).ConversionRate)
 
             If p_oAction.USDEquiv = 0 And p_oAction.ListPrice <> 0 Then
                 p_oAction.USDEquiv = p_oAction.ListPrice
@@ -1488,8 +1488,8 @@ Imports System.Xml
         Else
             'subscription change pro rates and customer credits will have a negative price
             'and will be in USD...caan hadle prorates with USD EQUIV VALUE
-            p_oAction.CurrencyID = OrderItem.enumCurrency.DollarsUS
-            p_oAction.USDEquiv = p_oAction.ListPrice * (CType(1, Decimal) / p_ComboData.typCurrency.FindByCurrencyID(CurrencyItem.enumCurrencyID.DollarsUS).ConversionRate)
+            p_oAction.CurrencyID = enCurrencies.USD
+            p_oAction.USDEquiv = p_oAction.ListPrice * (CType(1, Decimal) / p_ComboData.typCurrency.FindByCurrencyID(enCurrencies.USD).ConversionRate)
             p_oAction.USDEquiv = -1 * (Math.Abs(p_oAction.USDEquiv))
 
 
@@ -1686,7 +1686,7 @@ Imports System.Xml
             .BuildActions = True
             ' As a CustomerCredit item, not a discount, the pro-rate counts in OrderFinalTotal at
             ' whatever final price it carries.
-            .CategoryID = OrderItem.enumCategory.CustomerCredit
+            .CategoryID = enProductCategories.Discounts
             .ListPrice = CustInfo.SubInfo.GetProRateToEnd
             .PaymentFrequencyID = 4
             .ProductTypeID = 572 'spl ProRate Credit
@@ -1709,7 +1709,7 @@ Imports System.Xml
     Private Function IsSubscriptionValidForTheRenewalOffer(ByRef custInfo As CustomerInfo) As Boolean
         ' Annual and every other frequency return False here, which sends
         ' AddRenewSubscriptionAction down the pro-rate and change path.
-        If (custInfo.SubInfo.Subscription.PaymentFrequencyID = OrderItem.enumPaymentFrequency.Quarterly OrElse _
+        If (custInfo.SubInfo.Subscription.PaymentFrequencyID = PaymentFrequency.QuarterlyEZ OrElse _
             custInfo.SubInfo.Subscription.PaymentFrequencyID = OrderItem.enumPaymentFrequency.SemiAnnual OrElse _
             custInfo.SubInfo.Subscription.PaymentFrequencyID = OrderItem.enumPaymentFrequency.TwoYearly OrElse _
             custInfo.SubInfo.Subscription.PaymentFrequencyID = OrderItem.enumPaymentFrequency.ThreeYearly) Then
@@ -1783,7 +1783,7 @@ Imports System.Xml
                 End If
             End With
 
-            orderMethodAction.PMethodType = OrderInfo.OrderPaymentsRow.enumPMethods.CreditCard
+            orderMethodAction.PMethodType = enPaymentTypes.CreditCard
             orderMethodAction.SMethodType = -911 'we are hardcoding because we are not subject to gs
             renewSubscriptionAction.ExtendSubscriptionAction = extendSubAction
             ' This is the billing action only because AddBillingAction adds every billing item
@@ -1858,7 +1858,7 @@ Imports System.Xml
             ' there is none, the blank OrderItem created here supplies the frequency.
             Dim mainItem As New OrderItem
             For Each oItem As OrderItem In OrderItems
-                If oItem.CategoryID = OrderItem.enumCategory.Subscription And Not CatalogUtility.ProductIsSubAddOn(oItem.ProductTypeID, _catalog) Then
+                If oItem.CategoryID = enProductCategories.Subscription And Not CatalogUtility.ProductIsSubAddOn(oItem.ProductTypeID, _catalog) Then
                     mainItem = oItem
                     Exit For
                 End If
@@ -1881,7 +1881,7 @@ Imports System.Xml
             ' item is used when there is none.
             Dim mainItem As New OrderItem
             For Each oItem As OrderItem In OrderItems
-                If oItem.CategoryID = OrderItem.enumCategory.Subscription And Not CatalogUtility.ProductIsSubAddOn(oItem.ProductTypeID, _catalog) Then
+                If oItem.CategoryID = enProductCategories.Subscription And Not CatalogUtility.ProductIsSubAddOn(oItem.ProductTypeID, _catalog) Then
                     mainItem = oItem
                     Exit For
                 End If
@@ -1903,7 +1903,7 @@ Imports System.Xml
             ' item is used when there is none.
             Dim mainItem As New OrderItem
             For Each oItem As OrderItem In OrderItems
-                If oItem.CategoryID = OrderItem.enumCategory.Subscription And Not CatalogUtility.ProductIsSubAddOn(oItem.ProductTypeID, _catalog) Then
+                If oItem.CategoryID = enProductCategories.Subscription And Not CatalogUtility.ProductIsSubAddOn(oItem.ProductTypeID, _catalog) Then
                     mainItem = oItem
                     Exit For
                 End If
@@ -1936,7 +1936,7 @@ Imports System.Xml
             .SubChangeTypeID = 8
             .SubModDate = Date.Now
             .SubStatusTypeID = 1
-            .CurrencyID = OrderItem.enumCurrency.DollarsUS
+            .CurrencyID = enCurrencies.USD
         End With
         Return p_oAction
     End Function
@@ -1960,7 +1960,7 @@ Imports System.Xml
             .SubChangeTypeID = 8
             .SubModDate = Date.Now
             .SubStatusTypeID = 1
-            .CurrencyID = OrderItem.enumCurrency.DollarsUS
+            .CurrencyID = enCurrencies.USD
         End With
         Return p_Action
     End Function
@@ -1983,7 +1983,7 @@ Imports System.Xml
             .SubChangeTypeID = 8
             .SubModDate = Date.Now
             .SubStatusTypeID = 1
-            .CurrencyID = OrderItem.enumCurrency.DollarsUS
+            .CurrencyID = enCurrencies.USD
         End With
         Return p_Action
     End Function
@@ -2017,7 +2017,7 @@ Imports System.Xml
         For Each p_oItem As OrderItem In OrderItems
             ' Only CustomerCreditOrderItem instances carry a CustomerCreditID. Other
             ' credit-category items, such as the pro-rate credit, get no use-credit action.
-            If p_oItem.CategoryID = OrderItem.enumCategory.CustomerCredit Then
+            If p_oItem.CategoryID = enProductCategories.Discounts Then
 
                 If TypeOf (p_oItem) Is CustomerCreditOrderItem Then
                     m_OrderActionList.AddItem(BuildUseCustomerCreditAction(p_oItem))
@@ -2134,7 +2134,7 @@ Imports System.Xml
             .TrialEnd = CalculateEndDate(OrderInfoRow.ExecutionDate, p_item.PaymentFrequencyID)
             .TrialStart = OrderInfoRow.ExecutionDate
             .TrialStatusTypeID = 1
-            .CurrencyID = OrderItem.enumCurrency.DollarsUS
+            .CurrencyID = enCurrencies.USD
         End With
         Return p_Action
     End Function
@@ -2298,7 +2298,7 @@ Imports System.Xml
             ' Shipments with method 5, 6 or 10 get no shipping label. A shipment row must exist.
             Case 5, 6, 10
             Case Else
-                AddQueuePrintAction(CatalogUtility.enumLetter.Shipping_Label, OrderInfoData.CustomerShipments(0).CustomerID, OrderInfoData.CustomerShipments(0).ShipmentID)
+                AddQueuePrintAction(cQueuePrintAction.enumLetter.Shipping_Label, OrderInfoData.CustomerShipments(0).CustomerID, OrderInfoData.CustomerShipments(0).ShipmentID)
         End Select
 
     End Sub
@@ -2349,7 +2349,7 @@ Imports System.Xml
             p_oAction.CustomerID = OrderInfoData.CustomerShipments(0).CustomerID
             p_oAction.LetterID = p_letterID
             p_oAction.LookUpKey = OrderInfoData.CustomerShipments(0).ShipmentID
-            p_oAction.LookUpKeyTypeID = OrderInfo.CustomerShipmentsRow.enumPrintLookupTypeId.OrderId
+            p_oAction.LookUpKeyTypeID = cQueuePrintAction.enumPrintLookupTypeId.OrderId
             p_oAction.Printed = False
             m_OrderActionList.AddItem(p_oAction)
 
@@ -2481,7 +2481,7 @@ Imports System.Xml
             p_RefundAction.CopyTo(p_OrderPayments)
             p_Paymentinfo = p_RefundAction.PaymentInfo
         End If
-        If p_OrderPayments.PaymentTypeID = OrderInfo.OrderPaymentsRow.enumPMethods.CreditCard Then
+        If p_OrderPayments.PaymentTypeID = enPaymentTypes.CreditCard Then
             Dim p_expectedDateDataTypes() As String
 
             If Not p_PayAction Is Nothing Then
@@ -2499,7 +2499,7 @@ Imports System.Xml
         End If
         'Populate the XMLize Payment info into the Payment info properties in the dataset.
 
-        If p_OrderPayments.PaymentTypeID = OrderInfo.OrderPaymentsRow.enumPMethods.CreditCard AndAlso Not String.IsNullOrEmpty(p_Paymentinfo) Then
+        If p_OrderPayments.PaymentTypeID = enPaymentTypes.CreditCard AndAlso Not String.IsNullOrEmpty(p_Paymentinfo) Then
             ' For cards the payment info is XML under a PaymentInfo element. A missing CurrencyID
             ' falls back to US dollars.
             Dim ccInfo As New XmlDocument
@@ -2511,7 +2511,7 @@ Imports System.Xml
             p_OrderPayments.ZipCode = cHelperFunctions.GetValueFromNode(ccInfo, "PaymentInfo/ZipCode")
             p_OrderPayments.Last4Holder = cHelperFunctions.GetValueFromNode(ccInfo, "PaymentInfo/Last4")
             Decimal.TryParse(cHelperFunctions.GetValueFromNode(ccInfo, "PaymentInfo/PaymentAmount"), p_OrderPayments.PaymentAmount)
-            p_OrderPayments.CurrencyID = CInt(cHelperFunctions.IsNull(cHelperFunctions.GetValueFromNode(ccInfo, "PaymentInfo/CurrencyID"), CurrencyItem.enumCurrencyID.DollarsUS))
+            p_OrderPayments.CurrencyID = CInt(cHelperFunctions.IsNull(cHelperFunctions.GetValueFromNode(ccInfo, "PaymentInfo/CurrencyID"), enCurrencies.USD))
         ElseIf Not String.IsNullOrEmpty(p_Paymentinfo) Then
             ' A refund's payment info is not parsed. The amount comes from the refund action and
             ' the card number is blanked.
@@ -2528,11 +2528,11 @@ Imports System.Xml
                 p_OrderPayments.CheckInHand = CBool(cHelperFunctions.GetValueFromNode(paymentInfo, "PaymentInfo/CheckInHand"))
                 Decimal.TryParse(cHelperFunctions.GetValueFromNode(paymentInfo, "PaymentInfo/PaymentAmount"), p_OrderPayments.PaymentAmount)
                 p_OrderPayments.CCNum = cHelperFunctions.GetValueFromNode(paymentInfo, "PaymentInfo/CardNum")
-                p_OrderPayments.CurrencyID = CInt(cHelperFunctions.IsNull(cHelperFunctions.GetValueFromNode(paymentInfo, "PaymentInfo/CurrencyID"), CurrencyItem.enumCurrencyID.DollarsUS))
+                p_OrderPayments.CurrencyID = CInt(cHelperFunctions.IsNull(cHelperFunctions.GetValueFromNode(paymentInfo, "PaymentInfo/CurrencyID"), enCurrencies.USD))
             End If
         End If
         If p_PayAction Is Nothing AndAlso p_RefundAction Is Nothing Then
-            p_OrderPayments.PaymentTypeID = OrderInfo.OrderPaymentsRow.enumPMethods.NoAuth
+            p_OrderPayments.PaymentTypeID = enPaymentTypes.NoAuth
         End If
         ' Assigning through the property runs SynchPaymentinfo, which adds the payment row if the
         ' data set has none.

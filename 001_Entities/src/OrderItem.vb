@@ -34,6 +34,15 @@
     Private m_ShippingPackageItems As CustCatalog.ShippingPackageItemsRow()
 #End Region
 
+    ''' <summary>
+    ''' Subscription terms beside those of PaymentFrequency that the renewal offer takes.
+    ''' </summary>
+    Public Enum enumPaymentFrequency
+        SemiAnnual = 11
+        TwoYearly = 12
+        ThreeYearly = 13
+    End Enum
+
 #Region " Constructors "
     ''' <summary>
     ''' Quantity starts at 1, and SelectedChoiceID starts at -1, meaning no choice has been

@@ -1,6 +1,10 @@
 <Serializable()> Public Class PresaleValidationMessage
     Inherits cValidationMessage
 
+    Public Sub New(ByVal p_Severity As enValidationSeverity, ByVal p_Source As String, ByVal p_info As String)
+        MyBase.New(p_Severity, p_Source, p_info)
+    End Sub
+
     Private _DeferralDate As Date
     Public Property DeferralDate As Date
         Get

@@ -75,7 +75,7 @@ Public Class SubInfoActionHelpers
     ''' </summary>
     ''' <param name="p_ForRefund">True for refund, False for bill</param>
     ''' <param name="p_ProrateMethod">A method to apply in case of a discount start after the client's subscription starts.</param>
-    Public Function MySubItemsAsBillingItemActions(ByVal p_ForRefund As Boolean, ByVal p_ProrateMethod As PelriRel.Enterprise.Guarantee.enProRateMethod) As cOrderActionCollection
+    Public Function MySubItemsAsBillingItemActions(ByVal p_ForRefund As Boolean, ByVal p_ProrateMethod As enProRateMethod) As cOrderActionCollection
         ' This gives the same result with SetToZero False, not for a change, and cancelled today.
         Return MySubItemsAsBillingItemActions(p_ForRefund, p_ProrateMethod, False)
     End Function
@@ -85,11 +85,11 @@ Public Class SubInfoActionHelpers
     ''' </summary>
     ''' <param name="p_ForRefund">True for refund, False for bill</param>
     ''' <param name="p_ProrateMethod">A method to apply in case of a sub item start after the client's subscription starts.</param>
-    Public Function MySubItemsAsBillingItemActions(ByVal p_forrefund As Boolean, ByVal p_ProrateMethod As PelriRel.Enterprise.Guarantee.enProRateMethod, ByVal p_SetToZero As Boolean) As cOrderActionCollection
+    Public Function MySubItemsAsBillingItemActions(ByVal p_forrefund As Boolean, ByVal p_ProrateMethod As enProRateMethod, ByVal p_SetToZero As Boolean) As cOrderActionCollection
         Return MySubItemsAsBillingItemActions(p_forrefund, p_ProrateMethod, p_SetToZero, False, DateTime.Today)
     End Function
 
-    Public Function MySubItemsAsBillingItemActions(ByVal p_forrefund As Boolean, ByVal p_ProrateMethod As PelriRel.Enterprise.Guarantee.enProRateMethod, ByVal p_SetToZero As Boolean, ByVal forChange As Boolean, ByVal dateOfSubscriptionCancelation As Date)
+    Public Function MySubItemsAsBillingItemActions(ByVal p_forrefund As Boolean, ByVal p_ProrateMethod As enProRateMethod, ByVal p_SetToZero As Boolean, ByVal forChange As Boolean, ByVal dateOfSubscriptionCancelation As Date)
         Dim sbidiscounttype As Integer = 0
         Dim newsbidiscount As Integer = 0
         Dim scidiscounttype As Integer = 0
@@ -138,7 +138,7 @@ Public Class SubInfoActionHelpers
                         ' keeps its sign.
                         MySubItem.Price = -Math.Abs(MySubItem.Price)
                     End If
-                    myaction = BuildBillingItemAction(MySubItem, p_forrefund, PelriRel.Enterprise.Guarantee.enProRateMethod.None, True, dateOfSubscriptionCancelation, subscriptionPaidItemAccessInformation)
+                    myaction = BuildBillingItemAction(MySubItem, p_forrefund, enProRateMethod.None, True, dateOfSubscriptionCancelation, subscriptionPaidItemAccessInformation)
                 End If
             End If
             myaction.CurrencyID = _custInfo.BillingPrefs.CurrencyID
@@ -592,7 +592,7 @@ Public Class SubInfoActionHelpers
 #End Region
 
     Private Function NumberOfMonthsFromFrequency(ByVal paymentFrequencyId As Integer) As Integer
-        Dim frequencyClass As enFrequencyClass = PelriRel.Enterprise.Guarantee.CatalogUtility.GetFrequencyClass(paymentFrequencyId, False)
+        Dim frequencyClass As enFrequencyClass = CatalogUtility.GetFrequencyClass(paymentFrequencyId, False)
         ' Any other frequency class returns 0.
         Select Case frequencyClass
             Case enFrequencyClass.YEARLY

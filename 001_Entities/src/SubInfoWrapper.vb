@@ -66,7 +66,7 @@ Public Class SubInfoWrapper
                     _trialId = row.TrialInfoRowID
                 Else
                     ' The last candidate type comes from the ProRTTrial application setting.
-                    Dim nproRTTrialType As Integer = CInt(Configuration.ConfigurationManager.AppSettings("ProRTTrial"))
+                    Dim nproRTTrialType As Integer = CInt(System.Configuration.ConfigurationManager.AppSettings("ProRTTrial"))
                     sCurrentSelect = String.Format(sSelectTplt, sToday, nproRTTrialType)
                     If _subInfo.TrialInfo.Rows.Count <> 0 AndAlso _subInfo.TrialInfo.Select(sCurrentSelect).Length > 0 Then
                         Dim row As SubInfo.TrialInfoRow = _subInfo.TrialInfo.Select(sCurrentSelect)(0)
@@ -423,7 +423,7 @@ Public Class SubInfoWrapper
         Else
             ProRate = 0
         End If
-        Dim nproRTSub As Integer = CInt(Configuration.ConfigurationManager.AppSettings("ProRTSub"))
+        Dim nproRTSub As Integer = CInt(System.Configuration.ConfigurationManager.AppSettings("ProRTSub"))
         If DoIHaveProduct(nproRTSub) Then
             ProRate -= 25
         End If
@@ -458,7 +458,7 @@ Public Class SubInfoWrapper
         Else
             ProRate = 0
         End If
-        Dim nproRTSub As Integer = CInt(Configuration.ConfigurationManager.AppSettings("ProRTSub"))
+        Dim nproRTSub As Integer = CInt(System.Configuration.ConfigurationManager.AppSettings("ProRTSub"))
 
         If DoIHaveProduct(nproRTSub) And Not proratingForChange Then
             ProRate -= 25
@@ -481,7 +481,7 @@ Public Class SubInfoWrapper
         Else
             proRate = 0
         End If
-        Dim nproRTSub As Integer = CInt(Configuration.ConfigurationManager.AppSettings("ProRTSub"))
+        Dim nproRTSub As Integer = CInt(System.Configuration.ConfigurationManager.AppSettings("ProRTSub"))
 
         If DoIHaveProduct(nproRTSub) And Not proRateIsForChange Then
             proRate -= 25
@@ -981,12 +981,12 @@ Public Class SubInfoWrapper
 
         ' Check if a subsription is active
 
-        If (PelriRelTrialEnforcementDate And Not (Subscription() Is Nothing OrElse Subscription.SubStatusTypeID = enSubscriptionStatusType.Lapsed OrElse Subscription.SubscriptionID <= 0)) Then
+        If (PelriRelTrialEnforcementDate And Not (Subscription() Is Nothing OrElse Subscription.SubStatusTypeID = enSubscriptionStatus.Expired OrElse Subscription.SubscriptionID <= 0)) Then
             Return enSubAccessType.Subscription
         End If
 
         'also check if a trialhas expired and no new sub exists... limit access until sub is established.  Here we check for any "active" subscription
-        If (PelriRelTrialEnforcementDate And Not (Subscription() Is Nothing OrElse Subscription.SubStatusTypeID <> enSubscriptionStatusType.Active OrElse Subscription.AccessEnd < Date.Today)) Then
+        If (PelriRelTrialEnforcementDate And Not (Subscription() Is Nothing OrElse Subscription.SubStatusTypeID <> enSubscriptionStatus.Active OrElse Subscription.AccessEnd < Date.Today)) Then
             Return enSubAccessType.Subscription
         End If
 
@@ -1046,7 +1046,7 @@ Public Class SubInfoWrapper
 
     Public Function SubItemAccessMasks(maskRTProAsRT As Boolean) As List(Of ULong)
         Dim retval As New List(Of ULong)
-        Dim nproRTSub As Integer = CInt(Configuration.ConfigurationManager.AppSettings("ProRTSub"))
+        Dim nproRTSub As Integer = CInt(System.Configuration.ConfigurationManager.AppSettings("ProRTSub"))
         If Not Me.SubscriptionItems Is Nothing Then
             ' Entries are in reverse table order, so the last item comes first. With the flag
             ' set, the ProRTSub item is reported with a fixed mask value instead of its own.

@@ -375,7 +375,7 @@ Public Class cHelperFunctions
 
     End Sub
     Public Shared Sub MergeOrderCustomerAddress(p_Order As OrderInfo, p_Customer As CustInfo, _
-                                                ByVal p_AddressType As PelriRel.Types.enAddressTypes, _
+                                                ByVal p_AddressType As enAddressTypes, _
                                                 ByVal p_IsPrimary As Boolean)
 
         Dim _AddressRows As CustInfo.CustAddressRow() = _
@@ -443,7 +443,7 @@ Public Class cHelperFunctions
 
     End Sub
     Public Shared Sub SetBlankAddress(ByRef p_AddressRow As CustInfo.CustAddressRow, _
-                                      ByVal p_addressType As PelriRel.Types.enAddressTypes, _
+                                      ByVal p_addressType As enAddressTypes, _
                                       ByVal p_CustomerID As Integer)
         With p_AddressRow
 

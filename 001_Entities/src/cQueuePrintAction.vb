@@ -9,6 +9,18 @@ Imports System.Xml
 <Serializable()> Public Class cQueuePrintAction
     Inherits cOrderActionBase
     Public Const oaQueuePrint As String = "QueuePrint"  'Used to configure the order to print letter
+    ''' <summary>
+    ''' Letters queued by the order itself; the others are the catalog's correspondence DocIDs.
+    ''' </summary>
+    Public Enum enumLetter
+        Shipping_Label = 1
+    End Enum
+    ''' <summary>
+    ''' What LookUpKey holds.
+    ''' </summary>
+    Public Enum enumPrintLookupTypeId
+        OrderId = 1
+    End Enum
     Private m_CustomerID As Integer
     Private m_LetterID As Integer
     Private m_Printed As Boolean

@@ -76,21 +76,21 @@
        Private Function GetTrialLength() As Integer
            Dim period As Integer
            Select Case Me.PaymentFrequencyID
-               Case PaymentFrequencies.CreditCardRecurringCharge_Monthly
+               Case PaymentFrequency.MonthlyEZ
                    period = 30
-               Case PaymentFrequencies.CreditCardRecurringCharge_Annually, PaymentFrequencies.NonCreditCardRecurringCharge_Annually
+               Case PaymentFrequency.AnnualEZ, PaymentFrequency.Annual
                    period = 365
-               Case PaymentFrequencies.CreditCardRecurringCharge_Quarterly, PaymentFrequencies.NonCreditCardRecurringCharge_Quarterly
+               Case PaymentFrequency.QuarterlyEZ, PaymentFrequency.ThreeMonthTrial
                    period = 92 'The conversion date is on the 93rd day
-               Case PaymentFrequencies.CreditCardRecurringCharge_SemiAnnual, PaymentFrequencies.NonCreditCardRecurringCharge_SemiAnnual
+               Case PaymentFrequency.ThirteenMonthEZ
                    period = 395
-               Case PaymentFrequencies.CreditCardRecurringCharge_Weekly
+               Case PaymentFrequency.TwoWeekTrial
                    period = 14
-               Case PaymentFrequencies.CreditCardRecurringCharge_BiWeekly
+               Case PaymentFrequency.ThirtyDayTrial
                    period = 30
-               Case PaymentFrequencies.CreditCardRecurringCharge_SemiMonthly
+               Case PaymentFrequency.FiveWeekTrial
                    period = 35
-               Case PaymentFrequencies.CreditCardRecurringCharge_BiMonthly
+               Case PaymentFrequency.SixtyDayTrial
                    period = 60
            End Select
 

@@ -53,10 +53,10 @@ Public Class cValidationMessage
     Private Function GetOrderMessageSeverity() As String
         Dim ovalidationSeverity As enValidationSeverity = Me.Severity
         Select Case ovalidationSeverity
-            Case enValidationSeverity.Fail : Return "Fail"
-            Case enValidationSeverity.Pass : Return "Pass"
-            Case enValidationSeverity.Warning : Return "Warning"
-            Case enValidationSeverity.Error : Return "Fail"
+            Case enValidationSeverity.FatalError : Return "Fail"
+            Case enValidationSeverity.Passed : Return "Pass"
+            Case enValidationSeverity.ValidationWarning : Return "Warning"
+            Case enValidationSeverity.ValidationError : Return "Fail"
         End Select
         ' Any other severity gives Nothing, which String.Format renders as an empty status.
         Return Nothing

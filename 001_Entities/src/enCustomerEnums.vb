@@ -50,6 +50,10 @@ Public Enum enValidationSeverity
     ProRTOrderMustWait = 5
     RTOrderMissingExchangeAgreements = 6
     ProRTRequestSentAwaitingExchangeResponse = 7
+    ' Real-time orders that wait on another purchase or payment (order status 12, 13 and 14).
+    REALTIMEWAITCUSTACTIVEPURCHASE = 8
+    REALTIMEWAITORDERACTIVEPURCHASE = 9
+    REALTIMEWAITVECTORPAYMENT = 10
 End Enum
 
 
@@ -94,6 +98,7 @@ Public Enum enPluginStatus
     PluginWithTrial = 4
     PluginOnSubscription = 5
     PluginWithRealTime = 6
+    ElitePlugin = 7
 End Enum
 
 
@@ -134,6 +139,15 @@ Public Enum enSourceReason
     NewCustNewOrder = 3
     CustomerRestart = 4
     EditExistingOrder = 5
+End Enum
+
+''' <summary>
+''' Customer type ids; 6 is the type of customers created from online orders
+''' (cHelperFunctions.BuildCustomerFromOrder).
+''' </summary>
+Public Enum EntCustomerType
+    Premier = 1
+    Prospect = 2
 End Enum
 
 #End Region

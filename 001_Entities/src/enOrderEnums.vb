@@ -1,5 +1,6 @@
 ''' <summary>
-''' Values 13 and 14 are unused; Books is 15.
+''' Values 13 and 14 are unused by the catalog's categories (CatalogUtility gives offers 13);
+''' Books is 15. DigitalMembershipKit takes 14.
 ''' </summary>
 Public Enum enProductCategories
 
@@ -17,6 +18,7 @@ Public Enum enProductCategories
     Discounts = 12
     Books = 15
     ExchangeFee = 16
+    DigitalMembershipKit = 14
 End Enum
 
 #Region "Seminar Views Enums"
@@ -111,6 +113,22 @@ Public Enum enPaymentTypes
     PurchaseOrder = 8
     PayPal = 9
     ClickAndBuy = 10
+    ' Order payment methods beside the payment types: no authorization, or referred to a rep.
+    NoAuth = 11
+    Refer = 12
+    ReferWhenFinalized = 13
+End Enum
+
+''' <summary>
+''' Currencies of the catalog's typCurrency table; the catalog lists prices in US dollars as
+''' currency 1.
+''' </summary>
+Public Enum enCurrencies
+    USD = 1
+End Enum
+
+Public Enum ShippingStatusTypes
+    NotSent = 1
 End Enum
 
 Public Enum enCreditCardTypes
@@ -173,6 +191,31 @@ Public Enum enSubChangeTypes
     Renew = 5
     Convert = 6
     Change = 7
+    TrialConversion = 8
+    AddedSubBeforeBillingDay = 9
+    AddedSubOnBillingDay = 10
+    EndService = 11
+End Enum
+
+''' <summary>
+''' Trial change type ids; 1 is a new trial (CustomerOrder.AddTrialAction).
+''' </summary>
+Public Enum enTrialChangeTypes
+    NewTrial = 1
+    Converted = 6
+End Enum
+
+Public Enum enTrialStatusType
+    Active = 1
+    Used = 2
+End Enum
+
+''' <summary>
+''' Payment frequency ids of the US real-time web subscriptions with a free second country lie
+''' this far above the plain frequency ids, as the Elite ids (702, 705, 706) do.
+''' </summary>
+Public Enum enPayFreq
+    eUSRTWebFreeCountry = 700
 End Enum
 
 ''' <summary>

@@ -7,6 +7,8 @@ Public Enum enSubPickerContext
     TrialConversion = 2
     ChangeSubscription = 3
     TrialConversionEdit = 4
+    RenewSubscription = 5
+    UserInitialRegistration = 6
 End Enum
 
 

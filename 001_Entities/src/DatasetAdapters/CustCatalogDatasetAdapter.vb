@@ -13,7 +13,7 @@ Namespace DatasetAdapters
       End Get
     End Property
 
-    Public Function GetMarketAccessTrials() As System.Collections.Generic.IEnumerable(Of Entities.MarketAccessTrial) Implements Entities.DatasetAdapters.ICustCatalogDatasetAdapter.GetMarketAccessTrials
+    Public Function GetMarketAccessTrials() As System.Collections.Generic.IEnumerable(Of Entities.MarketAccessTrial) Implements Entities.ICustCatalogDatasetAdapter.GetMarketAccessTrials
       Dim r = _catalog.MarketAccessTrials.Select(Function(t) _
          New MarketAccessTrial(t.TrialProductTypeID, t.MarketID, t.AccessMethodID, t.PrimaryAccessRight)
         ).ToList()
@@ -27,30 +27,30 @@ Namespace DatasetAdapters
       Return additionalAccessRights
     End Function
 
-    Public Function GetProductAccessRights() As System.Collections.Generic.IEnumerable(Of Entities.ProductAccessRight) Implements Entities.DatasetAdapters.ICustCatalogDatasetAdapter.GetProductAccessRights
+    Public Function GetProductAccessRights() As System.Collections.Generic.IEnumerable(Of Entities.ProductAccessRight) Implements Entities.ICustCatalogDatasetAdapter.GetProductAccessRights
       Return _catalog.ProductAccessRights.Select(Function(p) _
                    New ProductAccessRight(p.SubAccessID, p.ProductTypeID, p.AccessRightID)
                    ).ToList
     End Function
 
-    Public Function GetMarketAccessProducts() As System.Collections.Generic.IEnumerable(Of Entities.MarketAccessProduct) Implements Entities.DatasetAdapters.ICustCatalogDatasetAdapter.GetMarketAccessProducts
+    Public Function GetMarketAccessProducts() As System.Collections.Generic.IEnumerable(Of Entities.MarketAccessProduct) Implements Entities.ICustCatalogDatasetAdapter.GetMarketAccessProducts
       Return _catalog.MarketAccessProdsForPicker.Where(Function(m) m.ItemType <> "PlgIn").Select(Function(m) _
           New MarketAccessProduct(m.ProductTypeID, CInt(IIf(m.ItemType.ToUpper = "BASE", MarketAccessProductKinds.BaseSubscriptionProduct, MarketAccessProductKinds.AddOnSubscriptionproduct)), New MarketAccessRight(m.MarketID, m.AccessMethodID))
           ).ToList
     End Function
 
-    Public Function GetProductTypes() As System.Collections.Generic.IEnumerable(Of Entities.ProductType) Implements Entities.DatasetAdapters.ICustCatalogDatasetAdapter.GetProductTypes
+    Public Function GetProductTypes() As System.Collections.Generic.IEnumerable(Of Entities.ProductType) Implements Entities.ICustCatalogDatasetAdapter.GetProductTypes
       Return _catalog.ProductTypes.Select(Function(p) _
                                       New ProductType(p.ProductTypeID, p.ProductType, p.SubItemClassID, p.CategoryID, p.Subscribable)
       )
     End Function
 
-    Public Function GetPluginPrices() As System.Collections.Generic.IEnumerable(Of Entities.PluginPrice) Implements Entities.DatasetAdapters.ICustCatalogDatasetAdapter.GetPluginPrices
+    Public Function GetPluginPrices() As System.Collections.Generic.IEnumerable(Of Entities.PluginPrice) Implements Entities.ICustCatalogDatasetAdapter.GetPluginPrices
       Return _catalog.NewSubscriptionChoices.Where(Function(npc) npc.CurrencyID = 1 And npc.PaymentFrequencyID = 4) _
                                             .Select(Function(npc) New PluginPrice(npc.ProductTypeID, npc.price))
     End Function
 
-    Public Function GetAutoConvertChoices() As System.Collections.Generic.IEnumerable(Of Entities.AutoConvertChoice) Implements Entities.DatasetAdapters.ICustCatalogDatasetAdapter.GetAutoConvertChoices
+    Public Function GetAutoConvertChoices() As System.Collections.Generic.IEnumerable(Of Entities.AutoConvertChoice) Implements Entities.ICustCatalogDatasetAdapter.GetAutoConvertChoices
       Return _catalog.typAutoConvertChoices.Select(Function(ac) New AutoConvertChoice(ac.AutoConvertOptionID, ac.TrialProductTypeID, ac.SubItemPriceID, ac.DiscountID, ac.DefaultChoice, ac.ChoiceAvailable))
     End Function
 
