@@ -70,7 +70,7 @@ Public Class BillingReceiptLineItemPresentationModel
             ' Discount-category lines are never labelled as credits, even though their adjusted
             ' total is negative. Other lines are labelled only when the total is below zero, not
             ' when it is zero.
-            If (Not _categoryId = enProductCategories.Discount AndAlso GetLineItemTotalPrice() < 0) Then
+            If (Not _categoryId = enProductCategories.Discounts AndAlso GetLineItemTotalPrice() < 0) Then
                 Return "CREDIT: "
             Else
                 Return String.Empty
@@ -87,10 +87,10 @@ Public Class BillingReceiptLineItemPresentationModel
             ' Frequencies not listed add nothing.
             Select Case PaymentFrequency
 
-                Case Entities.PaymentFrequency.Monthly
+                Case Entities.PaymentFrequency.MonthlyEZ
                     Return " - Monthly EZ"
 
-                Case Entities.PaymentFrequency.Annually
+                Case Entities.PaymentFrequency.Annual
                     Return " - Annual"
 
                 Case Entities.PaymentFrequency.AnnualEZ
@@ -114,7 +114,7 @@ Public Class BillingReceiptLineItemPresentationModel
                 Case Entities.PaymentFrequency.EliteAnnualEZ
                     Return " - Elite Annual EZ"
 
-                Case Entities.PaymentFrequency.Elite13MonthEZ
+                Case Entities.PaymentFrequency.EliteThirteenMonthEZ
                     Return " - Elite 13 Month EZ"
 
                 Case Entities.PaymentFrequency.ThirteenMonthEZ
@@ -181,7 +181,7 @@ Public Class BillingReceiptLineItemPresentationModel
 
         'For discounts with no payment, the list price should be 0 and 
         'the discount price should absorb the list price
-        If _categoryId = enProductCategories.Discount Then
+        If _categoryId = enProductCategories.Discounts Then
 
             ' This must run before ListPrice is cleared. Example: list 20 and discount 5 become
             ' discount -25 and list 0, so the line total changes from 15 to -25.
@@ -257,11 +257,11 @@ Public Class BillingReceiptLineItemPresentationModel
         Dim freq = "This is a recurring order, which will be billed automatically every {0} at the regular rate. Please see our Cancellation policy located in our license agreement. If you have any questions or concerns, please call customer service at 1-800-555-0100."
 
         Select Case Me.PaymentFrequency
-            Case Entities.PaymentFrequency.Monthly
+            Case Entities.PaymentFrequency.MonthlyEZ
                 Return String.Format(freq, "month")
             Case Entities.PaymentFrequency.QuarterlyEZ
                 Return String.Format(freq, "three months")
-            Case Entities.PaymentFrequency.ThirteenMonthEZ, Entities.PaymentFrequency.Elite13MonthEZ
+            Case Entities.PaymentFrequency.ThirteenMonthEZ, Entities.PaymentFrequency.EliteThirteenMonthEZ
                 Return String.Format(freq, "thirteen months")
             Case Entities.PaymentFrequency.AnnualEZ, Entities.PaymentFrequency.EliteAnnualEZ
                 Return String.Format(freq, "year")
@@ -283,6 +283,7 @@ Public Class BillingReceiptLineItemPresentationModel
         Me.DiscountPrice = discountPrice
         Me.CreditPrice = creditPrice
         Me.ListPrice = listPrice
+        Me._productType = productType
         Me.ProductName = productName
         ' paymentFrequency is converted implicitly from Int32. A value outside the enum is stored
         ' unchanged and gets no frequency text.

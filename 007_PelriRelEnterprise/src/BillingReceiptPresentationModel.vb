@@ -146,7 +146,7 @@ Public Class BillingReceiptPresentationModel
     End Function
 
     Private Sub SetAllLineItemPriceValuesToZeroIfNoChargeOrComplimentaryPaymentType()
-        If PaymentTypeId = Entities.enPaymentTypes.enCourtesy OrElse PaymentTypeId = Entities.enPaymentTypes.enCharge Then
+        If PaymentTypeId = Entities.enPaymentTypes.Complimentary OrElse PaymentTypeId = Entities.enPaymentTypes.NoCharge Then
             For Each lTicket As BillingReceiptLineItemPresentationModel In BillingReceiptLineItemPresentationModels
                 lTicket.SetAllLineItemPriceValuesToZeroIfNoChargeOrComplimentaryPaymentType()
             Next
@@ -207,11 +207,11 @@ Public Class BillingReceiptPresentationModel
     End Function
 
     Private Function GetBlankShippingLineItem() As BillingReceiptLineItemPresentationModel
-        Return New BillingReceiptLineItemPresentationModel(Entities.enProductId.licShipping, Entities.enProductCodes.licShipping, 0D, 0D, 0D, Entities.enProductCodes.licShipping, "", 4)
+        Return New BillingReceiptLineItemPresentationModel(Entities.enStaticProductTypes.Shipping, Entities.enStaticProductTypes.Shipping, 0D, 0D, 0D, Entities.enStaticProductTypes.Shipping, "", 4)
     End Function
 
     Private Function GetBlankTaxLineItem() As BillingReceiptLineItemPresentationModel
-        Return New BillingReceiptLineItemPresentationModel(Entities.enProductId.licTax, Entities.enProductCodes.licTax, 0D, 0D, 0D, Entities.enProductCodes.licTax, "", 4)
+        Return New BillingReceiptLineItemPresentationModel(Entities.enStaticProductTypes.SalesTax, Entities.enStaticProductTypes.SalesTax, 0D, 0D, 0D, Entities.enStaticProductTypes.SalesTax, "", 4)
     End Function
 
     Function GetRecurrenctText() As String
@@ -222,15 +222,15 @@ Public Class BillingReceiptPresentationModel
 
     Public Function GetPaymentMethodDetailText() As String
         Select Case PrimaryMethodType
-            Case Entities.PrimaryMethodType.Telephone
+            Case Entities.PrimaryMethodType.Phone
                 Return String.Format("Phone order taken by {0}", RepName)
             Case Entities.PrimaryMethodType.email
                 Return "Email order"
             Case Entities.PrimaryMethodType.Mail
                 Return "Mail order"
-            Case Entities.PrimaryMethodType.eCommerce
+            Case Entities.PrimaryMethodType.Ecom
                 Return "eCommerce"
-            Case Entities.PrimaryMethodType.Events
+            Case Entities.PrimaryMethodType.[Event]
                 Return String.Format("Event: {0}", SecondaryMethod)
             Case Else
                 Return PrimaryMethod
@@ -239,7 +239,7 @@ Public Class BillingReceiptPresentationModel
 
     Public Function GetPaymentDetailText() As String
         Select Case PaymentTypeId
-            Case Entities.enPaymentTypes.enCredit
+            Case Entities.enPaymentTypes.CreditCard
                 ' The text holds an HTML line break, so it is meant for an HTML receipt. Payment
                 ' types other than credit get no detail text.
                 Return String.Format("{0} expiring {1}<br>{2}", CardType, CCExpire, Approval)

@@ -137,8 +137,8 @@ Public Class OrderItemDiscountSelector
         Dim possibleAnnualSubDiscount As OrderItem = (From product In _catalogAdapter.GetMarketAccessProducts()
                                                       Join OrderItem In currentOrderItems
                                                    On product.ProductTypeId Equals OrderItem.ProductTypeID
-                                                   Where (product.MarketAccessProductKind = MarketAccessProductKinds.Subscription AndAlso
-                                                   OrderItem.FinalPrice > 0 AndAlso CatalogUtility.GetFrequencyClass(OrderItem.PaymentFrequencyID, True) = enFrequencyClass.Annually)
+                                                   Where (product.MarketAccessProductKind = MarketAccessProductKinds.BaseSubscriptionProduct AndAlso
+                                                   OrderItem.FinalPrice > 0 AndAlso CatalogUtility.GetFrequencyClass(OrderItem.PaymentFrequencyID, True) = enFrequencyClass.Annual)
                                                    Select OrderItem).FirstOrDefault
 
         Return possibleAnnualSubDiscount

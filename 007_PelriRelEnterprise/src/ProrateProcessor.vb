@@ -5,7 +5,7 @@ Public Class ProrateProcessor
 
     Private _prorateCalculator As IProrateCalculator
 
-    Private Const _prorateIntervalToUse As ProrateInterval = ProrateInterval.DayByDay
+    Private Const _prorateIntervalToUse As ProrateInterval = ProrateInterval.Day
     Private Const _numberOfYearsForAnnualSubscription As Integer = 1
 
     Public Sub New()

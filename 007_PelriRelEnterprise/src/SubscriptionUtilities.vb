@@ -43,7 +43,7 @@ Public Class SubscriptionUtilities
     ''' </summary>
     Public Function GetIsActiveSubscriptionStatus(subscriptionStatus As enSubscriptionStatus) As Boolean Implements ISubscriptionUtilities.GetIsActiveSubscriptionStatus
         Select Case subscriptionStatus
-            Case enSubscriptionStatus.TrialActive, enSubscriptionStatus.ActiveSubscription, enSubscriptionStatus.SubscriptionFreezeExtension
+            Case enSubscriptionStatus.TrialActive, enSubscriptionStatus.Active, enSubscriptionStatus.Extended
                 Return True
         End Select
 
@@ -54,9 +54,9 @@ Public Class SubscriptionUtilities
     ''' Any value other than Monthly or Quarterly is shown as "Annual".
     ''' </summary>
     Public Function GetDisplayForPaymentFrequency(paymentFrequency As PaymentFrequency) As String Implements ISubscriptionUtilities.GetDisplayForPaymentFrequency
-        If paymentFrequency = Entities.PaymentFrequency.Monthly Then
+        If paymentFrequency = Entities.PaymentFrequency.MonthlyEZ Then
             Return "Monthly"
-        ElseIf paymentFrequency = Entities.PaymentFrequency.Quarterly Then
+        ElseIf paymentFrequency = Entities.PaymentFrequency.QuarterlyEZ Then
             Return "Quarterly"
         End If
 
