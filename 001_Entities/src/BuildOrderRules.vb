@@ -807,7 +807,7 @@ Public Class BuildOrderRules
                     If CType(orderInfo.OrderActionList.Items(0), cOrderActionBase).Type = ("ChangeEventGuestsAction") Then
                         AddTaxBillingItemAction(orderInfo.TaxRate, CType(orderInfo.OrderActionList.Items(0), cChangeEventGuestsAction).BillingItems, catalog)
                     Else
-                        AddTaxBillingItemAction(orderInfo.TaxRate, orderInfo.OrderActionList.GetAllBillingItems, catalog)
+                        orderInfo.addItemToBillingItemActions(taxItem)
                     End If
                 Else
                     AddTaxBillingItemAction(orderInfo.TaxRate, orderInfo.OrderActionList.GetAllBillingItems, catalog)
@@ -1247,7 +1247,7 @@ Public Class BuildOrderRules
                 Case GetType(cChangeSubscriptionAction).Name
                     CType(order.OrderActionList.Items(0), cChangeSubscriptionAction).BillingItems.Remove(foundItem)
                 Case Else
-                    order.OrderActionList.GetAllBillingItems.Remove(foundItem)
+                    order.OrderActionList.Items.Remove(foundItem)
             End Select
         End If
         CType(order.OrderActionList.GetActionOfType(GetType(cBillingAction)), cBillingAction).OrderAmount = order.OrderTotal

@@ -1567,7 +1567,7 @@ Imports System.Xml
         Dim doc As New XmlDocument
         If OrderInfoData._OrderInfo(0).OrderMessages <> String.Empty Then
             doc.LoadXml(OrderInfoData._OrderInfo(0).OrderMessages)
-            Dim lstMessages As XmlNodeList = doc.SelectNodes("//message[@status=Information]")
+            Dim lstMessages As XmlNodeList = doc.SelectNodes("//message[@status='Information']")
             For Each node As XmlNode In lstMessages
                 strComments.AppendLine(node.InnerText)
             Next

@@ -595,15 +595,15 @@ Public Class SubInfoActionHelpers
         Dim frequencyClass As enFrequencyClass = CatalogUtility.GetFrequencyClass(paymentFrequencyId, False)
         ' Any other frequency class returns 0.
         Select Case frequencyClass
-            Case enFrequencyClass.YEARLY
+            Case enFrequencyClass.Annual
                 Return 12
-            Case enFrequencyClass.YEARLY13
+            Case enFrequencyClass.Annual13
                 Return 13
             Case enFrequencyClass.MONTHLY
                 Return 1
             Case enFrequencyClass.QUARTERLY
                 Return 3
-            Case enFrequencyClass.BIYEARLY
+            Case enFrequencyClass.Twoyear
                 Return 24
         End Select
     End Function

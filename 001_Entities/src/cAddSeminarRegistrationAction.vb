@@ -158,6 +158,7 @@ Public Class cAddSeminarRegistrationAction
         myTX.WriteElementString("RegistrationID", Me.RegistrationID)
         myTX.WriteElementString("SeminarID", Me.SeminarID)
         myTX.WriteElementString("CustomerID", Me.CustomerID)
+        myTX.WriteElementString("OrderID", Me.OrderID)
         myTX.WriteElementString("ModifiedBy", m_ModifiedBy)
         ' PurchaseDate is formatted in the current culture here and parsed the same way in Init,
         ' so both must run under the same culture.

@@ -36,10 +36,16 @@ Imports System.Xml
     End Sub
 
     ''' <summary>
-    ''' Writes nothing, so a ProfileID read by Init is not carried into the output XML.
+    ''' Writes ProfileID under the name Init reads, as cCancelPayPalProfile does.
     ''' </summary>
     Public Overrides Function MyElements() As String
-        Return ""
+        Dim mySB As New System.Text.StringBuilder
+        Dim myWriter As New System.IO.StringWriter(mySB)
+        Dim myXmlWriter As New Xml.XmlTextWriter(myWriter)
+        myXmlWriter.WriteElementString("ProfileID", Me.ProfileID)
+        myXmlWriter.Close()
+        myWriter.Close()
+        Return mySB.ToString
     End Function
 
     Public Overrides ReadOnly Property Type() As String

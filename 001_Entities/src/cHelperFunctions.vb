@@ -769,7 +769,7 @@ Public Class cHelperFunctions
                 Case enValidationSeverity.REALTIMEWAITCUSTACTIVEPURCHASE, enValidationSeverity.REALTIMEWAITORDERACTIVEPURCHASE, enValidationSeverity.REALTIMEWAITVECTORPAYMENT
                     Waited = True
                 Case Else
-                    Waited = False
+                    Return False
 
             End Select
         Next

@@ -151,10 +151,53 @@ Public Class cOrderActionCollection
                Dim aN As New cSendEmailAction
                aN.Init(oAction)
                AddItem(aN)
-            ' The XML type ShipItem builds a cAddShipmentPackageAction, so the two names
-            ' differ.
-            Case "ShipItem"
+            ' The XML type AddShipmentPackage builds a cAddShipmentPackageAction.
+            Case cAddShipmentPackageAction.oaAddShipmentPackage
                Dim aN As New cAddShipmentPackageAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cBillingItemAction.oaBillingItem
+               Dim aN As New cBillingItemAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cRefundAction.oaRefund
+               Dim aN As New cRefundAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cPurchaseSubscriptionAction.oaPurchaseSubscription
+               Dim aN As New cPurchaseSubscriptionAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cAddCustomerShipment.oaAddCustomerShipment
+               Dim aN As New cAddCustomerShipment
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cOrderMethodAction.oaOrderMethodAction
+               Dim aN As New cOrderMethodAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cUseCustomerCredit.oaUseCustomerCreditAction
+               Dim aN As New cUseCustomerCredit
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cIssueReferralCreditAction.oaIssueReferralCredit
+               Dim aN As New cIssueReferralCreditAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cSaveCustomerSourceInfoAction.oaSaveCustomerSourceInfoAction
+               Dim aN As New cSaveCustomerSourceInfoAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cAddSeminarRegistrationAction.oaAddSeminarRegistration
+               Dim aN As New cAddSeminarRegistrationAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cAddAutoConversionInfoAction.oaAddAutoConversionInfo
+               Dim aN As New cAddAutoConversionInfoAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case SendOptionDynamicsEmailAction.oaSendOptionDynamicsEmail
+               Dim aN As New SendOptionDynamicsEmailAction
                aN.Init(oAction)
                AddItem(aN)
             Case "StopSubscription"
@@ -246,6 +289,7 @@ Public Class cOrderActionCollection
       Dim actionItem As cOrderActionBase
 
       For Each actionItem In m_OrderActionList
+         If TypeOf actionItem Is cBillingItemAction Then returnList.Add(actionItem)
          returnList.AddRange(actionItem.GetAllBillingItems)
       Next
 

@@ -211,7 +211,7 @@ Public Class cValidator
     ''' Street, city and country are always required. State and postcode are required only for USA
     ''' or Canada.
     ''' </summary>
-    Public Shared Function ValidateAddress(ByRef p_Address As cAddress) As cValidationResults
+    Public Shared Function ValidateAddress(ByRef p_Address As iAddress) As cValidationResults
         Dim valresults As New cValidationResults
         If Not RequiredValidator(p_Address.AddressLn1) Then
             valresults.add(New cValidationMessage(enValidationSeverity.ValidationError, "Address Validator", "You must provide Street Information"))
