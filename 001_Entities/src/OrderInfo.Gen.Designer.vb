@@ -300,12 +300,18 @@ Partial Public Class OrderInfo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddOrderInfoRow(ByVal OrderInfoRowID As Integer, ByVal CustomerID As Integer, ByVal OrderID As Integer, ByVal CreationDate As Date, ByVal CreatedBy As Integer, ByVal ExecutionDate As Date, ByVal OrderStatusTypeID As Integer, ByVal OrderActions As String, ByVal PMethodTypeID As Integer, ByVal SMethodTypeID As Integer, ByVal ProcessedDate As Date, ByVal ModifiedDate As Date, ByVal ModifiedBy As Integer, ByVal OrderMessages As String, ByVal OrderComments As String) As OrderInfoRow
+        Public Overloads Function AddOrderInfoRow(ByVal CustomerID As Integer, ByVal OrderID As Integer, ByVal CreationDate As Date, ByVal CreatedBy As Integer, ByVal ExecutionDate As Date, ByVal OrderStatusTypeID As Integer, ByVal OrderActions As String, ByVal PMethodTypeID As Integer, ByVal SMethodTypeID As Integer, ByVal ProcessedDate As Date, ByVal ModifiedDate As Date, ByVal ModifiedBy As Integer, ByVal OrderMessages As String, ByVal OrderComments As String) As OrderInfoRow
             Dim rowOrderInfoRow As OrderInfoRow = CType(Me.NewRow,OrderInfoRow)
-            Dim columnValuesArray() As Object = New Object() {OrderInfoRowID, CustomerID, OrderID, CreationDate, CreatedBy, ExecutionDate, OrderStatusTypeID, OrderActions, PMethodTypeID, SMethodTypeID, ProcessedDate, ModifiedDate, ModifiedBy, OrderMessages, OrderComments}
+            Dim columnValuesArray() As Object = New Object() {Nothing, CustomerID, OrderID, CreationDate, CreatedBy, ExecutionDate, OrderStatusTypeID, OrderActions, PMethodTypeID, SMethodTypeID, ProcessedDate, ModifiedDate, ModifiedBy, OrderMessages, OrderComments}
             rowOrderInfoRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowOrderInfoRow)
             Return rowOrderInfoRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByOrderInfoRowID(ByVal OrderInfoRowID As Integer) As OrderInfoRow
+            Return CType(Me.Rows.Find(New Object() {OrderInfoRowID}),OrderInfoRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -375,7 +381,11 @@ Partial Public Class OrderInfo
             MyBase.Columns.Add(Me.columnOrderMessages)
             Me.columnOrderComments = New Global.System.Data.DataColumn("OrderComments", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOrderComments)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnOrderInfoRowID}, true))
+            Me.columnOrderInfoRowID.AutoIncrement = true
             Me.columnOrderInfoRowID.AllowDBNull = false
+            Me.columnOrderInfoRowID.ReadOnly = true
+            Me.columnOrderInfoRowID.Unique = true
             Me.columnCustomerID.AllowDBNull = false
             Me.columnOrderID.AllowDBNull = false
             Me.columnCreationDate.AllowDBNull = false
