@@ -175,7 +175,7 @@ Public Class ProrateCalculator
     End Function
 
     ''' <summary>
-    ''' Day and Month give fractional counts; MonthAnniversary and Year give whole counts. Any other
+    ''' Day and Month give fractional counts; CalendarMonth and Year give whole counts. Any other
     ''' interval throws.
     ''' </summary>
     Private Function GetIntervalsBetweenDates(ByVal startDate As Date, _
@@ -191,7 +191,7 @@ Public Class ProrateCalculator
                 ' gives 2 + (15/31 - 15/31) = 2.
                 Return (endDate.Month - startDate.Month + (12 * (endDate.Year - startDate.Year))) + _
                     ((endDate.Day / Date.DaysInMonth(endDate.Year, endDate.Month)) - startDate.Day / Date.DaysInMonth(startDate.Year, startDate.Month))
-            Case ProrateInterval.MonthAnniversary
+            Case ProrateInterval.CalendarMonth
                 ' Both the start and end months count, so two dates in the same month give 1.
                 Return 1 + endDate.Month - startDate.Month + (12 * (endDate.Year - startDate.Year))
             Case ProrateInterval.Year

@@ -17,7 +17,6 @@ Public Enum ProrateInterval
     Month = 1
     CalendarMonth = 2
     Year = 3
-    MonthAnniversary = 4
 End Enum
 
 ''' <summary>
