@@ -65,8 +65,8 @@ Public Class ColorHelper
     ''' </summary>
     ''' <param name="color">The color to remove the transparency from.</param>
     ''' <returns>The transparency removed from the color.</returns>
-    Public Shared Function RemoveTransparency(color As Drawing.Color) As Drawing.Color
-        Return Drawing.Color.FromArgb(255, color.R, color.G, color.B)
+    Public Shared Function RemoveTransparency(color As System.Drawing.Color) As System.Drawing.Color
+        Return System.Drawing.Color.FromArgb(255, color.R, color.G, color.B)
     End Function
 
     ''' <summary>
@@ -82,7 +82,7 @@ Public Class ColorHelper
     ''' <summary>
     ''' Both inputs lose their alpha in the conversion, so the returned colour is always opaque.
     ''' </summary>
-    Public Shared Function GetSuitableForegroundColor(backgroundColor As Drawing.Color, startingForegroundColor As Drawing.Color) As Drawing.Color
+    Public Shared Function GetSuitableForegroundColor(backgroundColor As System.Drawing.Color, startingForegroundColor As System.Drawing.Color) As System.Drawing.Color
 
         Dim wpfStartingForegroudColor As Color = ConvertToWPFColor(startingForegroundColor)
         Dim wpfBackgroundColor As Color = ConvertToWPFColor(backgroundColor)
@@ -128,11 +128,11 @@ Public Class ColorHelper
     ''' within 0 to 1 or ColorFromAhsb throws.
     ''' </summary>
     Private Shared Function AddLum(color As Color, lumIncrement As Double) As Color
-        Dim drawingColor As Drawing.Color = ConvertToFormsColor(color)
+        Dim drawingColor As System.Drawing.Color = ConvertToFormsColor(color)
         Dim brightness As Single = drawingColor.GetBrightness
         Dim hue As Single = drawingColor.GetHue
         Dim saturation As Single = drawingColor.GetSaturation
-        Dim adjustedFormsColor As Drawing.Color = ColorFromAhsb(color.A, hue, saturation, brightness + lumIncrement)
+        Dim adjustedFormsColor As System.Drawing.Color = ColorFromAhsb(color.A, hue, saturation, brightness + lumIncrement)
         Return ConvertToWPFColor(adjustedFormsColor)
     End Function
 
@@ -155,7 +155,7 @@ Public Class ColorHelper
         Dim wpfColor As Color
         Dim drawingColor As System.Drawing.Color
 
-        drawingColor = Drawing.Color.FromArgb(hex)
+        drawingColor = System.Drawing.Color.FromArgb(hex)
         wpfColor = ConvertToWPFColor(drawingColor)
 
 
@@ -213,7 +213,7 @@ Public Class ColorHelper
     ''' to 255; anything outside these ranges throws ArgumentOutOfRangeException.
     ''' </summary>
     Public Shared Function ColorFromAhsb(ByVal a As Integer, _
-   ByVal h As Double, ByVal s As Double, ByVal b As Double) As Drawing.Color
+   ByVal h As Double, ByVal s As Double, ByVal b As Double) As System.Drawing.Color
         If 0 > a Or 255 < a Then
             Throw New ArgumentOutOfRangeException("a", a, "Invalid Alpha Value")
         End If

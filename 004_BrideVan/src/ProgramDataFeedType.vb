@@ -11,4 +11,6 @@ Public Enum ProgramDataFeedType
     Intraday
     <EnumMember>
     RealTime
+    <EnumMember>
+    Delayed
 End Enum

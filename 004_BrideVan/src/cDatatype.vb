@@ -60,6 +60,23 @@ Public Class cDataType
         Current
     End Enum
     ''' <summary>
+    ''' The data types of the fields built in code (cField.GetXField), each given as the DataTypes
+    ''' ID it is stored and validated as.
+    ''' </summary>
+    Public Enum SupportedDataTypes
+        [Long] = DataTypes.Number
+        [Double] = DataTypes.Number
+        [Decimal] = DataTypes.Number
+        Float = DataTypes.PositiveCurrency
+        DecimalNullsAllowed = DataTypes.PositiveCurrency
+        [Single] = DataTypes.Percent
+        StopNullsAllowed = DataTypes.StopPrice
+        Recommendations = DataTypes.REC
+        Rank = DataTypes.StockID
+        YesNo = DataTypes.FilterPortfolio
+        WatchListYesNo = DataTypes.FilterWatchlist
+    End Enum
+    ''' <summary>
     ''' Types not listed here, such as NumberMinute, GraphSPecific, EventDate, StopPrice and
     ''' CustomMovingAverage, match no Case and return the default SqlDbType value 0.
     ''' </summary>

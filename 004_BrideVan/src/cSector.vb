@@ -22,4 +22,10 @@
         End Get
     End Property
 
+    Public ReadOnly Property Key As Integer Implements iKeyedItem(Of Integer).Key
+        Get
+            Return DirectCast(Me, iItem).ID
+        End Get
+    End Property
+
 End Class

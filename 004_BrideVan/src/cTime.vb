@@ -1,4 +1,4 @@
-Imports VVHelper
+Imports BrideVan
 Imports PelriRel
 
 '''<summary>

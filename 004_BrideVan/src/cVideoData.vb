@@ -1,4 +1,4 @@
-Imports VVHelper.cEasternTimeZoneConverter
+Imports BrideVan.cEasternTimeZoneConverter
 
 <Serializable()> Public Class cVideoData
 
