@@ -2224,6 +2224,8 @@ Imports System.Xml
         ' entered stays. Name, email and phone are always taken from the contact.
         If shipment.AddressLn1 Is Nothing OrElse shipment.AddressLn1.Trim.Length = 0 Then
             cHelperFunctions.Copy(OrderAddresses.ShippingAddress, shipment)
+            ' The address calls the zip PostCode, which Copy does not match by name.
+            shipment.Zip = OrderAddresses.ShippingAddress.PostCode
         End If
         With shipment
             .Attn = String.Format("{0} {1}", OrderContactInfo.FName, OrderContactInfo.LName)

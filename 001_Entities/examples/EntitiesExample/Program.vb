@@ -27,8 +27,11 @@ Module Program
             Else
                 CatalogUtility.ConfigureOrderItem(item, CInt(parts(0)), catalog, order.CurrencyID)
             End If
+            ' The item ships in the package of the choice taken, as the order rules set it.
+            If item.SelectedChoice IsNot Nothing Then item.ShippingPackage = item.SelectedChoice.ShippingPackage
             order.AddItem(item)
         Next
+        order.BuildMyShippingPackages()
 
         Console.WriteLine("Customer {0}: {1} {2}", customer.CustomerID, customer.ContactInfo.FName, customer.ContactInfo.LName)
         For Each item As OrderItem In order.OrderItems
