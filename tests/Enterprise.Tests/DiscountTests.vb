@@ -1,0 +1,67 @@
+Imports Entities
+Imports Entities.DatasetAdapters
+Imports Xunit
+
+Public Class DiscountTests
+
+    Private Const AnnualUsExpress As Integer = 600
+
+    ''' <summary>A catalog with one US base product (market 1, access method 1) and the discount products.</summary>
+    Private Shared Function CatalogAdapter() As CustCatalogDatasetAdapter
+        Dim data As New CustCatalog()
+        data.MarketAccessProdsForPicker.AddMarketAccessProdsForPickerRow(1, 1, AnnualUsExpress, "Base", "Express", "US")
+        For Each discount In {New With {.Id = 818, .Price = -50D}, New With {.Id = 811, .Price = -40D}, New With {.Id = 812, .Price = -20D}}
+            Dim productType = data.ProductTypes.NewProductTypesRow()
+            productType.ProductTypeID = discount.Id
+            productType.ProductType = "Discount " & discount.Id
+            productType.SubItemClassID = 1
+            productType.CategoryID = enProductCategories.Discounts
+            productType.Subscribable = False
+            productType.AvailableToCustomer = True
+            data.ProductTypes.AddProductTypesRow(productType)
+            data.ProductFrequencyPrices.AddProductFrequencyPricesRow(discount.Id, PaymentFrequency.OneTimeCharge, discount.Price, 1, True, True, True, discount.Price, 0)
+        Next
+        Return New CustCatalogDatasetAdapter(data)
+    End Function
+
+    Private Shared Function Item(productTypeId As Integer, frequency As PaymentFrequency, listPrice As Decimal, discount As Decimal) As OrderItem
+        Return New OrderItem(productTypeId) With {.PaymentFrequencyID = frequency, .ListPrice = listPrice, .Discount = discount}
+    End Function
+
+    <Fact>
+    Public Sub AnnualSubscriber_GetsTheVideoSetDiscountForTheirAccessLevel()
+        Dim videoSet = Item(613, PaymentFrequency.OneTimeCharge, 99D, 10D)
+        Dim order = {Item(AnnualUsExpress, PaymentFrequency.Annual, 300D, 0D), videoSet}
+
+        Dim discounts = New OrderItemDiscountSelector(CatalogAdapter()).GetDiscountsToAdd(order, New List(Of BilledItem), False).ToList()
+
+        Dim added = Assert.Single(discounts)
+        Assert.Equal(818, added.ProductTypeID)
+        Assert.Equal(-50D, added.ListPrice)
+        Assert.Equal(0D, videoSet.Discount)
+    End Sub
+
+    <Fact>
+    Public Sub SeminarCdSets_EliteOrUpgradeDiscounts_NotDoubled()
+        Dim selector = New OrderItemDiscountSelector(CatalogAdapter())
+        Dim cdSet = Item(813, PaymentFrequency.OneTimeCharge, 400D, 0D)
+
+        Assert.Equal({811}, selector.GetDiscountsToAdd({cdSet}, New List(Of BilledItem), True).Select(Function(i) i.ProductTypeID))
+        Dim earlierSet = New BilledItem(1, 1, enPaymentTypes.CreditCard, 186, PaymentFrequency.OneTimeCharge, 100D, 0D, 100D, False, #1/1/2024#)
+        Assert.Equal({812}, selector.GetDiscountsToAdd({cdSet}, {earlierSet}, False).Select(Function(i) i.ProductTypeID))
+        Assert.Empty(selector.GetDiscountsToAdd({cdSet}, New List(Of BilledItem), False))
+        Assert.Empty(selector.GetDiscountsToAdd({cdSet}, Nothing, True))
+
+        ' An elite discount already on the order is replaced, not added twice.
+        Dim all = selector.GetAllOrderItemsIncludingDiscounts({cdSet, Item(811, PaymentFrequency.OneTimeCharge, -40D, 0D)}, New List(Of BilledItem), True)
+        Assert.Equal({813, 811}, all.Select(Function(i) i.ProductTypeID))
+    End Sub
+
+    <Fact>
+    Public Sub AdditionalItems_NoneForAnOrderWithoutAnAnnualEzSubscription()
+        Dim adapter = CatalogAdapter()
+        Dim added = New AdditionalOrderItemSelector(adapter).GetAdditionalOrderItemsToAdd({Item(813, PaymentFrequency.OneTimeCharge, 400D, 0D)}, New List(Of BilledItem), False, New CustomerInfo())
+        Assert.Empty(added)
+    End Sub
+
+End Class
