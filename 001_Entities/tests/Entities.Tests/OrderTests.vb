@@ -34,4 +34,79 @@ Public Class OrderTests
         Assert.Equal(218.9D, CType(order.OrderActionList.GetActionOfType(GetType(cBillingAction)), cBillingAction).OrderAmount)
     End Sub
 
+    ' E11: a shippable item is packed into a shipment that is not yet sent, and its shipping
+    ' steps come back when the order is rebuilt from its actions.
+    <Fact>
+    Public Sub ShippableItemIsPackedAndItsShippingStepsReadBack()
+        Dim catalog = TestData.Catalog()
+        Dim order = TestData.Order(catalog, "201:4")
+        Dim item = order.OrderItems(0)
+        item.ShippingPackage = item.SelectedChoice.ShippingPackage
+
+        order.BuildMyShippingPackages()
+        Assert.Equal(1, order.CustomerShipment.ShippingItems.Count)
+        Assert.Equal(CInt(ShippingStatusTypes.NotSent), order.CustomerShipment.ShippingStatusID)
+        Assert.Equal("62701", order.CustomerShipment.Zip)
+
+        order.BuildActions()
+        Dim actions As New cOrderActionCollection
+        actions.Init(order.OrderActionList.BuildOrderXML)
+        Assert.Equal(10, CType(actions.GetActionOfType(GetType(cAddShipmentPackageAction)), cAddShipmentPackageAction).PackageTypeID)
+        Assert.NotNull(actions.GetActionOfType(GetType(cAddCustomerShipment)))
+        Assert.Equal(CInt(cQueuePrintAction.enumLetter.Shipping_Label), CType(actions.GetActionOfType(GetType(cQueuePrintAction)), cQueuePrintAction).LetterID)
+    End Sub
+
+    ' The order's totals: discounts count against the total whatever their sign, and a
+    ' customer credit item reduces it.
+    <Fact>
+    Public Sub DiscountAndCreditItemsReduceTheTotal()
+        Dim catalog = TestData.Catalog()
+        Dim order = TestData.Order(catalog, "201:4", "301:4")
+        Assert.Equal(-20.0, order.OrderDiscountTotal, 2)
+        Assert.Equal(179.0, order.OrderTotal, 2)
+
+        Dim credit As New CustomerCreditOrderItem
+        CatalogUtility.ConfigureOrderCustomerCredit(credit, New cCustomerCredit With {.ProductTypeID = 301, .Value = 15D, .CustomerCreditID = 9}, catalog)
+        order.AddItem(credit)
+        Assert.Equal(164.0, order.OrderTotal, 2)
+        order.AddCustomerCreditActions()
+        Assert.Equal(9, CType(order.OrderActionList.GetActionOfType(GetType(cUseCustomerCredit)), cUseCustomerCredit).CustomerCreditID)
+    End Sub
+
+    ' A refund order turns each billing item's discount into its credit.
+    <Fact>
+    Public Sub RefundActionsCreditTheBillingItems()
+        Dim catalog = TestData.Catalog()
+        Dim order = TestData.Order(catalog, "201:4")
+        order.OrderItems(0).Discount = 50D
+
+        order.BuildActions(TestData.Customer(), True)
+
+        Dim item = order.OrderActionList.GetAllBillingItems().Cast(Of cBillingItemAction)().Single()
+        Assert.Equal(50D, item.CreditPrice)
+        Assert.Equal(-50D, item.FinalPrice)
+    End Sub
+
+    ' Tax on an order without actions yet is kept as an item; a zero rate adds nothing.
+    <Fact>
+    Public Sub TaxIsAnItemOfTheOrderAndZeroRateAddsNone()
+        Dim catalog = TestData.Catalog()
+        Dim order = TestData.Order(catalog, "201:4")
+        BuildOrderRules.CheckForTax(order, catalog)
+        Assert.Null(order.TaxItem)
+
+        order.TaxRate = 7.25
+        BuildOrderRules.CheckForTax(order, catalog)
+        Assert.Equal(14.43, order.TaxAmount, 2)
+        Assert.Equal(213.43, order.OrderTotal, 2)
+    End Sub
+
+    ' The billing comments take the order's information messages.
+    <Fact>
+    Public Sub BillingCommentsListInformationMessages()
+        Dim order = TestData.Order(TestData.Catalog(), "201:4")
+        order.OrderInfoData._OrderInfo(0).OrderMessages = "<messages><message type='Rep' status='Information'>Call first</message><message type='x' status='Fail'>No</message></messages>"
+        Assert.Equal("Call first", order.GetBillingComments().Trim())
+    End Sub
+
 End Class

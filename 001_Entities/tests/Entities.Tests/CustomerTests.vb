@@ -1,0 +1,26 @@
+Public Class CustomerTests
+
+    ' E9: the customer record wraps its rows: contact, addresses by type, payment and type.
+    <Fact>
+    Public Sub CustomerRecordWrapsItsRows()
+        Dim customer = TestData.Customer()
+        Assert.Equal(5001, customer.CustomerID)
+        Assert.Equal("jane.doe@example.com", customer.ContactInfo.Email)
+        Assert.Equal("62701", customer.AddressInfo.BillingAddress.PostCode)
+        Assert.Equal("1111", customer.BillingPrefs.Last4)
+        Assert.False(customer.IsElite)
+
+        customer.CustomerTypeID = EntCustomerType.Premier
+        Assert.True(customer.IsElite)
+    End Sub
+
+    ' A new customer is a prospect with blank rows under customer id -1.
+    <Fact>
+    Public Sub NewCustomerIsABlankProspect()
+        Dim customer As New CustomerInfo(CType(Nothing, CustInfo), "newuser")
+        Assert.Equal(-1, customer.CustomerID)
+        Assert.Equal(CInt(EntCustomerType.Prospect), customer.CustomerTypeID)
+        Assert.Equal("", customer.AddressInfo.PrimaryAddress.City)
+    End Sub
+
+End Class
