@@ -59,9 +59,9 @@ Public Class cCancelTrialAction
     ''' throws. Children with an unrecognised type are skipped.
     ''' </summary>
     Public Overrides Sub Init(ByRef myNode As System.Xml.XmlNode)
-        StepOrder = myNode.Attributes.Item("stepOrder").Value
+        StepOrder = myNode.Attributes("stepOrder").Value
         For Each oNode As Xml.XmlNode In myNode.ChildNodes
-            Dim myType As String = oNode.Attributes.Item("type").Value
+            Dim myType As String = oNode.Attributes("type").Value
             If myType = "StopTrial" Then
                 Me.StopTrialAction.Init(oNode)
             ElseIf myType = "Refund" Then

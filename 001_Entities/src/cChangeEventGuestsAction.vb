@@ -51,9 +51,9 @@ Public Class cChangeEventGuestsAction
     ''' in document order.
     ''' </summary>
     Public Overrides Sub Init(ByRef MyNode As System.Xml.XmlNode)
-        Me.StepOrder = MyNode.Attributes.Item("stepOrder").Value
+        Me.StepOrder = MyNode.Attributes("stepOrder").Value
         For Each oNode As Xml.XmlNode In MyNode
-            Dim ActionType As String = oNode.Attributes.Item("type").Value
+            Dim ActionType As String = oNode.Attributes("type").Value
             If ActionType = "Billing" Then
                 Me.BillingAction = New cBillingAction
                 Me.BillingAction.Init(oNode)

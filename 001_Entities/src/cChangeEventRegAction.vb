@@ -71,7 +71,7 @@ Public Class cChangeEventRegAction
     ''' instance).
     ''' </summary>
     Public Overrides Sub Init(ByRef MyNode As System.Xml.XmlNode)
-        Me.StepOrder = MyNode.Attributes.Item("stepOrder").Value
+        Me.StepOrder = MyNode.Attributes("stepOrder").Value
         For Each oNode As Xml.XmlNode In MyNode
             Select Case oNode.Name.ToUpper
                 Case "CURRSEMINARID"

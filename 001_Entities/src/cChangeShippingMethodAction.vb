@@ -30,7 +30,7 @@ Public Class cChangeShippingMethodAction
     End Sub
 
     Public Overrides Sub Init(ByRef MyNode As System.Xml.XmlNode)
-        Me.StepOrder = MyNode.Attributes.Item("stepOrder").Value
+        Me.StepOrder = MyNode.Attributes("stepOrder").Value
         For Each oNode As Xml.XmlNode In MyNode
             ' Names are matched case-sensitively here. InnerText converts implicitly to Integer,
             ' so an empty or non-numeric value throws.

@@ -92,7 +92,7 @@ Public Class cChangeSubscriptionAction
     ''' steps stay Nothing and lists stay empty on a new instance unless the caller assigns them.
     ''' </summary>
     Public Overrides Sub Init(ByRef myNode As System.Xml.XmlNode)
-        Me.StepOrder = myNode.Attributes.Item("stepOrder").Value
+        Me.StepOrder = myNode.Attributes("stepOrder").Value
 
     End Sub
 

@@ -49,7 +49,7 @@ Public Class cConvertPluginTrialAction
     ''' keep whatever the caller assigned.
     ''' </summary>
     Public Overrides Sub Init(ByRef MyNode As System.Xml.XmlNode)
-        Me.StepOrder = MyNode.Attributes.Item("stepOrder").Value
+        Me.StepOrder = MyNode.Attributes("stepOrder").Value
     End Sub
 
     Public Overrides Function MyElements() As String

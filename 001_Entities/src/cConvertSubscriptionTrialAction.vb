@@ -72,9 +72,9 @@ Public Class cConvertSubscriptionTrialAction
     ''' order. Unknown types are skipped.
     ''' </summary>
     Public Overrides Sub Init(ByRef MyNode As System.Xml.XmlNode)
-        Me.StepOrder = MyNode.Attributes.Item("stepOrder").Value
+        Me.StepOrder = MyNode.Attributes("stepOrder").Value
         For Each oNode As Xml.XmlNode In MyNode
-            Select Case oNode.Attributes.Item("type").Value
+            Select Case oNode.Attributes("type").Value
                 Case "Billing"
                     Me.BillingAction = New cBillingAction
                     Me.BillingAction.Init(oNode)

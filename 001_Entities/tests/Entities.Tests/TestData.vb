@@ -31,4 +31,27 @@ Friend Module TestData
         Return o
     End Function
 
+    ''' <summary>
+    ''' A subscription of the customer with the status and frequency given, billed from today for a
+    ''' month, holding the items named as "productTypeID:priceID:price".
+    ''' </summary>
+    Friend Function Subscription(ByVal status As Integer, ByVal frequencyId As Integer, ByVal ParamArray items As String()) As SubInfo
+        Dim data As New SubInfo
+        Dim row = data.SubscriptionInfo.NewSubscriptionInfoRow
+        With row
+            .SubInfoRowID = 1 : .SubscriptionID = 900 : .CustomerID = 5001
+            .PaymentFrequencyID = frequencyId : .PaymentHistoryID = 0 : .PaymentTypeID = 6
+            .SubStatusTypeID = status : .SubChangeTypeID = 1 : .SubModDate = Today
+            .ModifiedBy = 1 : .CreatedBy = 1 : .ContinueService = True
+            .BillStart = Today : .BillEnd = Today.AddMonths(1)
+            .AccessStart = Today : .AccessEnd = Today.AddMonths(1) : .CurrencyID = 1
+        End With
+        data.SubscriptionInfo.AddSubscriptionInfoRow(row)
+        For Each spec As String In items
+            Dim parts As String() = spec.Split(":"c)
+            data.SubscriptionItems.AddSubscriptionItemsRow(row, CInt(parts(0)), CInt(parts(1)), 0UL, CDec(parts(2)))
+        Next
+        Return data
+    End Function
+
 End Module

@@ -1,0 +1,35 @@
+Public Class SubscriptionTests
+
+    ' E5: converting a subscription trial stops the trial as converted, creates the
+    ' subscription and bills its items in full; the step reads back from its XML.
+    <Fact>
+    Public Sub TrialConversionBuildsStopCreateAndBillingSteps()
+        Dim catalog = TestData.Catalog()
+        Dim customer = TestData.Customer()
+        Dim manager As New ChangeSubscriptionManager
+        manager.setNewSub(New SubInfoWrapper(TestData.Subscription(1, 1, "101:1001:49.95"), catalog))
+        manager.setCustomer(customer)
+        manager.setCatalog(catalog)
+        manager.setUserID(7)
+
+        Dim convert As cConvertSubscriptionTrialAction = manager.getConvertSubscriptionTrialActions(33, Today, Today.AddDays(-1))
+
+        Assert.Equal(CInt(enTrialChangeTypes.Converted), convert.StopTrialAction.TrialChangeTypeID)
+        Assert.Equal(CInt(enSubChangeTypes.AddedSubOnBillingDay), convert.CreateSubscriptionAction.SubChangeTypeID)
+        Assert.Equal(49.95D, convert.BillingItems.Cast(Of cBillingItemAction)().Single().FinalPrice)
+        Assert.Equal(49.95D, convert.BillingAction.OrderAmount)
+
+        Dim read As New cOrderActionCollection
+        read.Init("<OrderActions>" & convert.BuildXML() & "</OrderActions>")
+        Assert.Equal(33, CType(read.Items(0), cConvertSubscriptionTrialAction).StopTrialAction.TrialID)
+    End Sub
+
+    ' E5: an active subscription gives subscription access, an expired one none.
+    <Fact>
+    Public Sub AccessTypeFollowsSubscriptionStatus()
+        Assert.Equal(enSubAccessType.Subscription, New SubInfoWrapper(TestData.Subscription(enSubscriptionStatus.Active, 1)).AccessType())
+        Assert.Equal(enSubAccessType.None, New SubInfoWrapper(TestData.Subscription(enSubscriptionStatus.Expired, 1)).AccessType())
+        Assert.True(New SubInfoWrapper(TestData.Subscription(enSubscriptionStatus.Active, 1)).IsActiveSubscriber())
+    End Sub
+
+End Class
