@@ -109,4 +109,41 @@ Public Class OrderTests
         Assert.Equal("Call first", order.GetBillingComments().Trim())
     End Sub
 
+    ' E2: a cash payment above or below the order adds an over- or underpayment line, with the
+    ' product ids from the settings.
+    <Fact>
+    Public Sub CashPaymentsOffTheTotalAddBalancingLines()
+        Dim catalog = TestData.Catalog()
+        Dim order = TestData.Order(catalog, "201:4")
+        order.OrderPaymentPref.PaymentTypeID = enPaymentTypes.Cash
+        order.OrderPaymentPref.OrderAmount = CDec(order.OrderTotal)
+        order.OrderPaymentPref.PaymentAmount = 250D
+        BuildOrderRules.AddOverageUnderage(order, catalog)
+        Assert.Equal(51D, order.OrderItems.Single(Function(i) i.ProductTypeID = 581).ListPrice)
+
+        order = TestData.Order(catalog, "201:4")
+        order.OrderPaymentPref.PaymentTypeID = enPaymentTypes.Cash
+        order.OrderPaymentPref.OrderAmount = CDec(order.OrderTotal)
+        order.OrderPaymentPref.PaymentAmount = 150D
+        BuildOrderRules.AddOverageUnderage(order, catalog)
+        Assert.Equal(-49D, order.OrderItems.Single(Function(i) i.ProductTypeID = 582).ListPrice)
+    End Sub
+
+    ' E2: a login is needed for a subscription bought without one, and an ad hoc discount may not
+    ' exceed the rest of the order.
+    <Fact>
+    Public Sub LoginAndAdHocDiscountRules()
+        Dim catalog = TestData.Catalog()
+        Dim order = TestData.Order(catalog, "101:1")
+        Assert.False(BuildOrderRules.UsernameRequired(order))
+        order.OrderContactInfo.UserName = ""
+        Assert.True(BuildOrderRules.UsernameRequired(order))
+
+        order = TestData.Order(catalog, "201:4")
+        order.OrderItems.Add(New OrderItem(587) With {.ListPrice = -150D})
+        Assert.False(BuildOrderRules.AdHocDiscountTooHigh(order))
+        order.OrderItems(1).ListPrice = -250D
+        Assert.True(BuildOrderRules.AdHocDiscountTooHigh(order))
+    End Sub
+
 End Class
