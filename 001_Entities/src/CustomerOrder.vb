@@ -2611,6 +2611,9 @@ Imports System.Xml
 
         With p_billingitem
             CatalogUtility.ConfigureOrderItem(p_Item, .SubItemTypeID, _catalog, .PaymentFrequencyID, CurrencyID)
+            ' The item ships in its choice's package, as the order rules set it, so that the
+            ' rebuilt order is packed again.
+            If p_Item.SelectedChoice IsNot Nothing Then p_Item.ShippingPackage = p_Item.SelectedChoice.ShippingPackage
             p_Item.PaymentFrequencyID = .PaymentFrequencyID
 
             p_Item.ListPrice = .ListPrice

@@ -87,6 +87,35 @@ Public Class OrderTests
         Assert.Equal(-50D, item.FinalPrice)
     End Sub
 
+    ' E1: after the customer changes, the order is rebuilt from its actions with its deals and
+    ' shipping redone.
+    <Fact>
+    Public Sub OrderIsRebuiltForTheCustomerWithShipping()
+        Dim catalog = TestData.Catalog()
+        Dim order = TestData.Order(catalog, "101:1", "201:4")
+        order.OrderItems(1).ShippingPackage = order.OrderItems(1).SelectedChoice.ShippingPackage
+        order.BuildMyShippingPackages()
+        order.BuildActions()
+
+        Dim rebuilt As New CustomerOrder(order.OrderInfoData)
+        rebuilt.RebuildOrderFromActions(TestData.Customer(), catalog, New GISData.GlobalRegionsDataTable, Nothing)
+
+        Assert.Equal(248.95, rebuilt.OrderTotal, 2)
+        Assert.Equal(1, rebuilt.CustomerShipment.ShippingItems.Count)
+    End Sub
+
+    ' E2: the deals of a plain order leave its items and add the tax.
+    <Fact>
+    Public Sub DealsOfAPlainOrderAddOnlyTax()
+        Dim catalog = TestData.Catalog()
+        Dim customer = TestData.Customer()
+        Dim order = TestData.Order(catalog, "101:1", "201:4")
+        order.TaxRate = 10
+        BuildOrderRules.GetDealsToApply(order, customer, New GISData.GlobalRegionsDataTable, catalog, Nothing)
+        Assert.Equal({101, 125, 201}, order.OrderItems.Select(Function(i) i.ProductTypeID).OrderBy(Function(i) i).ToArray())
+        Assert.Equal(273.85, order.OrderTotal, 2)
+    End Sub
+
     ' Tax on an order without actions yet is kept as an item; a zero rate adds nothing.
     <Fact>
     Public Sub TaxIsAnItemOfTheOrderAndZeroRateAddsNone()
