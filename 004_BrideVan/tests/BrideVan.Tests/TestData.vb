@@ -1,5 +1,8 @@
 Imports System.IO
 
+' Mono's type loader has been seen to crash when test classes load types in parallel.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>The example's data files, copied beside the test assembly.</summary>
 Friend Module TestData
 
