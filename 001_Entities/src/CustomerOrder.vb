@@ -2224,6 +2224,8 @@ Imports System.Xml
         ' entered stays. Name, email and phone are always taken from the contact.
         If shipment.AddressLn1 Is Nothing OrElse shipment.AddressLn1.Trim.Length = 0 Then
             cHelperFunctions.Copy(OrderAddresses.ShippingAddress, shipment)
+            ' The address calls the zip PostCode, which Copy does not match by name.
+            shipment.Zip = OrderAddresses.ShippingAddress.PostCode
         End If
         With shipment
             .Attn = String.Format("{0} {1}", OrderContactInfo.FName, OrderContactInfo.LName)
@@ -2609,6 +2611,9 @@ Imports System.Xml
 
         With p_billingitem
             CatalogUtility.ConfigureOrderItem(p_Item, .SubItemTypeID, _catalog, .PaymentFrequencyID, CurrencyID)
+            ' The item ships in its choice's package, as the order rules set it, so that the
+            ' rebuilt order is packed again.
+            If p_Item.SelectedChoice IsNot Nothing Then p_Item.ShippingPackage = p_Item.SelectedChoice.ShippingPackage
             p_Item.PaymentFrequencyID = .PaymentFrequencyID
 
             p_Item.ListPrice = .ListPrice
