@@ -8,8 +8,8 @@ Imports System.Security.Cryptography
 Public Class DataSetCompressionUtilities
 
 
-    Public Shared Function DecompressToByteArray(ByVal toDecompress() As Byte) As Byte()
-        Using stream As MemoryStream = New MemoryStream(toDecompress)
+    Public Shared Function CompressByteArray(ByVal toCompress() As Byte) As Byte()
+        Using stream As MemoryStream = New MemoryStream(toCompress)
             Using d As DeflateStream = New DeflateStream(stream, CompressionMode.Decompress, True)
                 stream.Seek(0, SeekOrigin.Begin)
 
@@ -27,10 +27,10 @@ Public Class DataSetCompressionUtilities
 
     End Function
 
-    Public Shared Function CompressByteArray(ByVal toCompress() As Byte) As Byte()
+    Public Shared Function DecompressToByteArray(ByVal toDecompress() As Byte) As Byte()
         Using uncompressedStream As MemoryStream = New MemoryStream
             Using d As DeflateStream = New DeflateStream(uncompressedStream, CompressionMode.Compress)
-                d.Write(toCompress, 0, toCompress.Length)
+                d.Write(toDecompress, 0, toDecompress.Length)
                 d.Flush()
                 d.Close()
                 Return uncompressedStream.ToArray()

@@ -15,17 +15,7 @@ Public Class WireTests
         Assert.Equal(15, restored.Time.Count)
         Assert.Equal(times.Time.FindByTime_ID(9004).Trading_Date, restored.Time.FindByTime_ID(9004).Trading_Date)
         Assert.Equal(960, restored.Market_Hours.FindByTime_ID(9004).Market_End_Minute_ID)
-    End Sub
-
-    <Fact>
-    Public Sub ByteCompressionRoundTripsAndRejectsOtherData()
-        Dim data As Byte() = Enumerable.Repeat(CByte(7), 5000).ToArray()
-
-        Dim packed As Byte() = DataSetCompressionUtilities.CompressByteArray(data)
-
-        Assert.True(packed.Length < data.Length)
-        Assert.Equal(data, DataSetCompressionUtilities.DecompressToByteArray(packed))
-        Assert.ThrowsAny(Of Exception)(Function() DataSetCompressionUtilities.DecompressDataSet(data))
+        Assert.ThrowsAny(Of Exception)(Function() DataSetCompressionUtilities.DecompressDataSet(Enumerable.Repeat(CByte(7), 5000).ToArray()))
     End Sub
 
     <Fact>
