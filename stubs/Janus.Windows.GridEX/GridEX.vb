@@ -1,0 +1,407 @@
+' Stand-in for the GridEX grid control: shows its DataSource (a DataTable, DataView or list of
+' objects) in a DataGridView, in the columns of its current layout or else of the source's fields,
+' and raises LinkClicked, ColumnButtonClick, SelectionChanged, ExpandingRow (card view),
+' InitCustomEdit and EndCustomEdit when the user clicks, selects, expands a card or edits a cell.
+Imports System.ComponentModel
+
+Public Class GridEX
+    Inherits UserControl
+    Implements ISupportInitialize
+
+    Private WithEvents _grid As New DataGridView
+    Private ReadOnly _binding As New BindingSource
+    Private ReadOnly _expandedRows As New HashSet(Of DataGridViewRow)
+    Private _dataSource As Object
+    Private _view As View = View.TableView
+    Private _customEditor As Control
+    Private _customEditCell As DataGridViewCell
+
+    Public Event LinkClicked(sender As Object, e As ColumnActionEventArgs)
+    Public Event ColumnButtonClick(sender As Object, e As ColumnActionEventArgs)
+    Public Event SelectionChanged(sender As Object, e As EventArgs)
+    Public Event ExpandingRow(sender As Object, e As RowActionCancelEventArgs)
+    Public Event InitCustomEdit(sender As Object, e As InitCustomEditEventArgs)
+    Public Event EndCustomEdit(sender As Object, e As EndCustomEditEventArgs)
+
+    Public Sub New()
+        RootTable = New GridEXTable(Me)
+        With _grid
+            .Dock = DockStyle.Fill
+            .AutoGenerateColumns = False
+            .AllowUserToAddRows = False
+            .AllowUserToDeleteRows = False
+            .AllowUserToResizeRows = False
+            .SelectionMode = DataGridViewSelectionMode.FullRowSelect
+            .MultiSelect = False
+            .ShowCellToolTips = True
+            .EnableHeadersVisualStyles = False
+            .BorderStyle = System.Windows.Forms.BorderStyle.None
+            .BackgroundColor = SystemColors.Window
+        End With
+        Controls.Add(_grid)
+    End Sub
+
+#Region "Properties the designer and the client set"
+
+    Public Property AllowCardSizing As Boolean
+    Public Property AllowDelete As InheritableBoolean
+    Public Property AlternatingColors As Boolean
+    Public Property AutomaticSort As Boolean = True
+    Public Property CardWidth As Integer
+    Public Property ColumnAutoSizeMode As ColumnAutoSizeMode
+    Public Property FilterMode As FilterMode
+    Public Property GridLineStyle As GridLineStyle = GridLineStyle.Solid
+    Public Property GroupByBoxVisible As Boolean = True
+    Public Property ImageList As ImageList
+    Public Property OwnerDrawnAreas As GridEXOwnerDrawnArea
+    Public Property ShowErrors As Boolean = True
+    Public Property ThemedAreas As ThemedArea
+    Public Property DesignTimeLayout As GridEXLayout
+    Public ReadOnly Property Layouts As New GridEXLayoutCollection
+    Public ReadOnly Property RootTable As GridEXTable
+    Public ReadOnly Property ControlStyle As New GridEXControlStyle
+    Public ReadOnly Property EditorsControlStyle As New GridEXControlStyle
+    Public ReadOnly Property RowFormatStyle As New GridEXFormatStyle
+    Public ReadOnly Property AlternatingRowFormatStyle As New GridEXFormatStyle
+    Public ReadOnly Property HeaderFormatStyle As New GridEXFormatStyle
+    Public ReadOnly Property SelectedFormatStyle As New GridEXFormatStyle
+    Public ReadOnly Property CardCaptionFormatStyle As New GridEXFormatStyle
+    Public ReadOnly Property CardColumnHeaderFormatStyle As New GridEXFormatStyle
+    Public ReadOnly Property PreviewRowFormatStyle As New GridEXFormatStyle
+
+    Public Shadows Property BorderStyle As BorderStyle
+        Get
+            Return If(MyBase.BorderStyle = System.Windows.Forms.BorderStyle.None, BorderStyle.None, If(MyBase.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D, BorderStyle.Sunken, BorderStyle.Flat))
+        End Get
+        Set(value As BorderStyle)
+            MyBase.BorderStyle = If(value = BorderStyle.None, System.Windows.Forms.BorderStyle.None, If(value = BorderStyle.Sunken, System.Windows.Forms.BorderStyle.Fixed3D, System.Windows.Forms.BorderStyle.FixedSingle))
+        End Set
+    End Property
+
+    Public Property GridLineColor As Color
+        Get
+            Return _grid.GridColor
+        End Get
+        Set(value As Color)
+            _grid.GridColor = value
+        End Set
+    End Property
+
+    Public Property View As View
+        Get
+            Return _view
+        End Get
+        Set(value As View)
+            _view = value
+            ApplyStyles()
+        End Set
+    End Property
+
+    ''' <summary>None ends the edit of the current cell.</summary>
+    Public Property EditMode As EditMode
+        Get
+            Return If(_grid.IsCurrentCellInEditMode OrElse _customEditor IsNot Nothing, EditMode.EditOn, EditMode.None)
+        End Get
+        Set(value As EditMode)
+            If value = EditMode.None Then
+                EndCustomEditor(False)
+                _grid.EndEdit()
+            End If
+        End Set
+    End Property
+
+    ''' <summary>Setting it shows the source's rows in the columns of the current layout.</summary>
+    Public Property DataSource As Object
+        Get
+            Return _dataSource
+        End Get
+        Set(value As Object)
+            _dataSource = value
+            Bind()
+        End Set
+    End Property
+
+    Public ReadOnly Property SelectedItems As GridEXSelectedItemCollection
+        Get
+            Dim items As New List(Of GridEXSelectedItem)
+            Dim rows = _grid.SelectedRows.Cast(Of DataGridViewRow)().OrderBy(Function(r) r.Index).ToList()
+            If rows.Count = 0 AndAlso _grid.CurrentRow IsNot Nothing Then rows.Add(_grid.CurrentRow)
+            For Each row In rows
+                items.Add(New GridEXSelectedItem(New GridEXRow(Me, row)))
+            Next
+            Return New GridEXSelectedItemCollection(items)
+        End Get
+    End Property
+
+#End Region
+
+#Region "Methods the client calls"
+
+    Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+    End Sub
+
+    Public Sub EndInit() Implements ISupportInitialize.EndInit
+        ApplyStyles()
+    End Sub
+
+    ''' <summary>Shows the source's current values again.</summary>
+    Public Sub Refetch()
+        _binding.ResetBindings(False)
+        FillPathCells()
+    End Sub
+
+    ''' <summary>Commits the edit of the current cell to the row's item.</summary>
+    Public Sub UpdateData()
+        EndCustomEditor(False)
+        _grid.EndEdit()
+        _binding.EndEdit()
+    End Sub
+
+    Public Sub AutoSizeColumns()
+        _grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
+    End Sub
+
+    Public Sub RemoveFilters()
+        RootTable.RemoveFilter()
+    End Sub
+
+    ''' <summary>Shows every card of the card view with its first line only.</summary>
+    Public Sub CollapseCards()
+        _expandedRows.Clear()
+        For Each row As DataGridViewRow In _grid.Rows
+            row.Height = _grid.RowTemplate.Height
+        Next
+    End Sub
+
+#End Region
+
+#Region "Binding"
+
+    Private Function GetCurrentLayout() As GridEXLayout
+        If DesignTimeLayout IsNot Nothing AndAlso Not String.IsNullOrEmpty(DesignTimeLayout.LayoutString) Then Return DesignTimeLayout
+        Return Layouts.Where(Function(l) l.IsCurrentLayout).Concat(Layouts).FirstOrDefault()
+    End Function
+
+    Private Sub Bind()
+        _expandedRows.Clear()
+        _grid.DataSource = Nothing
+        _grid.Columns.Clear()
+        RootTable.Columns.Clear()
+        If _dataSource Is Nothing Then Return
+
+        ' The fields of the source's items: a table's columns or a class's public properties.
+        Dim fields = ListBindingHelper.GetListItemProperties(_dataSource)
+        Dim columns As New List(Of GridEXColumn)
+        Dim layout = GetCurrentLayout()
+        If layout IsNot Nothing Then columns = layout.GetColumns()
+        If columns.Count = 0 Then
+            For Each field As PropertyDescriptor In fields
+                Dim column As New GridEXColumn(field.Name)
+                column.DataMember = field.Name
+                columns.Add(column)
+            Next
+        End If
+
+        For Each column In columns
+            Dim field = If(column.DataMember Is Nothing, Nothing, fields.Find(column.DataMember, True))
+            Dim gridColumn As DataGridViewColumn
+            If field IsNot Nothing AndAlso (GetType(Image).IsAssignableFrom(field.PropertyType) OrElse field.PropertyType Is GetType(Byte())) Then
+                gridColumn = New DataGridViewImageColumn() With {.ImageLayout = DataGridViewImageCellLayout.Zoom}
+                gridColumn.DefaultCellStyle.NullValue = Nothing
+            Else
+                gridColumn = New DataGridViewTextBoxColumn()
+            End If
+            gridColumn.Name = column.Key
+            If field IsNot Nothing Then gridColumn.DataPropertyName = field.Name Else column.IsPath = True
+            gridColumn.SortMode = If(AutomaticSort AndAlso field IsNot Nothing, DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
+            _grid.Columns.Add(gridColumn)
+            column.GridEX = Me
+            column.DataGridViewColumn = gridColumn
+            RootTable.Columns.Add(column)
+        Next
+
+        _binding.DataSource = _dataSource
+        _grid.DataSource = _binding
+        ApplyStyles()
+        FillPathCells()
+    End Sub
+
+    ''' <summary>Fills the columns that show a property path (or nothing) of the row's item.</summary>
+    Private Sub FillPathCells()
+        For Each column In RootTable.Columns.Where(Function(c) c.IsPath AndAlso c.DataMember IsNot Nothing)
+            For Each row As DataGridViewRow In _grid.Rows
+                row.Cells(column.DataGridViewColumn.Index).Value = GetPathValue(row.DataBoundItem, column.DataMember)
+            Next
+        Next
+    End Sub
+
+    Private Shared Function GetPathValue(item As Object, path As String) As Object
+        For Each part In path.Split("."c)
+            If item Is Nothing Then Return Nothing
+            Dim field = TypeDescriptor.GetProperties(item).Find(part, True)
+            If field Is Nothing Then Return Nothing
+            item = field.GetValue(item)
+        Next
+        Return item
+    End Function
+
+    Friend Shared Sub SetPathValue(item As Object, path As String, value As Object)
+        Dim names = path.Split("."c)
+        For Each part In names.Take(names.Length - 1)
+            item = GetPathValue(item, part)
+        Next
+        Dim field = If(item Is Nothing, Nothing, TypeDescriptor.GetProperties(item).Find(names.Last(), True))
+        If field Is Nothing OrElse field.IsReadOnly Then Return
+        field.SetValue(item, If(value Is Nothing OrElse IsDBNull(value), Nothing, Convert.ChangeType(value, If(Nullable.GetUnderlyingType(field.PropertyType), field.PropertyType))))
+    End Sub
+
+    Friend Sub ApplyFilter()
+        Dim condition = RootTable.FilterCondition
+        If condition Is Nothing Then
+            _binding.RemoveFilter()
+        Else
+            _binding.Filter = condition.ToRowFilter()
+        End If
+        FillPathCells()
+        CollapseCards()
+    End Sub
+
+    Private Sub ApplyStyles()
+        Dim font = Me.Font
+        RowFormatStyle.ApplyTo(_grid.DefaultCellStyle, font)
+        _grid.AlternatingRowsDefaultCellStyle = New DataGridViewCellStyle()
+        If AlternatingColors Then AlternatingRowFormatStyle.ApplyTo(_grid.AlternatingRowsDefaultCellStyle, font)
+        HeaderFormatStyle.ApplyTo(_grid.ColumnHeadersDefaultCellStyle, font)
+        If Not SelectedFormatStyle.BackColor.IsEmpty Then _grid.DefaultCellStyle.SelectionBackColor = SelectedFormatStyle.BackColor
+        _grid.CellBorderStyle = If(GridLineStyle = GridLineStyle.None, DataGridViewCellBorderStyle.None, DataGridViewCellBorderStyle.Single)
+        ' The card view shows one card per row, wrapping its text, without column headers.
+        Dim cards = _view = View.CardView
+        _grid.ColumnHeadersVisible = Not cards
+        _grid.AutoSizeColumnsMode = If(cards, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
+        _grid.DefaultCellStyle.WrapMode = If(cards, DataGridViewTriState.True, DataGridViewTriState.False)
+        _grid.RowHeadersVisible = cards
+        For Each column In RootTable.Columns.Where(Function(c) c.CardCaption)
+            CardCaptionFormatStyle.ApplyTo(column.DataGridViewColumn.DefaultCellStyle, font)
+        Next
+    End Sub
+
+    Protected Overrides Sub OnContextMenuChanged(e As EventArgs)
+        MyBase.OnContextMenuChanged(e)
+        _grid.ContextMenu = ContextMenu
+    End Sub
+
+#End Region
+
+#Region "User actions"
+
+    Private Function ColumnAt(columnIndex As Integer) As GridEXColumn
+        If columnIndex < 0 Then Return Nothing
+        Return RootTable.Columns.FirstOrDefault(Function(c) c.DataGridViewColumn.Index = columnIndex)
+    End Function
+
+    Private Sub Grid_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles _grid.CellClick
+        Dim column = ColumnAt(e.ColumnIndex)
+        If column Is Nothing OrElse e.RowIndex < 0 Then Return
+        _grid.CurrentCell = _grid.Rows(e.RowIndex).Cells(e.ColumnIndex)
+        If column.ColumnType = ColumnType.Link Then RaiseEvent LinkClicked(Me, New ColumnActionEventArgs(column))
+        If column.HasButton Then RaiseEvent ColumnButtonClick(Me, New ColumnActionEventArgs(column))
+    End Sub
+
+    ''' <summary>In card view a click on a card's header expands it to show all its text, or collapses it.</summary>
+    Private Sub Grid_RowHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles _grid.RowHeaderMouseClick
+        If _view <> View.CardView OrElse e.RowIndex < 0 Then Return
+        Dim row = _grid.Rows(e.RowIndex)
+        If _expandedRows.Remove(row) Then
+            row.Height = _grid.RowTemplate.Height
+            Return
+        End If
+        Dim args As New RowActionCancelEventArgs(New GridEXRow(Me, row))
+        RaiseEvent ExpandingRow(Me, args)
+        If args.Cancel Then Return
+        _expandedRows.Add(row)
+        _grid.AutoResizeRow(e.RowIndex, DataGridViewAutoSizeRowMode.AllCells)
+    End Sub
+
+    Private Sub Grid_SelectionChanged(sender As Object, e As EventArgs) Handles _grid.SelectionChanged
+        RaiseEvent SelectionChanged(Me, e)
+    End Sub
+
+    Private Sub Grid_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles _grid.DataBindingComplete
+        FillPathCells()
+    End Sub
+
+    Private Sub Grid_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles _grid.CellPainting
+        ' A button column shows its image at the right of the cell.
+        Dim column = ColumnAt(e.ColumnIndex)
+        If e.RowIndex < 0 OrElse column Is Nothing OrElse Not column.HasButton Then Return
+        Dim image = If(column.ButtonImage, column.Image)
+        If image Is Nothing Then Return
+        e.Paint(e.CellBounds, DataGridViewPaintParts.All)
+        Dim size = Math.Min(e.CellBounds.Height - 2, image.Height)
+        e.Graphics.DrawImage(image, New Rectangle(e.CellBounds.Right - size - 2, e.CellBounds.Top + (e.CellBounds.Height - size) \ 2, size, size))
+        e.Handled = True
+    End Sub
+
+    ''' <summary>A custom column is edited in the control the InitCustomEdit handler gives.</summary>
+    Private Sub Grid_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles _grid.CellBeginEdit
+        Dim column = ColumnAt(e.ColumnIndex)
+        If column Is Nothing OrElse column.EditType <> EditType.Custom Then Return
+        e.Cancel = True
+        Dim cell = _grid.Rows(e.RowIndex).Cells(e.ColumnIndex)
+        Dim args As New InitCustomEditEventArgs(New GridEXRow(Me, cell.OwningRow), column, cell.Value)
+        RaiseEvent InitCustomEdit(Me, args)
+        If args.EditControl Is Nothing Then Return
+        _customEditor = args.EditControl
+        _customEditCell = cell
+        _grid.Controls.Add(_customEditor)
+        _customEditor.Bounds = _grid.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, True)
+        _customEditor.Visible = True
+        _customEditor.BringToFront()
+        AddHandler _customEditor.Leave, AddressOf CustomEditor_Leave
+        AddHandler _customEditor.KeyDown, AddressOf CustomEditor_KeyDown
+        _customEditor.Focus()
+    End Sub
+
+    Private Sub CustomEditor_Leave(sender As Object, e As EventArgs)
+        EndCustomEditor(True)
+    End Sub
+
+    Private Sub CustomEditor_KeyDown(sender As Object, e As KeyEventArgs)
+        If e.KeyCode = Keys.Enter Then EndCustomEditor(True)
+        If e.KeyCode = Keys.Escape Then EndCustomEditor(False)
+    End Sub
+
+    ''' <summary>Closes the custom editor; raises EndCustomEdit when the edit is to be kept.</summary>
+    Private Sub EndCustomEditor(keep As Boolean)
+        Dim editor = _customEditor
+        If editor Is Nothing Then Return
+        _customEditor = Nothing
+        RemoveHandler editor.Leave, AddressOf CustomEditor_Leave
+        RemoveHandler editor.KeyDown, AddressOf CustomEditor_KeyDown
+        If keep Then
+            RaiseEvent EndCustomEdit(Me, New EndCustomEditEventArgs(New GridEXRow(Me, _customEditCell.OwningRow), ColumnAt(_customEditCell.ColumnIndex), editor))
+        End If
+        editor.Visible = False
+        _grid.Focus()
+        _grid.InvalidateRow(_customEditCell.RowIndex)
+    End Sub
+
+    Private Sub Grid_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles _grid.CellEndEdit
+        ' A path column's edit is written to the row's item.
+        Dim column = ColumnAt(e.ColumnIndex)
+        If column IsNot Nothing AndAlso column.IsPath AndAlso column.DataMember IsNot Nothing Then
+            Dim cell = _grid.Rows(e.RowIndex).Cells(e.ColumnIndex)
+            SetPathValue(cell.OwningRow.DataBoundItem, column.DataMember, cell.Value)
+        End If
+    End Sub
+
+    Private Sub Grid_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles _grid.DataError
+        ' A value the field cannot take is refused and the cell keeps its old value.
+        e.ThrowException = False
+        If ShowErrors Then MessageBox.Show(e.Exception.Message, "Invalid value", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        e.Cancel = True
+    End Sub
+
+#End Region
+
+End Class
