@@ -38,7 +38,7 @@ Partial Public Class OptionsAnalyzer
 
 #Region "-- Core Algo Data Fields --"
     ' Default to New Theoretical mode to begin with.
-    Private _optionPlays As New clsOptionPlays(New List(Of PelriRel.ProGraphics.Options.OptionLeg), New List(Of PelriRel.ProGraphics.Options.StockLeg), OptionPricingMode.Theoretical)
+    Private WithEvents _optionPlays As New clsOptionPlays(New List(Of PelriRel.ProGraphics.Options.OptionLeg), New List(Of PelriRel.ProGraphics.Options.StockLeg), OptionPricingMode.Theoretical)
 #End Region
 
     ''' <summary>
@@ -46,10 +46,10 @@ Partial Public Class OptionsAnalyzer
     ''' set, so an Elapsed handler that touches controls or chart series must marshal back with
     ''' Invoke.
     ''' </summary>
-    Private _dragLineActionTimer As System.Timers.Timer = New System.Timers.Timer()
+    Private WithEvents _dragLineActionTimer As System.Timers.Timer = New System.Timers.Timer()
 
 #Region "Probability Form Variables"
-    Private _probabilityForm As frmProbabilityInfo = New frmProbabilityInfo()
+    Private WithEvents _probabilityForm As frmProbabilityInfo = New frmProbabilityInfo()
 
 #End Region
 

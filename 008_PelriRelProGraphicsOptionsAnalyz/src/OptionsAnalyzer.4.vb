@@ -13,12 +13,8 @@ Partial Public Class OptionsAnalyzer
 #End Region
 
 #Region "Private Properties"
-    Private WithEvents _optionPlays As clsOptionPlays
-    'For dragline
-    Private WithEvents _dragLineActionTimer As Timers.Timer
     'For Market Data Form
     Private WithEvents _marketDataForm As frmMarketData
-    Private WithEvents _probabilityForm As frmProbabilityInfo
 #End Region
 
     Public Function Format(ByVal fmt As String, ByVal ParamArray arg() As Object) As String
