@@ -3,6 +3,7 @@
 ' and raises LinkClicked, ColumnButtonClick, SelectionChanged, ExpandingRow (card view),
 ' InitCustomEdit and EndCustomEdit when the user clicks, selects, expands a card or edits a cell.
 Imports System.ComponentModel
+Imports System.Xml.Linq
 
 Public Class GridEX
     Inherits UserControl
@@ -15,6 +16,7 @@ Public Class GridEX
     Private _view As View = View.TableView
     Private _customEditor As Control
     Private _customEditCell As DataGridViewCell
+    Private _valueListEditor As ComboBox
 
     Public Event LinkClicked(sender As Object, e As ColumnActionEventArgs)
     Public Event ColumnButtonClick(sender As Object, e As ColumnActionEventArgs)
@@ -22,6 +24,7 @@ Public Class GridEX
     Public Event ExpandingRow(sender As Object, e As RowActionCancelEventArgs)
     Public Event InitCustomEdit(sender As Object, e As InitCustomEditEventArgs)
     Public Event EndCustomEdit(sender As Object, e As EndCustomEditEventArgs)
+    Public Event [Error](sender As Object, e As ErrorEventArgs)
 
     Public Sub New()
         RootTable = New GridEXTable(Me)
@@ -133,9 +136,27 @@ Public Class GridEX
         End Get
     End Property
 
+    ''' <summary>The layout the grid shows; setting its LayoutString applies it.</summary>
+    Public ReadOnly Property CurrentLayout As GridEXLayout
+        Get
+            Dim layout = GetCurrentLayout()
+            If layout Is Nothing Then
+                layout = New GridEXLayout With {.Key = "Default", .IsCurrentLayout = True}
+                Layouts.Add(layout)
+            End If
+            layout.Owner = Me
+            Return layout
+        End Get
+    End Property
+
 #End Region
 
 #Region "Methods the client calls"
+
+    ''' <summary>The rows shown, in their order.</summary>
+    Public Function GetRows() As GridEXRow()
+        Return _grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) New GridEXRow(Me, r)).ToArray()
+    End Function
 
     Public Sub BeginInit() Implements ISupportInitialize.BeginInit
     End Sub
@@ -178,7 +199,7 @@ Public Class GridEX
 #Region "Binding"
 
     Private Function GetCurrentLayout() As GridEXLayout
-        If DesignTimeLayout IsNot Nothing AndAlso Not String.IsNullOrEmpty(DesignTimeLayout.LayoutString) Then Return DesignTimeLayout
+        If DesignTimeLayout IsNot Nothing AndAlso Not String.IsNullOrEmpty(DesignTimeLayout.StoredLayoutString) Then Return DesignTimeLayout
         Return Layouts.Where(Function(l) l.IsCurrentLayout).Concat(Layouts).FirstOrDefault()
     End Function
 
@@ -224,6 +245,40 @@ Public Class GridEX
         _grid.DataSource = _binding
         ApplyStyles()
         FillPathCells()
+    End Sub
+
+    ''' <summary>Shows the source again in the columns of the current layout.</summary>
+    Friend Sub ApplyLayout()
+        Bind()
+    End Sub
+
+    ''' <summary>The columns as they are now (order, width, visibility), as a layout string.</summary>
+    Friend Function GetLayoutString() As String
+        Dim columns As New XElement("Columns")
+        For Each column In RootTable.Columns.OrderBy(Function(c) c.DataGridViewColumn.DisplayIndex)
+            Dim element As New XElement("Column", New XAttribute("Key", column.Key), New XAttribute("Caption", If(column.Caption, column.Key)),
+                New XAttribute("Visible", column.Visible), New XAttribute("Width", column.Width), New XAttribute("ColumnType", column.ColumnType),
+                New XAttribute("EditType", column.EditType), New XAttribute("ButtonStyle", column.ButtonStyle), New XAttribute("WordWrap", column.WordWrap),
+                New XAttribute("MaxLines", column.MaxLines), New XAttribute("CardCaption", column.CardCaption))
+            If column.DataMember IsNot Nothing Then element.Add(New XAttribute("DataMember", column.DataMember))
+            If Not String.IsNullOrEmpty(column.FormatString) Then element.Add(New XAttribute("FormatString", column.FormatString))
+            columns.Add(element)
+        Next
+        Return New XElement("GridEXLayoutData", New XElement("RootTable", columns)).ToString()
+    End Function
+
+    Friend Function IsRowExpanded(row As DataGridViewRow) As Boolean
+        Return _expandedRows.Contains(row)
+    End Function
+
+    Friend Sub SetRowExpanded(row As DataGridViewRow, expanded As Boolean)
+        If expanded Then
+            _expandedRows.Add(row)
+            _grid.AutoResizeRow(row.Index, DataGridViewAutoSizeRowMode.AllCells)
+        Else
+            _expandedRows.Remove(row)
+            row.Height = _grid.RowTemplate.Height
+        End If
     End Sub
 
     ''' <summary>Fills the columns that show a property path (or nothing) of the row's item.</summary>
@@ -311,15 +366,13 @@ Public Class GridEX
     Private Sub Grid_RowHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles _grid.RowHeaderMouseClick
         If _view <> View.CardView OrElse e.RowIndex < 0 Then Return
         Dim row = _grid.Rows(e.RowIndex)
-        If _expandedRows.Remove(row) Then
-            row.Height = _grid.RowTemplate.Height
+        If IsRowExpanded(row) Then
+            SetRowExpanded(row, False)
             Return
         End If
         Dim args As New RowActionCancelEventArgs(New GridEXRow(Me, row))
         RaiseEvent ExpandingRow(Me, args)
-        If args.Cancel Then Return
-        _expandedRows.Add(row)
-        _grid.AutoResizeRow(e.RowIndex, DataGridViewAutoSizeRowMode.AllCells)
+        If Not args.Cancel Then SetRowExpanded(row, True)
     End Sub
 
     Private Sub Grid_SelectionChanged(sender As Object, e As EventArgs) Handles _grid.SelectionChanged
@@ -345,13 +398,22 @@ Public Class GridEX
     ''' <summary>A custom column is edited in the control the InitCustomEdit handler gives.</summary>
     Private Sub Grid_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles _grid.CellBeginEdit
         Dim column = ColumnAt(e.ColumnIndex)
-        If column Is Nothing OrElse column.EditType <> EditType.Custom Then Return
+        If column Is Nothing OrElse (column.EditType <> EditType.Custom AndAlso column.ValueList.Count = 0) Then Return
         e.Cancel = True
         Dim cell = _grid.Rows(e.RowIndex).Cells(e.ColumnIndex)
-        Dim args As New InitCustomEditEventArgs(New GridEXRow(Me, cell.OwningRow), column, cell.Value)
-        RaiseEvent InitCustomEdit(Me, args)
-        If args.EditControl Is Nothing Then Return
-        _customEditor = args.EditControl
+        If column.EditType = EditType.Custom Then
+            Dim args As New InitCustomEditEventArgs(New GridEXRow(Me, cell.OwningRow), column, cell.Value)
+            RaiseEvent InitCustomEdit(Me, args)
+            If args.EditControl Is Nothing Then Return
+            _customEditor = args.EditControl
+        Else
+            ' A value list column is edited by choosing one of the list's texts.
+            _valueListEditor = New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
+            _valueListEditor.Items.AddRange(column.ValueList.Select(Function(item) item.Text).ToArray())
+            _valueListEditor.SelectedIndex = column.ValueList.ToList().FindIndex(Function(item) Object.Equals(item.Value, cell.Value))
+            AddHandler _valueListEditor.SelectionChangeCommitted, AddressOf CustomEditor_Leave
+            _customEditor = _valueListEditor
+        End If
         _customEditCell = cell
         _grid.Controls.Add(_customEditor)
         _customEditor.Bounds = _grid.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, True)
@@ -378,10 +440,19 @@ Public Class GridEX
         _customEditor = Nothing
         RemoveHandler editor.Leave, AddressOf CustomEditor_Leave
         RemoveHandler editor.KeyDown, AddressOf CustomEditor_KeyDown
-        If keep Then
-            RaiseEvent EndCustomEdit(Me, New EndCustomEditEventArgs(New GridEXRow(Me, _customEditCell.OwningRow), ColumnAt(_customEditCell.ColumnIndex), editor))
-        End If
+        Dim column = ColumnAt(_customEditCell.ColumnIndex)
         editor.Visible = False
+        If editor Is _valueListEditor Then
+            _valueListEditor = Nothing
+            If keep AndAlso DirectCast(editor, ComboBox).SelectedIndex >= 0 Then
+                Dim cell As New GridEXCell(Me, _customEditCell, column)
+                cell.Value = column.ValueList(DirectCast(editor, ComboBox).SelectedIndex).Value
+                _binding.EndEdit()
+            End If
+            editor.Dispose()
+        ElseIf keep Then
+            RaiseEvent EndCustomEdit(Me, New EndCustomEditEventArgs(New GridEXRow(Me, _customEditCell.OwningRow), column, editor))
+        End If
         _grid.Focus()
         _grid.InvalidateRow(_customEditCell.RowIndex)
     End Sub
@@ -398,7 +469,9 @@ Public Class GridEX
     Private Sub Grid_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles _grid.DataError
         ' A value the field cannot take is refused and the cell keeps its old value.
         e.ThrowException = False
-        If ShowErrors Then MessageBox.Show(e.Exception.Message, "Invalid value", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Dim args As New ErrorEventArgs(e.Exception, ShowErrors)
+        RaiseEvent [Error](Me, args)
+        If args.DisplayErrorMessage Then MessageBox.Show(e.Exception.Message, "Invalid value", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         e.Cancel = True
     End Sub
 

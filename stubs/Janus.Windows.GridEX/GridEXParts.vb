@@ -42,15 +42,39 @@ End Class
 ''' property path (OptionTrade.StrikePrice); a column without one is unbound.
 ''' </summary>
 Public Class GridEXLayout
+    Private _layoutString As String
+
     Public Property Key As String
     Public Property IsCurrentLayout As Boolean
+    ''' <summary>The grid showing this layout, which writes and applies its string.</summary>
+    Friend Property Owner As GridEX
+
+    ''' <summary>
+    ''' Read from a grid's current layout it describes the grid's columns as they are now; set, it
+    ''' is applied to the grid.
+    ''' </summary>
     Public Property LayoutString As String
+        Get
+            If Owner IsNot Nothing AndAlso Owner.RootTable.Columns.Count > 0 Then Return Owner.GetLayoutString()
+            Return _layoutString
+        End Get
+        Set(value As String)
+            _layoutString = value
+            If Owner IsNot Nothing Then Owner.ApplyLayout()
+        End Set
+    End Property
 
     ''' <summary>The columns the layout string names, in order; none when it names none.</summary>
+    Friend ReadOnly Property StoredLayoutString As String
+        Get
+            Return _layoutString
+        End Get
+    End Property
+
     Friend Function GetColumns() As List(Of GridEXColumn)
         Dim columns As New List(Of GridEXColumn)
-        If String.IsNullOrEmpty(LayoutString) Then Return columns
-        Dim root = XElement.Parse(LayoutString)
+        If String.IsNullOrEmpty(_layoutString) Then Return columns
+        Dim root = XElement.Parse(_layoutString)
         Dim columnList = root.Descendants("RootTable").Elements("Columns").FirstOrDefault()
         If columnList Is Nothing Then Return columns
         For Each element In columnList.Elements()
@@ -110,6 +134,8 @@ Public Class GridEXColumn
     Public Property ButtonImage As Image
     Public Property Image As Image
     Public Property GridEX As GridEX
+    ''' <summary>When it holds items, the cell is edited by choosing one of their texts.</summary>
+    Public ReadOnly Property ValueList As New GridEXValueListItemCollection
 
     Public Property Caption As String
         Get
@@ -245,11 +271,27 @@ Public Class GridEXColumn
 End Class
 
 Public Class GridEXColumnCollection
-    Inherits KeyedCollection(Of String, GridEXColumn)
+    Inherits Collection(Of GridEXColumn)
 
-    Protected Overrides Function GetKeyForItem(item As GridEXColumn) As String
-        Return item.Key
-    End Function
+    ''' <summary>The column with the key, or Nothing when there is none.</summary>
+    Default Public Overloads ReadOnly Property Item(key As String) As GridEXColumn
+        Get
+            Return Me.FirstOrDefault(Function(c) String.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase))
+        End Get
+    End Property
+End Class
+
+''' <summary>Raised for a value the grid cannot store; DisplayErrorMessage shows it to the user.</summary>
+Public Class ErrorEventArgs
+    Inherits EventArgs
+
+    Public Sub New(exception As Exception, displayErrorMessage As Boolean)
+        Me.Exception = exception
+        Me.DisplayErrorMessage = displayErrorMessage
+    End Sub
+
+    Public ReadOnly Property Exception As Exception
+    Public Property DisplayErrorMessage As Boolean
 End Class
 
 ''' <summary>The grid's table: its columns and the filter on its rows.</summary>
@@ -325,9 +367,21 @@ Public Class GridEXRow
         End Get
     End Property
 
+    ''' <summary>In card view, whether the card shows all its text.</summary>
+    Public Property IsExpanded As Boolean
+        Get
+            Return _grid.IsRowExpanded(_row)
+        End Get
+        Set(value As Boolean)
+            _grid.SetRowExpanded(_row, value)
+        End Set
+    End Property
+
     Public ReadOnly Property Cells(key As String) As GridEXCell
         Get
-            Return New GridEXCell(_grid, _row.Cells(_grid.RootTable.Columns(key).DataGridViewColumn.Index), _grid.RootTable.Columns(key))
+            Dim column = _grid.RootTable.Columns(key)
+            If column Is Nothing Then Throw New ArgumentException(String.Format("The grid has no column '{0}'.", key), "key")
+            Return New GridEXCell(_grid, _row.Cells(column.DataGridViewColumn.Index), column)
         End Get
     End Property
 End Class
