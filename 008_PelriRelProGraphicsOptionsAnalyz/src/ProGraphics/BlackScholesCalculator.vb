@@ -52,8 +52,8 @@ Namespace Global.PelriRel.ProGraphics.Calculators
                 ' No time value: the discounted forward less the strike, or nothing.
                 callValue = Math.Max(s * stockDiscount - k * strikeDiscount, 0)
                 putValue = Math.Max(k * strikeDiscount - s * stockDiscount, 0)
-                result.DeltaCall = If(callValue > 0, CDec(stockDiscount), 0D)
-                result.DeltaPut = If(putValue > 0, CDec(-stockDiscount), 0D)
+                result.DeltaCall = If(callValue > 0, ToDecimal(stockDiscount), 0D)
+                result.DeltaPut = If(putValue > 0, ToDecimal(-stockDiscount), 0D)
             Else
                 Dim sqrtT As Double = Math.Sqrt(t)
                 Dim d1 As Double = (Math.Log(s / k) + (_interestRate - _dividendYield + _volatility * _volatility / 2) * t) / (_volatility * sqrtT)
@@ -63,23 +63,28 @@ Namespace Global.PelriRel.ProGraphics.Calculators
                 callValue = s * stockDiscount * NormalCdf(d1) - k * strikeDiscount * NormalCdf(d2)
                 putValue = k * strikeDiscount * NormalCdf(-d2) - s * stockDiscount * NormalCdf(-d1)
 
-                result.DeltaCall = CDec(stockDiscount * NormalCdf(d1))
-                result.DeltaPut = CDec(-stockDiscount * NormalCdf(-d1))
-                result.Gamma = CDec(stockDiscount * densityD1 / (s * _volatility * sqrtT))
-                result.Vega = CDec(s * stockDiscount * densityD1 * sqrtT / 100)
+                result.DeltaCall = ToDecimal(stockDiscount * NormalCdf(d1))
+                result.DeltaPut = ToDecimal(-stockDiscount * NormalCdf(-d1))
+                result.Gamma = ToDecimal(stockDiscount * densityD1 / (s * _volatility * sqrtT))
+                result.Vega = ToDecimal(s * stockDiscount * densityD1 * sqrtT / 100)
                 Dim timeDecay As Double = -s * stockDiscount * densityD1 * _volatility / (2 * sqrtT)
-                result.ThetaCall = CDec((timeDecay - _interestRate * k * strikeDiscount * NormalCdf(d2) + _dividendYield * s * stockDiscount * NormalCdf(d1)) / DaysPerYear)
-                result.ThetaPut = CDec((timeDecay + _interestRate * k * strikeDiscount * NormalCdf(-d2) - _dividendYield * s * stockDiscount * NormalCdf(-d1)) / DaysPerYear)
-                result.RhoCall = CDec(k * t * strikeDiscount * NormalCdf(d2) / 100)
-                result.RhoPut = CDec(-k * t * strikeDiscount * NormalCdf(-d2) / 100)
+                result.ThetaCall = ToDecimal((timeDecay - _interestRate * k * strikeDiscount * NormalCdf(d2) + _dividendYield * s * stockDiscount * NormalCdf(d1)) / DaysPerYear)
+                result.ThetaPut = ToDecimal((timeDecay + _interestRate * k * strikeDiscount * NormalCdf(-d2) - _dividendYield * s * stockDiscount * NormalCdf(-d1)) / DaysPerYear)
+                result.RhoCall = ToDecimal(k * t * strikeDiscount * NormalCdf(d2) / 100)
+                result.RhoPut = ToDecimal(-k * t * strikeDiscount * NormalCdf(-d2) / 100)
             End If
 
-            result.CallValue = CDec(callValue)
-            result.PutValue = CDec(putValue)
-            If callValue > 0 Then result.Lambda = CDec(CDbl(result.DeltaCall) * s / callValue)
-            result.CallTimePremium = CDec(callValue - Math.Max(s - k, 0))
-            result.PutTimePremium = CDec(putValue - Math.Max(k - s, 0))
+            result.CallValue = ToDecimal(callValue)
+            result.PutValue = ToDecimal(putValue)
+            If callValue > 0 Then result.Lambda = ToDecimal(CDbl(result.DeltaCall) * s / callValue)
+            result.CallTimePremium = ToDecimal(callValue - Math.Max(s - k, 0))
+            result.PutTimePremium = ToDecimal(putValue - Math.Max(k - s, 0))
             Return result
+        End Function
+
+        ''' <summary>Drops the last digits of a double, which carry only rounding noise.</summary>
+        Private Shared Function ToDecimal(value As Double) As Decimal
+            Return CDec(Math.Round(value, 10))
         End Function
 
         ''' <summary>The standard normal distribution function (Hart's algorithm, double precision).</summary>

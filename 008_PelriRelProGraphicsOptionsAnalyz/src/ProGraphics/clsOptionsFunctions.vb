@@ -99,12 +99,12 @@ Public Class clsOptionsFunctions
             html.Append("<th>").Append(Encode(column.Caption)).Append("</th>")
         Next
         html.Append("</tr>").AppendLine()
-        For Each row As DataRow In simulation.Rows
+        For i As Integer = 0 To simulation.Rows.Count - 1
             html.Append("<tr>")
             For Each column As DataColumn In simulation.Columns
-                Dim value = row(column)
-                If TypeOf value Is Date Then value = Format("{0:d}", value)
-                html.Append("<td>").Append(Encode(Convert.ToString(value))).Append("</td>")
+                ' The display table holds text; the date is taken from the typed table beside it.
+                Dim value As String = If(column.ColumnName = "Date", Format("{0:d}", analysisData.Tables("Table").Rows(i)("Date")), Convert.ToString(simulation.Rows(i)(column)))
+                html.Append("<td>").Append(Encode(value)).Append("</td>")
             Next
             html.Append("</tr>").AppendLine()
         Next
