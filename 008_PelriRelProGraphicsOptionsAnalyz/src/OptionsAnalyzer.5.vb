@@ -44,7 +44,7 @@ Partial Public Class OptionsAnalyzer
    End Sub
 
    Private Sub PrintPage()
-      If Drawing.Printing.PrinterSettings.InstalledPrinters.Count > 0 Then
+      If System.Drawing.Printing.PrinterSettings.InstalledPrinters.Count > 0 Then
          Try
             ' If the preview fails, it prints directly, and only a second failure shows the
             ' message.
@@ -127,7 +127,7 @@ Partial Public Class OptionsAnalyzer
 
    Private Sub PrintChart()
       Try
-         If Drawing.Printing.PrinterSettings.InstalledPrinters.Count > 0 Then
+         If System.Drawing.Printing.PrinterSettings.InstalledPrinters.Count > 0 Then
             ChartMain.Printer.Preview()
          Else
             MsgBox("You must install a printer before using this function.", MsgBoxStyle.Information, "Printer not found")
