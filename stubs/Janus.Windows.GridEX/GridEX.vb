@@ -50,7 +50,16 @@ Public Class GridEX
     Public Property AllowDelete As InheritableBoolean
     Public Property AlternatingColors As Boolean
     Public Property AutomaticSort As Boolean = True
+    Private _cardWidth As Integer
     Public Property CardWidth As Integer
+        Get
+            Return _cardWidth
+        End Get
+        Set(value As Integer)
+            _cardWidth = value
+            LayoutCards()
+        End Set
+    End Property
     Public Property ColumnAutoSizeMode As ColumnAutoSizeMode
     Public Property FilterMode As FilterMode
     Public Property GridLineStyle As GridLineStyle = GridLineStyle.Solid
@@ -332,12 +341,39 @@ Public Class GridEX
         ' The card view shows one card per row, wrapping its text, without column headers.
         Dim cards = _view = View.CardView
         _grid.ColumnHeadersVisible = Not cards
-        _grid.AutoSizeColumnsMode = If(cards, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
         _grid.DefaultCellStyle.WrapMode = If(cards, DataGridViewTriState.True, DataGridViewTriState.False)
         _grid.RowHeadersVisible = cards
         For Each column In RootTable.Columns.Where(Function(c) c.CardCaption)
             CardCaptionFormatStyle.ApplyTo(column.DataGridViewColumn.DefaultCellStyle, font)
         Next
+        LayoutCards()
+    End Sub
+
+    ''' <summary>
+    ''' In card view the visible columns share the card's width (CardWidth, else the grid's):
+    ''' pictures get a small square, wrapping text a double share.
+    ''' </summary>
+    Private Sub LayoutCards()
+        If _view <> View.CardView Then Return
+        Dim visible = RootTable.Columns.Where(Function(c) c.Visible AndAlso c.DataGridViewColumn IsNot Nothing).ToList()
+        Dim pictures = visible.Where(Function(c) TypeOf c.DataGridViewColumn Is DataGridViewImageColumn).ToList()
+        Dim texts = visible.Except(pictures).ToList()
+        Dim width = If(CardWidth > 0, Math.Min(CardWidth, _grid.ClientSize.Width), _grid.ClientSize.Width) - _grid.RowHeadersWidth - 4
+        For Each column In pictures
+            column.DataGridViewColumn.Width = 48
+        Next
+        Dim shares = texts.Sum(Function(c) If(c.WordWrap, 2, 1))
+        For Each column In texts
+            column.DataGridViewColumn.Width = Math.Max(20, (width - 48 * pictures.Count) * If(column.WordWrap, 2, 1) \ Math.Max(1, shares))
+        Next
+    End Sub
+
+    Friend Sub ColumnChanged()
+        LayoutCards()
+    End Sub
+
+    Private Sub Grid_Resize(sender As Object, e As EventArgs) Handles _grid.Resize
+        LayoutCards()
     End Sub
 
     Protected Overrides Sub OnContextMenuChanged(e As EventArgs)
@@ -381,6 +417,17 @@ Public Class GridEX
 
     Private Sub Grid_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles _grid.DataBindingComplete
         FillPathCells()
+    End Sub
+
+    ''' <summary>Pictures held as bytes are shown as images; an empty picture shows nothing.</summary>
+    Private Sub Grid_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles _grid.CellFormatting
+        If e.ColumnIndex < 0 OrElse Not TypeOf _grid.Columns(e.ColumnIndex) Is DataGridViewImageColumn Then Return
+        If TypeOf e.Value Is Byte() Then
+            e.Value = Image.FromStream(New IO.MemoryStream(DirectCast(e.Value, Byte())))
+        ElseIf Not TypeOf e.Value Is Image Then
+            e.Value = New Bitmap(1, 1)
+        End If
+        e.FormattingApplied = True
     End Sub
 
     Private Sub Grid_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles _grid.CellPainting

@@ -251,6 +251,7 @@ Public Class GridEXColumn
 
     Private Sub Apply()
         If _column Is Nothing Then Return
+        If GridEX IsNot Nothing Then GridEX.ColumnChanged()
         _column.HeaderText = If(_caption, Key)
         _column.Visible = _visible
         If _width > 0 Then _column.Width = _width
