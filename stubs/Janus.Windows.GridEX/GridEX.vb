@@ -17,6 +17,8 @@ Public Class GridEX
     Private _customEditor As Control
     Private _customEditCell As DataGridViewCell
     Private _valueListEditor As ComboBox
+    Private _layoutLoaded As Boolean
+    Private _columnsFromLayout As Boolean
 
     Public Event LinkClicked(sender As Object, e As ColumnActionEventArgs)
     Public Event ColumnButtonClick(sender As Object, e As ColumnActionEventArgs)
@@ -171,7 +173,8 @@ Public Class GridEX
     End Sub
 
     Public Sub EndInit() Implements ISupportInitialize.EndInit
-        ApplyStyles()
+        LoadLayoutColumns()
+        Bind()
     End Sub
 
     ''' <summary>Shows the source's current values again.</summary>
@@ -212,52 +215,69 @@ Public Class GridEX
         Return Layouts.Where(Function(l) l.IsCurrentLayout).Concat(Layouts).FirstOrDefault()
     End Function
 
+    ''' <summary>Takes the columns of the current layout; none when it names none.</summary>
+    Private Sub LoadLayoutColumns()
+        RootTable.Columns.Clear()
+        Dim layout = GetCurrentLayout()
+        If layout IsNot Nothing Then
+            For Each column In layout.GetColumns()
+                column.GridEX = Me
+                RootTable.Columns.Add(column)
+            Next
+        End If
+        _columnsFromLayout = RootTable.Columns.Count > 0
+        _layoutLoaded = True
+    End Sub
+
+    ''' <summary>
+    ''' Shows the source's rows in the table's columns: the layout's, which keep their settings
+    ''' from one source to the next, or else one column per field of the source.
+    ''' </summary>
     Private Sub Bind()
+        If Not _layoutLoaded Then LoadLayoutColumns()
         _expandedRows.Clear()
         _grid.DataSource = Nothing
         _grid.Columns.Clear()
-        RootTable.Columns.Clear()
-        If _dataSource Is Nothing Then Return
 
         ' The fields of the source's items: a table's columns or a class's public properties.
-        Dim fields = ListBindingHelper.GetListItemProperties(_dataSource)
-        Dim columns As New List(Of GridEXColumn)
-        Dim layout = GetCurrentLayout()
-        If layout IsNot Nothing Then columns = layout.GetColumns()
-        If columns.Count = 0 Then
+        Dim fields = If(_dataSource Is Nothing, PropertyDescriptorCollection.Empty, ListBindingHelper.GetListItemProperties(_dataSource))
+        If Not _columnsFromLayout Then
+            RootTable.Columns.Clear()
             For Each field As PropertyDescriptor In fields
                 Dim column As New GridEXColumn(field.Name)
                 column.DataMember = field.Name
-                columns.Add(column)
+                column.GridEX = Me
+                RootTable.Columns.Add(column)
             Next
         End If
 
-        For Each column In columns
+        For Each column In RootTable.Columns
             Dim field = If(column.DataMember Is Nothing, Nothing, fields.Find(column.DataMember, True))
             Dim gridColumn As DataGridViewColumn
-            If field IsNot Nothing AndAlso (GetType(Image).IsAssignableFrom(field.PropertyType) OrElse field.PropertyType Is GetType(Byte())) Then
+            If column.ColumnType = ColumnType.PictureBox OrElse (field IsNot Nothing AndAlso (GetType(Image).IsAssignableFrom(field.PropertyType) OrElse field.PropertyType Is GetType(Byte()))) Then
                 gridColumn = New DataGridViewImageColumn() With {.ImageLayout = DataGridViewImageCellLayout.Zoom}
-                gridColumn.DefaultCellStyle.NullValue = Nothing
             Else
                 gridColumn = New DataGridViewTextBoxColumn()
             End If
             gridColumn.Name = column.Key
-            If field IsNot Nothing Then gridColumn.DataPropertyName = field.Name Else column.IsPath = True
+            column.IsPath = field Is Nothing
+            If field IsNot Nothing Then gridColumn.DataPropertyName = field.Name
             gridColumn.SortMode = If(AutomaticSort AndAlso field IsNot Nothing, DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
             _grid.Columns.Add(gridColumn)
-            column.GridEX = Me
             column.DataGridViewColumn = gridColumn
-            RootTable.Columns.Add(column)
         Next
 
-        _binding.DataSource = _dataSource
-        _grid.DataSource = _binding
+        If _dataSource IsNot Nothing Then
+            _binding.DataSource = _dataSource
+            _grid.DataSource = _binding
+        End If
         ApplyStyles()
         FillPathCells()
     End Sub
 
     ''' <summary>Shows the source again in the columns of the current layout.</summary>
     Friend Sub ApplyLayout()
+        LoadLayoutColumns()
         Bind()
     End Sub
 
@@ -343,6 +363,7 @@ Public Class GridEX
         _grid.ColumnHeadersVisible = Not cards
         _grid.DefaultCellStyle.WrapMode = If(cards, DataGridViewTriState.True, DataGridViewTriState.False)
         _grid.RowHeadersVisible = cards
+        _grid.RowHeadersWidth = If(cards, 20, _grid.RowHeadersWidth)
         For Each column In RootTable.Columns.Where(Function(c) c.CardCaption)
             CardCaptionFormatStyle.ApplyTo(column.DataGridViewColumn.DefaultCellStyle, font)
         Next
@@ -350,8 +371,8 @@ Public Class GridEX
     End Sub
 
     ''' <summary>
-    ''' In card view the visible columns share the card's width (CardWidth, else the grid's):
-    ''' pictures get a small square, wrapping text a double share.
+    ''' In card view the visible columns share the card's width (CardWidth, else the grid's);
+    ''' pictures get a small square.
     ''' </summary>
     Private Sub LayoutCards()
         If _view <> View.CardView Then Return
@@ -360,11 +381,10 @@ Public Class GridEX
         Dim texts = visible.Except(pictures).ToList()
         Dim width = If(CardWidth > 0, Math.Min(CardWidth, _grid.ClientSize.Width), _grid.ClientSize.Width) - _grid.RowHeadersWidth - 4
         For Each column In pictures
-            column.DataGridViewColumn.Width = 48
+            column.DataGridViewColumn.Width = 32
         Next
-        Dim shares = texts.Sum(Function(c) If(c.WordWrap, 2, 1))
         For Each column In texts
-            column.DataGridViewColumn.Width = Math.Max(20, (width - 48 * pictures.Count) * If(column.WordWrap, 2, 1) \ Math.Max(1, shares))
+            column.DataGridViewColumn.Width = Math.Max(20, (width - 32 * pictures.Count) \ Math.Max(1, texts.Count))
         Next
     End Sub
 

@@ -145,7 +145,9 @@ Public Class TChart
 
         _legendBoxes.Clear()
         If legendHeight > 0 OrElse legendWidth > 0 Then
-            Dim x = If(legendAtBottom, _plot.Left, _plot.Right + 10)
+            ' A legend under the chart is centred on it.
+            Dim rowWidth = legendItems.Sum(Function(item) legendFont.Height + 22 + CInt(g.MeasureString(item.Title, legendFont).Width))
+            Dim x = If(legendAtBottom, area.Left + Math.Max(0, (area.Width - rowWidth) \ 2), _plot.Right + 10)
             Dim y = If(legendAtBottom, area.Bottom - legendHeight + 4, _plot.Top)
             For Each item In legendItems
                 Dim box As New Rectangle(x, y + 2, legendFont.Height - 4, legendFont.Height - 4)
