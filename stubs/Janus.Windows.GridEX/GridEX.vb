@@ -18,6 +18,7 @@ Public Class GridEX
     Private _customEditCell As DataGridViewCell
     Private _valueListEditor As ComboBox
     Private _layoutLoaded As Boolean
+    Private _selectedRow As DataGridViewRow
     Private _columnsFromLayout As Boolean
 
     Public Event LinkClicked(sender As Object, e As ColumnActionEventArgs)
@@ -414,6 +415,8 @@ Public Class GridEX
         Dim column = ColumnAt(e.ColumnIndex)
         If column Is Nothing OrElse e.RowIndex < 0 Then Return
         _grid.CurrentCell = _grid.Rows(e.RowIndex).Cells(e.ColumnIndex)
+        ' As in the grid stood in for, a click starts the edit of a custom or drop-down cell.
+        If Not _grid.CurrentCell.ReadOnly AndAlso (column.EditType = EditType.Custom OrElse column.ValueList.Count > 0) Then _grid.BeginEdit(False)
         If column.ColumnType = ColumnType.Link Then RaiseEvent LinkClicked(Me, New ColumnActionEventArgs(column))
         If column.HasButton Then RaiseEvent ColumnButtonClick(Me, New ColumnActionEventArgs(column))
     End Sub
@@ -431,7 +434,11 @@ Public Class GridEX
         If Not args.Cancel Then SetRowExpanded(row, True)
     End Sub
 
+    ''' <summary>Raised when another row is selected, not on each move within the row.</summary>
     Private Sub Grid_SelectionChanged(sender As Object, e As EventArgs) Handles _grid.SelectionChanged
+        Dim selected = If(_grid.SelectedRows.Count > 0, _grid.SelectedRows(0), _grid.CurrentRow)
+        If selected Is _selectedRow Then Return
+        _selectedRow = selected
         RaiseEvent SelectionChanged(Me, e)
     End Sub
 

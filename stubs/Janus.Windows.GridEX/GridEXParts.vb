@@ -85,7 +85,7 @@ Public Class GridEXLayout
                        End Function
             Dim column As New GridEXColumn(If(read("Key"), read("ID")))
             column.Caption = If(read("Caption"), column.Key)
-            column.DataMember = read("DataMember")
+            column.DataMember = If(String.IsNullOrEmpty(read("DataMember")), Nothing, read("DataMember"))
             If read("Visible") IsNot Nothing Then column.Visible = CBool(read("Visible"))
             If read("Width") IsNot Nothing Then column.Width = CInt(read("Width"))
             If read("FormatString") IsNot Nothing Then column.FormatString = read("FormatString")
