@@ -50,7 +50,15 @@ Public Class GridEX
 #Region "Properties the designer and the client set"
 
     Public Property AllowCardSizing As Boolean
+    ''' <summary>True lets the user delete the selected row with the Delete key.</summary>
     Public Property AllowDelete As InheritableBoolean
+        Get
+            Return If(_grid.AllowUserToDeleteRows, InheritableBoolean.True, InheritableBoolean.False)
+        End Get
+        Set(value As InheritableBoolean)
+            _grid.AllowUserToDeleteRows = value = InheritableBoolean.True
+        End Set
+    End Property
     Public Property AlternatingColors As Boolean
     Public Property AutomaticSort As Boolean = True
     Private _cardWidth As Integer
