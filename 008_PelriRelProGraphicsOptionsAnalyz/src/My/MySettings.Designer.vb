@@ -52,7 +52,7 @@ Partial Friend NotInheritable Class MySettings
         End Set
     End Property
 
-    <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("2.5")> _
+    <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("0.025")> _
     Public Property DefaultTBill() As Decimal
         Get
             Return CType(Me("DefaultTBill"), Decimal)
