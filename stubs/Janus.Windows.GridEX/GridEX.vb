@@ -276,6 +276,8 @@ Public Class GridEX
             column.DataGridViewColumn = gridColumn
         Next
 
+        ' The binding starts again, so a list that shrank since it was last shown is read anew.
+        _binding.DataSource = Nothing
         If _dataSource IsNot Nothing Then
             _binding.DataSource = _dataSource
             _grid.DataSource = _binding
