@@ -22,13 +22,17 @@ Namespace ServiceContracts
             Dim currentVersion As New Version(product.@currentVersion)
             If version >= currentVersion Then Return Nothing
 
-            ' The update is required when the running version is below the required minimum.
-            Dim isRequired = version < New Version(product.@requiredMinimumVersion)
+            ' True when the running version still meets the required minimum (as the client reads
+            ' it: hasRequiredVersion); the message fits the client's question or notice.
+            Dim minimumVersion As New Version(product.@requiredMinimumVersion)
             Dim info As New ProductUpdateInformation
-            info.IsRequiredMinimumVersion = isRequired
+            info.IsRequiredMinimumVersion = version >= minimumVersion
             info.UpdateUrl = product.@updateUrl
-            info.Message = String.Format("Version {0} is available (you have version {1}).{2}", currentVersion, version, _
-                                         If(isRequired, " This version can no longer be used; please update now.", " Would you like to update now?"))
+            If info.IsRequiredMinimumVersion Then
+                info.Message = String.Format("Version {0} is available (you have version {1}). The update page will now open.", currentVersion, version)
+            Else
+                info.Message = String.Format("Version {0} is available (you have version {1}); version {2} or later is required. Would you like to update now?", currentVersion, version, minimumVersion)
+            End If
             Return info
         End Function
     End Class
