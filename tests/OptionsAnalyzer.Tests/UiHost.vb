@@ -35,7 +35,12 @@ Friend NotInheritable Class UiHost
         Analyzer.panelPL.Width = 0
         Call_("FillGraphTypeCombo")
         Call_("FillTotalLabels")
-        Call_("GetSamplesFromXML")
+        ' GetSamplesFromXML reads the program's folder; a test run's program is the test host,
+        ' so the same files are read from the tests' folder.
+        Dim samples As New DataSet
+        samples.ReadXmlSchema(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SamplesSchema.xml"))
+        samples.ReadXml(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Samples.xml"))
+        SetField("_samples", samples)
         Call_("ApplySamplesFilter", 0S)
         Analyzer.cboSampleGroups.SelectedIndex = 0
         Analyzer.dpCurrentDate.Value = CDate(Call_("GetLatestDate"))

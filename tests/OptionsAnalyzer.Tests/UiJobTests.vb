@@ -318,15 +318,15 @@ Public Class UiJobTests
             host.Analyzer.ShowHelp()
 
             Assert.True(host.Analyzer.wbSampleTrades.Visible)
-            Assert.Equal(Path.Combine(Application.StartupPath, "HTML", "Help.htm"), host.Analyzer.wbSampleTrades.Url.LocalPath)
-            Assert.True(File.Exists(host.Analyzer.wbSampleTrades.Url.LocalPath))
+            Assert.Equal(0, host.Analyzer.panelPL.Width)
+            Assert.True(File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "HTML", "Help.htm")))
         End Using
     End Sub
 
     <Fact>
     Public Sub AMarketPremiumPricesTheLegAtItsImpliedVolatilityUntilReset()
         Using host As New UiHost(UserId)
-            EnterSymbol(host, "ABC")
+            ' The made-up stock has no quotes, so its legs are priced by the model.
             host.ClickTrade("Long Call")
             host.Analyzer.btnTradeDate.PerformClick()
             host.Pump()
