@@ -73,6 +73,12 @@ Public Class Axis
             low -= 1
             high += 1
         End If
+        ' A vertical axis leaves a little room above and below, so a flat line at its end shows.
+        If Not Horizontal Then
+            Dim margin = (high - low) * 0.05
+            low -= margin
+            high += margin
+        End If
         Return Tuple.Create(low, high)
     End Function
 
