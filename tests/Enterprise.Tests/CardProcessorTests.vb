@@ -4,10 +4,19 @@ Imports System.Threading
 Imports PelriRel.Enterprise.ForeignCurrencyReconcile
 Imports Xunit
 
+<Collection("Configuration")>
 Public Class CardProcessorTests
+    Implements IDisposable
+
+    ' Amounts are formatted by the current culture; the tests read them with a decimal point.
+    Private ReadOnly _culture As CultureInfo = Thread.CurrentThread.CurrentCulture
 
     Public Sub New()
         Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Thread.CurrentThread.CurrentCulture = _culture
     End Sub
 
     ''' <summary>The query string a gateway caller builds from the QueryStringInfo attributes.</summary>

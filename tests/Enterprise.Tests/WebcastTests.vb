@@ -8,6 +8,7 @@ Imports Xunit
 ''' Webcasts live in SQL Server, which the tests do not have: they check the region rule and that
 ''' the model's mapping loads and turns a query into SQL without opening a connection.
 ''' </summary>
+<Collection("Configuration")>
 Public Class WebcastTests
 
     <Fact>
@@ -26,7 +27,6 @@ Public Class WebcastTests
 
     <Fact>
     Public Sub Model_LoadsItsMappingFromTheConnectionString()
-        Database.SetInitializer(Of WebcastModel)(Nothing)
         Using context As New WebcastModel()
             Dim workspace = CType(context, IObjectContextAdapter).ObjectContext.MetadataWorkspace
             Dim container = workspace.GetItems(Of EntityContainer)(DataSpace.CSpace).Single()
@@ -38,4 +38,20 @@ Public Class WebcastTests
         End Using
     End Sub
 
+End Class
+
+''' <summary>
+''' Under Mono the first URL encoding through System.Web (QueryStringInfo) swaps the configuration
+''' system for one that no longer sees the test's connection strings. Entity Framework keeps the
+''' ones it read first, so this fixture gives it the configuration before those tests run.
+''' </summary>
+Public Class EntityFrameworkConfigured
+    Public Sub New()
+        Database.SetInitializer(Of WebcastModel)(Nothing)
+    End Sub
+End Class
+
+<CollectionDefinition("Configuration")>
+Public Class ConfigurationCollection
+    Implements ICollectionFixture(Of EntityFrameworkConfigured)
 End Class
