@@ -41,14 +41,22 @@ Public Class ExchangeFeeTests
     End Sub
 
     <Fact>
-    Public Sub SubscriptionRows_PriceAFrequencyOfZeroAsMonthly()
+    Public Sub SubscriptionRowsAndItems_PriceAFrequencyOfZeroAsMonthly()
         Dim selector = New StandardProductFrequencyPriceSelector(Catalog.MarketAccessProducts(), Catalog.Prices(), Catalog.PricingGroups())
-        Dim rows = New ExchangeFeeSubscriptionItemBuilder(Catalog.ExchangeFeeProductTypes(), selector).GetSubscriptionRows(Catalog.History(), {819}, 0).ToList()
+        Dim builder = New ExchangeFeeSubscriptionItemBuilder(Catalog.ExchangeFeeProductTypes(), selector)
 
-        Dim row = Assert.Single(rows)
+        Dim row = Assert.Single(builder.GetSubscriptionRows(Catalog.History(), {819}, 0))
         Assert.Equal(819, row.ProductTypeID)
         Assert.Equal(3D, row.Price)
         Assert.Equal(1, row.PaymentFrequencyID)
+
+        ' A customer without a subscription has a placeholder one whose frequency is 0.
+        Dim subscription = New SubInfoWrapper(New SubInfo())
+        Dim item = Assert.Single(builder.GetSubscriptionItemRows(subscription, Catalog.History(), {819}))
+        Assert.Equal(819, item.SubItemTypeID)
+        Assert.Equal(819, item.SubItemPriceID)
+        Assert.Equal(3D, item.Price)
+        Assert.Equal(subscription.Subscription().SubscriptionID, item.SubscriptionID)
     End Sub
 
 End Class
