@@ -1,13 +1,11 @@
 Imports PelriRel.Enterprise
 
 ''' <summary>
-''' Without ServiceContract WCF could not expose it as an endpoint contract. Unlike
-''' IRegulatoryService it keeps the DataContract serializer, which ValidatedCustomer is built for.
+''' This interface has no ServiceContract attribute, so WCF cannot expose it as an endpoint
+''' contract.
 ''' </summary>
-<ServiceContract()>
 Public Interface IUniversalLoginCustomerService
 
-    <OperationContract()>
     Function GetValidatedCustomerFromPelriRelOnLineId(ByVal pelriRelOnLineId As Integer) As ValidatedCustomer
 
 End Interface

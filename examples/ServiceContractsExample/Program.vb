@@ -4,13 +4,13 @@ Imports PelriRel.ServiceContracts
 Imports PelriRel.ServiceModel
 
 ''' <summary>
-''' Loads both service contracts as WCF contract descriptions, prints their operations, and writes
+''' Loads the regulatory service contract as a WCF contract descriptions, prints its operations, and writes
 ''' a regulatory disclaimer the way the XmlSerializer-format regulatory service sends it.
 ''' </summary>
 Module Program
 
     Sub Main()
-        For Each contractType In {GetType(IRegulatoryService), GetType(IUniversalLoginCustomerService)}
+        For Each contractType In {GetType(IRegulatoryService)}
             Dim contract = ContractDescription.GetContract(contractType)
             Console.WriteLine("{0} ({1} operations)", contract.Name, contract.Operations.Count)
             For Each operation In contract.Operations

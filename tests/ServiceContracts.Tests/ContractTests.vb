@@ -9,7 +9,7 @@ Imports Xunit
 Public Class ContractTests
 
     <Fact>
-    Public Sub BothContracts_LoadAsWcfServiceContracts()
+    Public Sub RegulatoryContract_LoadsAsWcfServiceContract()
         Dim regulatory = ContractDescription.GetContract(GetType(IRegulatoryService))
         Assert.Equal(16, regulatory.Operations.Count)
         Dim full = regulatory.Operations.Find("GetFullRegulatoryDisclaimerAsHtml")
@@ -18,10 +18,8 @@ Public Class ContractTests
         ' Logging waits for its reply, so a fault raised while logging reaches the caller.
         Assert.False(regulatory.Operations.Find("LogFullRegulatoryDisclaimerAgreement").IsOneWay)
 
-        Dim login = ContractDescription.GetContract(GetType(IUniversalLoginCustomerService))
-        Dim operation = Assert.Single(login.Operations)
-        Assert.Equal("GetValidatedCustomerFromPelriRelOnLineId", operation.Name)
-        Assert.Equal(GetType(ValidatedCustomer), operation.Messages(1).Body.ReturnValue.Type)
+        ' The login contract carries no ServiceContract attribute, so WCF can't describe it.
+        Assert.Throws(Of InvalidOperationException)(Function() ContractDescription.GetContract(GetType(IUniversalLoginCustomerService)))
     End Sub
 
     <Fact>
