@@ -508,6 +508,8 @@ Partial Public Class OptionsAnalyzer
         SetScrollBarToDate(dpCurrentDate.Value)
 
         Dim selectedDate As Object = cboProbDates.SelectedItem
+        cboProbDates.FormatString = TradeInformation.ExpirationDateFormatString
+        cboProbDates.FormattingEnabled = True
         cboProbDates.Items.Clear()
         For Each expirationDate In (From leg In _optionPlays.OptionLegs Select leg.OptionTrade.ExpirationDate.Date).Distinct().OrderBy(Function(d) d)
             cboProbDates.Items.Add(expirationDate)
@@ -541,6 +543,8 @@ Partial Public Class OptionsAnalyzer
     Private Sub dpCurrentDate_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dpCurrentDate.ValueChanged
         SetScrollBarToDate(dpCurrentDate.Value)
         lblDaysTilExpValue.Text = _optionPlays.DaysTilExpiration(dpCurrentDate.Value)
+        ' Market prices can be entered on any day but the expiration.
+        Enable_DisableToolbarButtons()
     End Sub
 
     Private Sub updnPrice_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles updnPrice.ValueChanged
@@ -590,7 +594,10 @@ Partial Public Class OptionsAnalyzer
         Dim leg = TryCast(grdOptions.SelectedItems(0).GetRow.DataRow, PelriRel.ProGraphics.Options.OptionLeg)
         If leg Is Nothing Then Return
         Using editForm As New frmEditOption(leg, _currentTradeInformation, _optionPlays)
-            If editForm.ShowDialog(Me) = DialogResult.OK Then UpdateData()
+            If editForm.ShowDialog(Me) = DialogResult.OK Then
+                UpdateData()
+                RefreshGrid()
+            End If
         End Using
     End Sub
 
@@ -599,7 +606,10 @@ Partial Public Class OptionsAnalyzer
         Dim leg = TryCast(grdStock.SelectedItems(0).GetRow.DataRow, PelriRel.ProGraphics.Options.StockLeg)
         If leg Is Nothing Then Return
         Using editForm As New frmEditStock(leg.StockTrade, _optionPlays)
-            If editForm.ShowDialog(Me) = DialogResult.OK Then UpdateData()
+            If editForm.ShowDialog(Me) = DialogResult.OK Then
+                UpdateData()
+                RefreshGrid()
+            End If
         End Using
     End Sub
 

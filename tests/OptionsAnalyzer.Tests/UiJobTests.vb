@@ -13,8 +13,8 @@ Imports Xunit
 <Collection("Options Analyzer shared state")>
 Public Class UiJobTests
 
-    ''' <summary>A registered customer of the stand-in servers.</summary>
-    Private Const UserId As Integer = 1001
+    ''' <summary>A registered customer of the stand-in servers; the tests remove what they save.</summary>
+    Private Const UserId As Integer = 1002
 
     Private Shared Function NetProfitAt(host As UiHost, stockPrice As Decimal) As Decimal
         Dim trades = DirectCast(host.Analyzer.ChartMain.Series.Cast(Of Steema.TeeChart.Styles.Series)().Last().DataSource, DataTable)
@@ -182,6 +182,12 @@ Public Class UiJobTests
                End Sub
     End Function
 
+    Private Shared Sub DeleteSavedTrade(tradeName As String)
+        For Each card In New clsGetData(RegionCode.US).GetCustomerTrades(UserId).Tables("Trades").Select(String.Format("TradeName = '{0}'", tradeName))
+            Call New clsSaveData(RegionCode.US).DeleteCustomerTrade(CInt(card("PK_Trade_ID")), UserId)
+        Next
+    End Sub
+
     Private Shared Function SavedTradeNames() As List(Of String)
         Dim saved = New clsGetData(RegionCode.US).GetCustomerTrades(UserId)
         Return saved.Tables("Trades").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("TradeName"))).ToList()
@@ -232,6 +238,7 @@ Public Class UiJobTests
             host.ClickTrade(tradeName)
             Assert.Equal({OptionKind.Call, OptionKind.Put}, host.CurrentTrade.OptionTrades.Select(Function(l) l.OptionTrade.OptionKind).OrderBy(Function(k) k).ToArray())
         End Using
+        DeleteSavedTrade(tradeName)
         File.Delete(fileName)
     End Sub
 
@@ -270,6 +277,7 @@ Public Class UiJobTests
             Assert.Equal(0, host.Analyzer.ChartMain.Series.Count)
             Assert.Empty(ErrorsShown(host))
         End Using
+        DeleteSavedTrade(tradeName)
     End Sub
 
     <Fact>
