@@ -484,8 +484,10 @@ Partial Public Class OptionsAnalyzer
 
     Private Sub _dragLineActionTimer_Elapsed(ByVal sender As Object, ByVal e As Timers.ElapsedEventArgs) Handles _dragLineActionTimer.Elapsed
         _dragLineActionTimer.Enabled = False
-        ' The timer runs on a pool thread; the chart and grids belong to the window's thread.
-        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf UpdateAfterLineDrag))
+        ' The timer runs on a pool thread; the chart and grids belong to the window's thread. The
+        ' call carries this thread's culture there, so it takes the region's culture first.
+        ThreadRegionizer.SetLocalization(_optionsAnalyzerSettings.ProductRegionCulture, True)
+        If IsHandleCreated Then Invoke(New MethodInvoker(AddressOf UpdateAfterLineDrag))
     End Sub
 
     Private Sub UpdateAfterLineDrag()
