@@ -615,6 +615,59 @@ Partial Public Class OptionsAnalyzer
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A leg's expiration and strike are edited in the grid, from the lists its chain offers.
+    ''' </summary>
+    Private Sub grdOptions_InitCustomEdit(ByVal sender As Object, ByVal e As InitCustomEditEventArgs) Handles grdOptions.InitCustomEdit
+        Dim leg = TryCast(e.Row.DataRow, PelriRel.ProGraphics.Options.OptionLeg)
+        If leg Is Nothing Then Return
+        Select Case e.Column.Key
+            Case "ExpirationDate"
+                FillEditList(cboExpireDates, GetGridExpirationValues(leg), leg.ExpirationDate)
+                e.EditControl = cboExpireDates
+            Case "StrikePrice"
+                FillEditList(cboStrikePrices, GetGridStrikePrices(leg), leg.StrikePrice)
+                e.EditControl = cboStrikePrices
+        End Select
+    End Sub
+
+    Private Sub FillEditList(ByVal list As ComboBox, ByVal items As GridEXValueListItemCollection, ByVal current As Object)
+        list.Items.Clear()
+        list.DisplayMember = "Text"
+        For Each item As GridEXValueListItem In items
+            list.Items.Add(item)
+            If item.Value.Equals(current) Then list.SelectedItem = item
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The leg takes the chosen expiration or strike, bought at the chain's price of that option.
+    ''' </summary>
+    Private Sub grdOptions_EndCustomEdit(ByVal sender As Object, ByVal e As EndCustomEditEventArgs) Handles grdOptions.EndCustomEdit
+        Dim leg = TryCast(e.Row.DataRow, PelriRel.ProGraphics.Options.OptionLeg)
+        Dim list = TryCast(e.EditControl, ComboBox)
+        If leg Is Nothing OrElse list Is Nothing Then Return
+        Dim item = TryCast(list.SelectedItem, GridEXValueListItem)
+        Select Case e.Column.Key
+            Case "ExpirationDate"
+                If item Is Nothing Then e.CancelUpdate = True : Return
+                leg.ExpirationDate = CDate(item.Value)
+            Case "StrikePrice"
+                Dim strikePrice As Decimal
+                If item IsNot Nothing Then
+                    strikePrice = CDec(item.Value)
+                ElseIf Not Decimal.TryParse(list.Text, Globalization.NumberStyles.Currency, Globalization.CultureInfo.CurrentCulture, strikePrice) OrElse strikePrice <= 0 Then
+                    e.CancelUpdate = True
+                    Return
+                End If
+                leg.StrikePrice = strikePrice
+        End Select
+        Dim stockOption = _currentTradeInformation.GetOptionChain(leg.OptionTrade.TradeDate).GetOption(leg.OptionTrade.OptionKind, leg.ExpirationDate, leg.StrikePrice)
+        If stockOption IsNot Nothing Then leg.OptionTrade.StartPremium = stockOption.OptionPrice
+        ' The grid shows the leg again once its edit is over.
+        BeginInvoke(New MethodInvoker(AddressOf RefreshGrid))
+    End Sub
+
     Private Sub grdOptions_Error(ByVal sender As Object, ByVal e As ErrorEventArgs) Handles grdOptions.Error
         HandleError(e.Exception, False)
         e.DisplayErrorMessage = False
