@@ -30,8 +30,9 @@ Public Class frmAbout
 
     Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
-        ' Disposing closes the dialog, so this instance cannot be shown again.
-        Me.Dispose()
+        ' Close ends the dialog under Mono too, where disposing a modal form from its own click
+        ' leaves its owner disabled; the caller disposes it.
+        Me.Close()
 
     End Sub
 

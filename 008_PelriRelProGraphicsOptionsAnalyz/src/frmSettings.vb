@@ -30,13 +30,15 @@ Partial Public Class frmSettings
 		End Get
 	End Property
 	Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
-		' Closes without writing anything back to the settings.
-		Me.Dispose()
+		' Closes without writing anything back to the settings. Close ends the dialog under Mono
+		' too, where disposing a modal form from its own click leaves its owner disabled; the
+		' caller disposes it.
+		Me.Close()
 	End Sub
 
 	Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
 		SaveCustomerSettings()
-		Me.Dispose()
+		Me.Close()
 	End Sub
 	Private Sub SaveCustomerSettings()
 		_settings.UseDividends = chkUseDividends.Checked

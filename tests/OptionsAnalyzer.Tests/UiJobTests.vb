@@ -319,6 +319,33 @@ Public Class UiJobTests
     End Sub
 
     <Fact>
+    Public Sub TheSettingsDialogSavesTheDefaultsAndReturnsToTheWindow()
+        Dim settings = OptionsAnalyzerSettings.Instance
+        Dim before = settings.DefaultStockPrice
+        Using host As New UiHost(UserId)
+            host.Answer = Sub(dialog)
+                              If TypeOf dialog Is frmSettings Then
+                                  DirectCast(dialog, frmSettings).txtDefaultStockPrice.Value = before + 10D
+                                  UiHost.ClickButton(dialog, "OK")
+                              Else
+                                  dialog.Close()
+                              End If
+                          End Sub
+            Try
+                host.Analyzer.ShowSettings()
+
+                Assert.Equal(before + 10D, settings.DefaultStockPrice)
+                Assert.True(host.Window.Enabled)
+                host.ClickTrade("Long Call")
+                Assert.Equal(before + 10D, host.CurrentTrade.StockPrice)
+            Finally
+                settings.DefaultStockPrice = before
+                settings.SaveSettings()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HelpShowsTheHelpPage()
         Using host As New UiHost(UserId)
             host.ClickTrade("Long Call")
