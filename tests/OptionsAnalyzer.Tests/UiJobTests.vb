@@ -57,7 +57,11 @@ Public Class UiJobTests
             Assert.Equal(1000D - paid, NetProfitAt(host, strike + 10D))
             Assert.Equal(-paid, NetProfitAt(host, strike - 10D))
             Assert.Contains("Max Profit: Unlimited", host.Analyzer.ChartMain.Header.Text)
-            host.Pump(1000)
+            ' The bounded extreme is worked out in the background and written into the header.
+            Dim waitUntil = Date.Now.AddSeconds(20)
+            Do While host.Analyzer.ChartMain.Header.Text.Contains("Calculating") AndAlso Date.Now < waitUntil
+                host.Pump(100)
+            Loop
             Assert.Contains(String.Format("Max Loss: {0}", host.Analyzer.Format("{0:CM}", -paid)), host.Analyzer.ChartMain.Header.Text)
             Assert.True(saveAsOffered)
             Assert.Empty(ErrorsShown(host))
