@@ -484,8 +484,10 @@ Partial Public Class OptionsAnalyzer
 
     Private Sub _dragLineActionTimer_Elapsed(ByVal sender As Object, ByVal e As Timers.ElapsedEventArgs) Handles _dragLineActionTimer.Elapsed
         _dragLineActionTimer.Enabled = False
-        ' The timer runs on a pool thread; the chart and grids belong to the window's thread.
-        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf UpdateAfterLineDrag))
+        ' The timer runs on a pool thread; the chart and grids belong to the window's thread. The
+        ' call carries this thread's culture there, so it takes the region's culture first.
+        ThreadRegionizer.SetLocalization(_optionsAnalyzerSettings.ProductRegionCulture, True)
+        If IsHandleCreated Then Invoke(New MethodInvoker(AddressOf UpdateAfterLineDrag))
     End Sub
 
     Private Sub UpdateAfterLineDrag()
@@ -508,6 +510,8 @@ Partial Public Class OptionsAnalyzer
         SetScrollBarToDate(dpCurrentDate.Value)
 
         Dim selectedDate As Object = cboProbDates.SelectedItem
+        cboProbDates.FormatString = TradeInformation.ExpirationDateFormatString
+        cboProbDates.FormattingEnabled = True
         cboProbDates.Items.Clear()
         For Each expirationDate In (From leg In _optionPlays.OptionLegs Select leg.OptionTrade.ExpirationDate.Date).Distinct().OrderBy(Function(d) d)
             cboProbDates.Items.Add(expirationDate)
@@ -541,6 +545,8 @@ Partial Public Class OptionsAnalyzer
     Private Sub dpCurrentDate_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dpCurrentDate.ValueChanged
         SetScrollBarToDate(dpCurrentDate.Value)
         lblDaysTilExpValue.Text = _optionPlays.DaysTilExpiration(dpCurrentDate.Value)
+        ' Market prices can be entered on any day but the expiration.
+        Enable_DisableToolbarButtons()
     End Sub
 
     Private Sub updnPrice_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles updnPrice.ValueChanged
@@ -590,7 +596,10 @@ Partial Public Class OptionsAnalyzer
         Dim leg = TryCast(grdOptions.SelectedItems(0).GetRow.DataRow, PelriRel.ProGraphics.Options.OptionLeg)
         If leg Is Nothing Then Return
         Using editForm As New frmEditOption(leg, _currentTradeInformation, _optionPlays)
-            If editForm.ShowDialog(Me) = DialogResult.OK Then UpdateData()
+            If editForm.ShowDialog(Me) = DialogResult.OK Then
+                UpdateData()
+                RefreshGrid()
+            End If
         End Using
     End Sub
 
@@ -599,8 +608,64 @@ Partial Public Class OptionsAnalyzer
         Dim leg = TryCast(grdStock.SelectedItems(0).GetRow.DataRow, PelriRel.ProGraphics.Options.StockLeg)
         If leg Is Nothing Then Return
         Using editForm As New frmEditStock(leg.StockTrade, _optionPlays)
-            If editForm.ShowDialog(Me) = DialogResult.OK Then UpdateData()
+            If editForm.ShowDialog(Me) = DialogResult.OK Then
+                UpdateData()
+                RefreshGrid()
+            End If
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' A leg's expiration and strike are edited in the grid, from the lists its chain offers.
+    ''' </summary>
+    Private Sub grdOptions_InitCustomEdit(ByVal sender As Object, ByVal e As InitCustomEditEventArgs) Handles grdOptions.InitCustomEdit
+        Dim leg = TryCast(e.Row.DataRow, PelriRel.ProGraphics.Options.OptionLeg)
+        If leg Is Nothing Then Return
+        Select Case e.Column.Key
+            Case "ExpirationDate"
+                FillEditList(cboExpireDates, GetGridExpirationValues(leg), leg.ExpirationDate)
+                e.EditControl = cboExpireDates
+            Case "StrikePrice"
+                FillEditList(cboStrikePrices, GetGridStrikePrices(leg), leg.StrikePrice)
+                e.EditControl = cboStrikePrices
+        End Select
+    End Sub
+
+    Private Sub FillEditList(ByVal list As ComboBox, ByVal items As GridEXValueListItemCollection, ByVal current As Object)
+        list.Items.Clear()
+        list.DisplayMember = "Text"
+        For Each item As GridEXValueListItem In items
+            list.Items.Add(item)
+            If item.Value.Equals(current) Then list.SelectedItem = item
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The leg takes the chosen expiration or strike, bought at the chain's price of that option.
+    ''' </summary>
+    Private Sub grdOptions_EndCustomEdit(ByVal sender As Object, ByVal e As EndCustomEditEventArgs) Handles grdOptions.EndCustomEdit
+        Dim leg = TryCast(e.Row.DataRow, PelriRel.ProGraphics.Options.OptionLeg)
+        Dim list = TryCast(e.EditControl, ComboBox)
+        If leg Is Nothing OrElse list Is Nothing Then Return
+        Dim item = TryCast(list.SelectedItem, GridEXValueListItem)
+        Select Case e.Column.Key
+            Case "ExpirationDate"
+                If item Is Nothing Then e.CancelUpdate = True : Return
+                leg.ExpirationDate = CDate(item.Value)
+            Case "StrikePrice"
+                Dim strikePrice As Decimal
+                If item IsNot Nothing Then
+                    strikePrice = CDec(item.Value)
+                ElseIf Not Decimal.TryParse(list.Text, Globalization.NumberStyles.Currency, Globalization.CultureInfo.CurrentCulture, strikePrice) OrElse strikePrice <= 0 Then
+                    e.CancelUpdate = True
+                    Return
+                End If
+                leg.StrikePrice = strikePrice
+        End Select
+        Dim stockOption = _currentTradeInformation.GetOptionChain(leg.OptionTrade.TradeDate).GetOption(leg.OptionTrade.OptionKind, leg.ExpirationDate, leg.StrikePrice)
+        If stockOption IsNot Nothing Then leg.OptionTrade.StartPremium = stockOption.OptionPrice
+        ' The grid shows the leg again once its edit is over.
+        BeginInvoke(New MethodInvoker(AddressOf RefreshGrid))
     End Sub
 
     Private Sub grdOptions_Error(ByVal sender As Object, ByVal e As ErrorEventArgs) Handles grdOptions.Error

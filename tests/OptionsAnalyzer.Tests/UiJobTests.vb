@@ -13,8 +13,8 @@ Imports Xunit
 <Collection("Options Analyzer shared state")>
 Public Class UiJobTests
 
-    ''' <summary>A registered customer of the stand-in servers.</summary>
-    Private Const UserId As Integer = 1001
+    ''' <summary>A registered customer of the stand-in servers; the tests remove what they save.</summary>
+    Private Const UserId As Integer = 1002
 
     Private Shared Function NetProfitAt(host As UiHost, stockPrice As Decimal) As Decimal
         Dim trades = DirectCast(host.Analyzer.ChartMain.Series.Cast(Of Steema.TeeChart.Styles.Series)().Last().DataSource, DataTable)
@@ -57,7 +57,11 @@ Public Class UiJobTests
             Assert.Equal(1000D - paid, NetProfitAt(host, strike + 10D))
             Assert.Equal(-paid, NetProfitAt(host, strike - 10D))
             Assert.Contains("Max Profit: Unlimited", host.Analyzer.ChartMain.Header.Text)
-            host.Pump(1000)
+            ' The bounded extreme is worked out in the background and written into the header.
+            Dim waitUntil = Date.Now.AddSeconds(20)
+            Do While host.Analyzer.ChartMain.Header.Text.Contains("Calculating") AndAlso Date.Now < waitUntil
+                host.Pump(100)
+            Loop
             Assert.Contains(String.Format("Max Loss: {0}", host.Analyzer.Format("{0:CM}", -paid)), host.Analyzer.ChartMain.Header.Text)
             Assert.True(saveAsOffered)
             Assert.Empty(ErrorsShown(host))
@@ -182,6 +186,12 @@ Public Class UiJobTests
                End Sub
     End Function
 
+    Private Shared Sub DeleteSavedTrade(tradeName As String)
+        For Each card In New clsGetData(RegionCode.US).GetCustomerTrades(UserId).Tables("Trades").Select(String.Format("TradeName = '{0}'", tradeName))
+            Call New clsSaveData(RegionCode.US).DeleteCustomerTrade(CInt(card("PK_Trade_ID")), UserId)
+        Next
+    End Sub
+
     Private Shared Function SavedTradeNames() As List(Of String)
         Dim saved = New clsGetData(RegionCode.US).GetCustomerTrades(UserId)
         Return saved.Tables("Trades").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("TradeName"))).ToList()
@@ -232,6 +242,7 @@ Public Class UiJobTests
             host.ClickTrade(tradeName)
             Assert.Equal({OptionKind.Call, OptionKind.Put}, host.CurrentTrade.OptionTrades.Select(Function(l) l.OptionTrade.OptionKind).OrderBy(Function(k) k).ToArray())
         End Using
+        DeleteSavedTrade(tradeName)
         File.Delete(fileName)
     End Sub
 
@@ -270,6 +281,7 @@ Public Class UiJobTests
             Assert.Equal(0, host.Analyzer.ChartMain.Series.Count)
             Assert.Empty(ErrorsShown(host))
         End Using
+        DeleteSavedTrade(tradeName)
     End Sub
 
     <Fact>
@@ -307,6 +319,33 @@ Public Class UiJobTests
 
             Dim page = File.ReadAllText(reportFile, Text.Encoding.Unicode)
             Assert.Contains(host.Plays.OptionLegs(0).TradeName, page)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheSettingsDialogSavesTheDefaultsAndReturnsToTheWindow()
+        Dim settings = OptionsAnalyzerSettings.Instance
+        Dim before = settings.DefaultStockPrice
+        Using host As New UiHost(UserId)
+            host.Answer = Sub(dialog)
+                              If TypeOf dialog Is frmSettings Then
+                                  DirectCast(dialog, frmSettings).txtDefaultStockPrice.Value = before + 10D
+                                  UiHost.ClickButton(dialog, "OK")
+                              Else
+                                  dialog.Close()
+                              End If
+                          End Sub
+            Try
+                host.Analyzer.ShowSettings()
+
+                Assert.Equal(before + 10D, settings.DefaultStockPrice)
+                Assert.True(host.Window.Enabled)
+                host.ClickTrade("Long Call")
+                Assert.Equal(before + 10D, host.CurrentTrade.StockPrice)
+            Finally
+                settings.DefaultStockPrice = before
+                settings.SaveSettings()
+            End Try
         End Using
     End Sub
 
