@@ -323,13 +323,14 @@ Public Class UiJobTests
     End Sub
 
     <Fact>
-    Public Sub TheSettingsDialogSavesTheDefaultsAndReturnsToTheWindow()
+    Public Sub TheSettingsDialogSavesTheSettingsAndReturnsToTheWindow()
         Dim settings = OptionsAnalyzerSettings.Instance
-        Dim before = settings.DefaultStockPrice
         Using host As New UiHost(UserId)
+            Dim before = settings.ChartQuality
+            Dim chosen = If(before = OptionsAnalyzerChartQualityKinds.HighSpeed, OptionsAnalyzerChartQualityKinds.AntiAlias, OptionsAnalyzerChartQualityKinds.HighSpeed)
             host.Answer = Sub(dialog)
                               If TypeOf dialog Is frmSettings Then
-                                  DirectCast(dialog, frmSettings).txtDefaultStockPrice.Value = before + 10D
+                                  DirectCast(dialog, frmSettings).cboChartQuality.SelectedIndex = chosen
                                   UiHost.ClickButton(dialog, "OK")
                               Else
                                   dialog.Close()
@@ -338,12 +339,11 @@ Public Class UiJobTests
             Try
                 host.Analyzer.ShowSettings()
 
-                Assert.Equal(before + 10D, settings.DefaultStockPrice)
+                Assert.Equal(chosen, settings.ChartQuality)
+                Assert.Equal(If(chosen = OptionsAnalyzerChartQualityKinds.HighSpeed, Drawing.Drawing2D.SmoothingMode.HighSpeed, Drawing.Drawing2D.SmoothingMode.AntiAlias), host.Analyzer.ChartMain.Aspect.SmoothingMode)
                 Assert.True(host.Window.Enabled)
-                host.ClickTrade("Long Call")
-                Assert.Equal(before + 10D, host.CurrentTrade.StockPrice)
             Finally
-                settings.DefaultStockPrice = before
+                settings.ChartQuality = before
                 settings.SaveSettings()
             End Try
         End Using
