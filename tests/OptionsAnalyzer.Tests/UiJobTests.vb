@@ -387,6 +387,25 @@ Public Class UiJobTests
     End Sub
 
     <Fact>
+    Public Sub TheMarketPricingPageOfALegIsAskedForWithItsSymbolAndMonth()
+        Using host As New UiHost(UserId)
+            EnterSymbol(host, "ABC")
+            host.ClickTrade("Long Call")
+            Dim pages As New List(Of String)
+            AddHandler host.Analyzer.ShowURL, Sub(url) pages.Add(url)
+            Dim expiration = host.Plays.OptionLegs(0).OptionTrade.ExpirationDate
+            UiHost.SelectRow(host.Analyzer.grdOptions, Function(r) True)
+
+            host.Call_("mnuGetCurrentPricing_Click", host.Analyzer, EventArgs.Empty)
+
+            Dim page = pages.Single()
+            Assert.Contains("symbol=ABC", page)
+            Assert.Contains(String.Format("Month={0}-{1}", expiration.Year, expiration.Month), page)
+            Assert.DoesNotContain("***", page)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ARemovedLegLeavesTheOthers()
         Using host As New UiHost(UserId)
             EnterSymbol(host, "ABC")
