@@ -194,7 +194,7 @@ Public Class GridEX
 
     ''' <summary>Commits the edit of the current cell to the row's item.</summary>
     Public Sub UpdateData()
-        EndCustomEditor(False)
+        EndCustomEditor(True)
         _grid.EndEdit()
         _binding.EndEdit()
     End Sub

@@ -406,6 +406,33 @@ Public Class UiJobTests
     End Sub
 
     <Fact>
+    Public Sub AStrikeChosenInTheOptionGridRepricesTheLeg()
+        Using host As New UiHost(UserId)
+            EnterSymbol(host, "ABC")
+            host.ClickTrade("Long Call")
+            Dim leg = host.Plays.OptionLegs(0)
+            Dim oldStrike = leg.OptionTrade.StrikePrice
+            Dim view = UiHost.AllControls(host.Analyzer.grdOptions).OfType(Of DataGridView)().First()
+            view.CurrentCell = view.Rows(0).Cells("StrikePrice")
+
+            view.BeginEdit(False)
+            Dim strikes = host.Analyzer.cboStrikePrices
+            strikes.SelectedIndex = strikes.Items.Cast(Of Janus.Windows.GridEX.GridEXValueListItem)().ToList().FindIndex(Function(i) CDec(i.Value) > oldStrike)
+            host.Call_("cboStrikePrices_SelectionChangeCommitted", strikes, EventArgs.Empty)
+            host.Pump()
+
+            Dim newStrike = leg.OptionTrade.StrikePrice
+            Assert.True(newStrike > oldStrike)
+            Dim quote = host.CurrentTrade.GetOptionChain(leg.OptionTrade.TradeDate).GetOption(OptionKind.Call, leg.ExpirationDate, newStrike)
+            Assert.Equal(quote.OptionPrice, leg.OptionTrade.StartPremium)
+            ' At expiration the call is worth what the stock is above the new strike.
+            Dim trades = DirectCast(host.Analyzer.ChartMain.Series.Cast(Of Steema.TeeChart.Styles.Series)().Last().DataSource, DataTable)
+            Dim top = trades.Rows(trades.Rows.Count - 1)
+            Assert.Equal((CDec(top("StockPrice")) - newStrike - quote.OptionPrice) * 100D, CDec(top("NetProfit")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ARemovedLegLeavesTheOthers()
         Using host As New UiHost(UserId)
             EnterSymbol(host, "ABC")
