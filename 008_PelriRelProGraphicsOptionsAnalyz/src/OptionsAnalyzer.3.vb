@@ -839,24 +839,14 @@ Partial Public Class OptionsAnalyzer
         Dim endDate As Date = If(_optionPlays.NumOptionTrades > 0, _optionPlays.MinExpireDate, dpCurrentDate.MaxDate)
         Dim years As Double = Math.Max(1, (endDate.Date - startDate).TotalDays) / 365.0
         Dim spread As Double = CDbl(volatility) * Math.Sqrt(years)
-        Dim belowLow As Double = CumulativeNormal(Math.Log(p_decLowPrice / startPrice) / spread)
-        Dim belowHigh As Double = CumulativeNormal(Math.Log(p_decHighPrice / startPrice) / spread)
+        Dim belowLow As Double = Global.PelriRel.ProGraphics.Calculators.BlackScholesCalculator.NormalCdf(Math.Log(p_decLowPrice / startPrice) / spread)
+        Dim belowHigh As Double = Global.PelriRel.ProGraphics.Calculators.BlackScholesCalculator.NormalCdf(Math.Log(p_decHighPrice / startPrice) / spread)
         Dim between As Double = belowHigh - belowLow
 
         Dim caption As String = Format("Probability on {0:d}", endDate)
         Dim betweenText As String = Format("{0:P2} between {1:C} and {2:C}", between, p_decLowPrice, p_decHighPrice)
         _probabilityForm.ChangeDisplay(Math.Round(p_decLowPrice, 2), Math.Round(p_decHighPrice, 2), Math.Round(volatility, 4), betweenText, caption, CDec(belowLow), CDec(1 - belowHigh))
     End Sub
-
-    ''' <summary>
-    ''' The standard normal distribution function (Abramowitz and Stegun 26.2.17).
-    ''' </summary>
-    Private Shared Function CumulativeNormal(ByVal x As Double) As Double
-        Dim t As Double = 1 / (1 + 0.2316419 * Math.Abs(x))
-        Dim density As Double = Math.Exp(-x * x / 2) / Math.Sqrt(2 * Math.PI)
-        Dim upperTail As Double = density * t * (0.31938153 + t * (-0.356563782 + t * (1.781477937 + t * (-1.821255978 + t * 1.330274429))))
-        Return If(x >= 0, 1 - upperTail, upperTail)
-    End Function
 
     ''' <summary>
     ''' On the probability graph: the band the stock keeps to with the chosen probability, on the
