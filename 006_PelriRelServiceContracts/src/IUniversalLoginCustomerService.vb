@@ -1,11 +1,9 @@
 Imports PelriRel.Enterprise
 
-''' <summary>
-''' This interface has no ServiceContract attribute, so WCF cannot expose it as an endpoint
-''' contract.
-''' </summary>
+<ServiceContract()>
 Public Interface IUniversalLoginCustomerService
 
+    <OperationContract()> _
     Function GetValidatedCustomerFromPelriRelOnLineId(ByVal pelriRelOnLineId As Integer) As ValidatedCustomer
 
 End Interface

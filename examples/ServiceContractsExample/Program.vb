@@ -4,13 +4,13 @@ Imports PelriRel.ServiceContracts
 Imports PelriRel.ServiceModel
 
 ''' <summary>
-''' Loads the regulatory service contract as a WCF contract descriptions, prints its operations, and writes
+''' Loads the regulatory and login service contracts as WCF contract descriptions, prints their operations, and writes
 ''' a regulatory disclaimer the way the XmlSerializer-format regulatory service sends it.
 ''' </summary>
 Module Program
 
     Sub Main()
-        For Each contractType In {GetType(IRegulatoryService)}
+        For Each contractType In {GetType(IRegulatoryService), GetType(IUniversalLoginCustomerService)}
             Dim contract = ContractDescription.GetContract(contractType)
             Console.WriteLine("{0} ({1} operations)", contract.Name, contract.Operations.Count)
             For Each operation In contract.Operations
