@@ -23,7 +23,7 @@ Module Program
             Dim back As Date = cEasternTimeZoneConverter.GetLocalTimeDate(eastern)
             Console.WriteLine("Local {0:yyyy-MM-dd HH:mm} -> Eastern {1:yyyy-MM-dd HH:mm} -> local {2:yyyy-MM-dd HH:mm}", local, eastern, back)
             Try
-                Dim day As cTradingDay = cTradingDay.ClosestTradingDay(New cEasternDate(local.Date))
+                Dim day As cTradingDay = cTradingDay.ClosestTradingDay(New cEasternDate(eastern.Date, 0))
                 Console.WriteLine("  closest trading day: {0:yyyy-MM-dd} (Time_ID {1}), market minutes {2}-{3}, intraday data: {4}",
                                   day.TradingDate.EasternTimeDate, day.TimeID, day.MarketBeginMinute, day.MarketEndMinute, day.ContainsIntradayData)
             Catch ex As IndexOutOfRangeException
