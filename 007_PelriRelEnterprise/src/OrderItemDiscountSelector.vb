@@ -207,7 +207,7 @@ Public Class OrderItemDiscountSelector
             Dim count As Integer = dupes.Count
             If count > 0 Then
                 Dim dividEndPoint As Integer = discounts.Count
-                allDiscounts.RemoveRange(count - 1, count)
+                allDiscounts.RemoveRange(0, count)
             End If
         End If
 

@@ -33,7 +33,7 @@ Public Class TemplatedContent
                 ' syntax. For "NAME" this gives (?i)%%NAME%%.
                 sKey = String.Format("(?i){0}{1}{0}", delimiter, field)
                 Dim re As New Regex(sKey)
-                result = re.Replace(result, _templateFields(field))
+                result = re.Replace(result, _templateFields(field).Replace("$", "$$"))
             Next
         Next
 

@@ -25,11 +25,12 @@ Public Class TraceAndTemplateTests
 
     <Fact>
     Public Sub TemplatedContent_FillsFieldsInEitherDelimiterAndAnyCase()
-        Dim content = New TemplatedContent("Dear %%Name%%, your ***PLAN*** plan starts %%start%%.")
+        Dim content = New TemplatedContent("Dear %%Name%%, your ***PLAN*** plan at %%price%% starts %%start%%.")
         content.SetTemplateField("name", "Ann")
         content.SetTemplateField("Plan", "Gold")
         content.SetTemplateField("NAME", "Ann Lee")
-        Assert.Equal("Dear Ann Lee, your Gold plan starts %%start%%.", content.GetTemplateOutput())
+        content.SetTemplateField("Price", "$0.99")
+        Assert.Equal("Dear Ann Lee, your Gold plan at $0.99 starts %%start%%.", content.GetTemplateOutput())
     End Sub
 
     <Fact>

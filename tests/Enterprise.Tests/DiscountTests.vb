@@ -55,6 +55,12 @@ Public Class DiscountTests
         ' An elite discount already on the order is replaced, not added twice.
         Dim all = selector.GetAllOrderItemsIncludingDiscounts({cdSet, Item(811, PaymentFrequency.OneTimeCharge, -40D, 0D)}, New List(Of BilledItem), True)
         Assert.Equal({813, 811}, all.Select(Function(i) i.ProductTypeID))
+
+        ' An order already holding the elite discounts of its sets gets only the missing ones.
+        Dim elite = Item(811, PaymentFrequency.OneTimeCharge, -40D, 0D)
+        Dim twoSets = {cdSet, Item(813, PaymentFrequency.OneTimeCharge, 400D, 0D), elite, elite}
+        Assert.Empty(selector.GetDiscountsToAdd(twoSets, New List(Of BilledItem), True))
+        Assert.Equal({811}, selector.GetDiscountsToAdd(twoSets.Concat({Item(813, PaymentFrequency.OneTimeCharge, 400D, 0D)}), New List(Of BilledItem), True).Select(Function(i) i.ProductTypeID))
     End Sub
 
     <Fact>
