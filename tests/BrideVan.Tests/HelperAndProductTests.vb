@@ -11,20 +11,17 @@ Public Class HelperAndProductTests
         Dim green As Color = ColorHelper.ColorFromAhsb(255, 120, 1, 0.5)
 
         Assert.Equal(Color.FromArgb(255, 0, 255, 0).ToArgb(), green.ToArgb())
-        Assert.Equal(CByte(255), ColorHelper.RemoveTransparency(Color.FromArgb(10, 1, 2, 3)).A)
-        Assert.Equal(4, cNumberHelper.GetPrecisionFromValueFormat("#,##0.00##"))
-        Assert.Equal(3, cNumberHelper.GetPrecisionFromNumber("12.345"))
-        Assert.Equal("en-US", cCultureHelp.GetUSCulture().Name)
-    End Sub
-
-    <Fact>
-    Public Sub ColourAndPrecisionRules()
         Assert.Equal(Color.FromArgb(255, 128, 128, 128).ToArgb(), ColorHelper.ColorFromAhsb(255, 200, 0, 0.5).ToArgb())
         Assert.Throws(Of ArgumentOutOfRangeException)(Function() ColorHelper.ColorFromAhsb(255, 361, 1, 0.5))
         Assert.Throws(Of ArgumentOutOfRangeException)(Function() ColorHelper.ColorFromAhsb(256, 0, 1, 0.5))
+        Assert.Equal(CByte(255), ColorHelper.RemoveTransparency(Color.FromArgb(10, 1, 2, 3)).A)
+
+        Assert.Equal(4, cNumberHelper.GetPrecisionFromValueFormat("#,##0.00##"))
         Assert.Equal(1, cNumberHelper.GetPrecisionFromValueFormat("0.0"))
         Assert.Equal(0, cNumberHelper.GetPrecisionFromValueFormat("1.2.3"))
+        Assert.Equal(3, cNumberHelper.GetPrecisionFromNumber("12.345"))
         Assert.Equal(0, cNumberHelper.GetPrecisionFromNumber("12"))
+        Assert.Equal("en-US", cCultureHelp.GetUSCulture().Name)
     End Sub
 
     <Fact>

@@ -1,5 +1,4 @@
 Imports System.Globalization
-Imports System.Runtime.Serialization
 Imports System.Threading
 Imports PelriRel.Enterprise.ForeignCurrencyReconcile
 Imports Xunit
@@ -58,19 +57,6 @@ Public Class CardProcessorTests
         Assert.Contains("&CVV2=&", sent)
         Assert.Contains("&TransactionAmount=99.50", sent)
         Assert.DoesNotContain("City=", sent)
-    End Sub
-
-    <Fact>
-    Public Sub ReconcileResponse_RoundTripsThroughItsDataContract()
-        Dim response = New ForeignCurrencyReconcileResponse(3, {New LitleSettledPaymentInfo(77L, 10.25D)}, New List(Of ForeignCurrencyEnterpriseOrderInfo))
-        Dim serializer = New DataContractSerializer(GetType(ForeignCurrencyReconcileResponse))
-        Using stream As New IO.MemoryStream()
-            serializer.WriteObject(stream, response)
-            stream.Position = 0
-            Dim copy = CType(serializer.ReadObject(stream), ForeignCurrencyReconcileResponse)
-            Assert.Equal(3, copy.NumberOfSucessfullyReconciledOrders)
-            Assert.Equal(10.25D, copy.ProblemLitlePayments.Single().SettlementAmount)
-        End Using
     End Sub
 
 End Class

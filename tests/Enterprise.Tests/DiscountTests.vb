@@ -5,11 +5,28 @@ Imports Xunit
 Public Class DiscountTests
 
     Private Const AnnualUsExpress As Integer = 600
+    Private Const UsEndOfDay As Integer = 601
 
-    ''' <summary>A catalog with one US base product (market 1, access method 1) and the discount products.</summary>
+    ''' <summary>
+    ''' A catalog with two US base products (access methods 1 and EndOfDay), the discount products,
+    ''' and the shipped CD set 613.
+    ''' </summary>
     Private Shared Function CatalogAdapter() As CustCatalogDatasetAdapter
         Dim data As New CustCatalog()
         data.MarketAccessProdsForPicker.AddMarketAccessProdsForPickerRow(1, 1, AnnualUsExpress, "Base", "Express", "US")
+        data.MarketAccessProdsForPicker.AddMarketAccessProdsForPickerRow(AccessMethodType.EndOfDay, 1, UsEndOfDay, "Base", "End of day", "US")
+        Dim videoSets = data.typProductCategories.AddtypProductCategoriesRow("Video Set", 4, 4, True)
+        Dim cdSet = data.ProductTypes.NewProductTypesRow()
+        cdSet.ProductTypeID = 613
+        cdSet.ProductType = "CD set"
+        cdSet.SubItemClassID = 4
+        cdSet.CategoryID = videoSets.CategoryID
+        cdSet.Subscribable = False
+        cdSet.AvailableToCustomer = True
+        data.ProductTypes.AddProductTypesRow(cdSet)
+        data.typPaymentFrequencies.Rows.Add(PaymentFrequency.OneTimeCharge, "One Time Charge", "dd", 0, False)
+        data.ProductFrequencyPrices.AddProductFrequencyPricesRow(613, PaymentFrequency.OneTimeCharge, 99D, 1, True, True, True, 99D, 0)
+        data.ProductShippables.AddProductShippablesRow(613, data.typShippingPackages.AddtypShippingPackagesRow("CD box").PackageTypeID)
         For Each discount In {New With {.Id = 818, .Price = -50D}, New With {.Id = 811, .Price = -40D}, New With {.Id = 812, .Price = -20D}}
             Dim productType = data.ProductTypes.NewProductTypesRow()
             productType.ProductTypeID = discount.Id
@@ -64,10 +81,13 @@ Public Class DiscountTests
     End Sub
 
     <Fact>
-    Public Sub AdditionalItems_NoneForAnOrderWithoutAnAnnualEzSubscription()
-        Dim adapter = CatalogAdapter()
-        Dim added = New AdditionalOrderItemSelector(adapter).GetAdditionalOrderItemsToAdd({Item(813, PaymentFrequency.OneTimeCharge, 400D, 0D)}, New List(Of BilledItem), False, New CustomerInfo())
-        Assert.Empty(added)
+    Public Sub AdditionalItems_AnAnnualEzOrderGetsItsCdSetShippedFree()
+        Dim added = New AdditionalOrderItemSelector(CatalogAdapter()).GetAdditionalOrderItemsToAdd({Item(UsEndOfDay, PaymentFrequency.AnnualEZ, 300D, 0D)}, New List(Of BilledItem), False, New CustomerInfo())
+
+        Dim cdSet = Assert.Single(added)
+        Assert.Equal(613, cdSet.ProductTypeID)
+        Assert.Equal({99D, 0D, 0D}, {cdSet.ListPrice, cdSet.Discount, cdSet.ShippingCharge})
+        Assert.True(cdSet.ShipIt)
     End Sub
 
 End Class

@@ -4,13 +4,9 @@ Imports Xunit
 Public Class PaymentSuccessTests
 
     <Fact>
-    Public Sub ApprovedCardCharge_IsASuccess()
-        Assert.True(New PaymentSuccessCalculator().GetSuccess("Approved", enPaymentTypes.CreditCard, 99D, "058123"))
-    End Sub
-
-    <Fact>
     Public Sub CardAndOtherPaymentRules()
         Dim calculator = New PaymentSuccessCalculator()
+        Assert.True(calculator.GetSuccess("Approved", enPaymentTypes.CreditCard, 99D, "058123"))
         ' Void or failed card records and a missing approval are not successes.
         Assert.False(calculator.GetSuccess("Approved", enPaymentTypes.CreditCard, 99D, "VOID"))
         Assert.False(calculator.GetSuccess("FAIL", enPaymentTypes.CreditCard, 99D, "058123"))

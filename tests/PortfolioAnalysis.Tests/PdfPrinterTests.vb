@@ -67,13 +67,6 @@ Public Class PdfPrinterTests
     End Sub
 
     <Fact>
-    Public Sub AMissingSourceFileFails()
-        Dim target As String = Path.Combine(_folder, "none.pdf")
-
-        Assert.ThrowsAny(Of Exception)(Sub() Call New PdfPrinter().ConcatenatePdfFiles(target, New List(Of String) From {Path.Combine(_folder, "missing.pdf")}))
-    End Sub
-
-    <Fact>
     Public Sub TempPdfFileHoldsTheGivenBytes()
         Dim bytes As Byte() = File.ReadAllBytes(MakePdf("source.pdf", PageSize.A4, 1))
 

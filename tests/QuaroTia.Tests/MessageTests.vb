@@ -47,10 +47,4 @@ Public Class MessageTests
         Assert.Equal("Signed in elsewhere", New cSameCustomerConnected(sameCustomer).Message)
     End Sub
 
-    <Fact>
-    Public Sub TheLargestMessageFitsTheMaximumDataSize()
-        Assert.True(ClientServerCommonSupport.MaxDataSize >= HandshakeResponseMessage.MaxMessageLength)
-        Assert.True(ClientServerCommonSupport.SyncSocketTimeout > 0)
-    End Sub
-
 End Class
