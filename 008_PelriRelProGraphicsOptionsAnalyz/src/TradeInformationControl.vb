@@ -4,17 +4,6 @@
 ''' Once legs are added the trade is locked; clearing the trades makes the underlying editable again.
 ''' </summary>
 Public Class TradeInformationControl
-    Inherits System.Windows.Forms.UserControl
-
-    Friend WithEvents lblSymbol As System.Windows.Forms.Label
-    Friend WithEvents txtSymbol As System.Windows.Forms.TextBox
-    Friend WithEvents lblTradeDate As System.Windows.Forms.Label
-    Friend WithEvents dpTradeDate As System.Windows.Forms.DateTimePicker
-    Friend WithEvents lblExpiration As System.Windows.Forms.Label
-    Friend WithEvents cboExpiration As System.Windows.Forms.ComboBox
-    Friend WithEvents lblStrike As System.Windows.Forms.Label
-    Friend WithEvents cboRelativeStrike As System.Windows.Forms.ComboBox
-    Friend WithEvents lblStockPrice As System.Windows.Forms.Label
 
     ''' <summary>
     ''' The sample trade a launch asked for; handed on with the edit state.
@@ -31,20 +20,16 @@ Public Class TradeInformationControl
 
     Public Sub New()
         MyBase.New()
-        lblSymbol = New Label With {.Text = "Symbol", .Location = New Point(4, 6), .Size = New Size(76, 18)}
-        txtSymbol = New TextBox With {.Location = New Point(84, 4), .Size = New Size(108, 20), .CharacterCasing = CharacterCasing.Upper}
-        lblTradeDate = New Label With {.Text = "Trade Date", .Location = New Point(4, 32), .Size = New Size(76, 18)}
-        dpTradeDate = New DateTimePicker With {.Location = New Point(84, 30), .Size = New Size(108, 20), .Format = DateTimePickerFormat.Short}
-        lblExpiration = New Label With {.Text = "Expiration", .Location = New Point(4, 58), .Size = New Size(76, 18)}
-        cboExpiration = New ComboBox With {.Location = New Point(84, 56), .Size = New Size(108, 21), .DropDownStyle = ComboBoxStyle.DropDownList, .FormatString = TradeInformation.ExpirationDateFormatString, .FormattingEnabled = True}
-        lblStrike = New Label With {.Text = "Strike", .Location = New Point(4, 84), .Size = New Size(76, 18)}
-        cboRelativeStrike = New ComboBox With {.Location = New Point(84, 82), .Size = New Size(108, 21), .DropDownStyle = ComboBoxStyle.DropDownList}
-        lblStockPrice = New Label With {.Location = New Point(4, 108), .Size = New Size(188, 18)}
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+        cboExpiration.FormatString = TradeInformation.ExpirationDateFormatString
         For strikesOut As Integer = -10 To 10
             cboRelativeStrike.Items.Add(strikesOut)
         Next
         cboRelativeStrike.SelectedItem = 0
-        Controls.AddRange(New Control() {lblSymbol, txtSymbol, lblTradeDate, dpTradeDate, lblExpiration, cboExpiration, lblStrike, cboRelativeStrike, lblStockPrice})
     End Sub
 
     ''' <summary>
