@@ -1,7 +1,6 @@
 ' Stand-in for the enumerations of the GridEX grid control that the analyzer client sets.
 
 Public Enum InheritableBoolean
-    [Default]
     [True]
     [False]
 End Enum
@@ -9,13 +8,11 @@ End Enum
 Public Enum TriState
     Empty
     [True]
-    [False]
 End Enum
 
 Public Enum TextAlignment
     Empty
     Near
-    Center
     Far
 End Enum
 
@@ -26,7 +23,6 @@ Public Enum BorderStyle
 End Enum
 
 Public Enum ColumnAutoSizeMode
-    [Default]
     DisplayedCellsAndHeader
 End Enum
 
@@ -39,7 +35,6 @@ Public Enum Appearance
 End Enum
 
 Public Enum GridLineStyle
-    None
     Solid
 End Enum
 
@@ -54,7 +49,6 @@ Public Enum GridEXOwnerDrawnArea
 End Enum
 
 Public Enum FilterMode
-    None
     Automatic
 End Enum
 
@@ -93,8 +87,6 @@ End Enum
 
 Public Enum SortOrder
     None
-    Ascending
-    Descending
 End Enum
 
 Public Enum NumericEditMode

@@ -368,7 +368,6 @@ Public Class GridEX
         If AlternatingColors Then AlternatingRowFormatStyle.ApplyTo(_grid.AlternatingRowsDefaultCellStyle, font)
         HeaderFormatStyle.ApplyTo(_grid.ColumnHeadersDefaultCellStyle, font)
         If Not SelectedFormatStyle.BackColor.IsEmpty Then _grid.DefaultCellStyle.SelectionBackColor = SelectedFormatStyle.BackColor
-        _grid.CellBorderStyle = If(GridLineStyle = GridLineStyle.None, DataGridViewCellBorderStyle.None, DataGridViewCellBorderStyle.Single)
         ' The card view shows one card per row, wrapping its text, without column headers.
         Dim cards = _view = View.CardView
         _grid.ColumnHeadersVisible = Not cards

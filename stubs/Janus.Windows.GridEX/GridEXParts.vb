@@ -22,8 +22,8 @@ Public Class GridEXFormatStyle
         If FontBold = TriState.True Then f = New Font(f, f.Style Or FontStyle.Bold)
         If Font IsNot Nothing OrElse FontBold = TriState.True Then style.Font = f
         If TextAlignment <> TextAlignment.Empty OrElse LineAlignment <> TextAlignment.Empty Then
-            Dim vertical = If(LineAlignment = TextAlignment.Far, 2, If(LineAlignment = TextAlignment.Center, 1, 0))
-            Dim horizontal = If(TextAlignment = TextAlignment.Far, 2, If(TextAlignment = TextAlignment.Center, 1, 0))
+            Dim vertical = If(LineAlignment = TextAlignment.Far, 2, 0)
+            Dim horizontal = If(TextAlignment = TextAlignment.Far, 2, 0)
             ' DataGridViewContentAlignment: TopLeft 1, TopCenter 2, TopRight 4, MiddleLeft 16 ... BottomRight 1024.
             style.Alignment = CType(1 << (vertical * 4 + horizontal), DataGridViewContentAlignment)
         End If
@@ -123,21 +123,31 @@ Public Class GridEXColumn
     Private _editType As EditType
     Private _buttonStyle As ButtonStyle
     Private _cardCaption As Boolean
+    Private _gridEX As GridEX
 
-    Public Sub New(key As String)
+    Friend Sub New(key As String)
         Me.Key = key
     End Sub
 
     Public ReadOnly Property Key As String
-    Public Property DataMember As String
+    Friend Property DataMember As String
     Public Property MaxLines As Integer
     Public Property ButtonImage As Image
     Public Property Image As Image
+
     Public Property GridEX As GridEX
+        Get
+            Return _gridEX
+        End Get
+        Friend Set(value As GridEX)
+            _gridEX = value
+        End Set
+    End Property
+
     ''' <summary>When it holds items, the cell is edited by choosing one of their texts.</summary>
     Public ReadOnly Property ValueList As New GridEXValueListItemCollection
 
-    Public Property Caption As String
+    Friend Property Caption As String
         Get
             Return _caption
         End Get
@@ -157,7 +167,7 @@ Public Class GridEXColumn
         End Set
     End Property
 
-    Public Property Width As Integer
+    Friend Property Width As Integer
         Get
             Return If(_column IsNot Nothing, _column.Width, _width)
         End Get
@@ -286,7 +296,7 @@ End Class
 Public Class ErrorEventArgs
     Inherits EventArgs
 
-    Public Sub New(exception As Exception, displayErrorMessage As Boolean)
+    Friend Sub New(exception As Exception, displayErrorMessage As Boolean)
         Me.Exception = exception
         Me.DisplayErrorMessage = displayErrorMessage
     End Sub
@@ -330,9 +340,9 @@ Public Class GridEXFilterCondition
         Me.Value = value
     End Sub
 
-    Public ReadOnly Property Column As GridEXColumn
-    Public ReadOnly Property ConditionOperator As ConditionOperator
-    Public ReadOnly Property Value As Object
+    Friend ReadOnly Property Column As GridEXColumn
+    Friend ReadOnly Property ConditionOperator As ConditionOperator
+    Friend ReadOnly Property Value As Object
 
     ''' <summary>The condition as a DataView row filter.</summary>
     Friend Function ToRowFilter() As String
@@ -447,7 +457,7 @@ Public Class GridEXValueListItem
     End Sub
 
     Public ReadOnly Property Value As Object
-    Public ReadOnly Property Text As String
+    Friend ReadOnly Property Text As String
 End Class
 
 Public Class GridEXValueListItemCollection
@@ -455,8 +465,6 @@ Public Class GridEXValueListItemCollection
 End Class
 
 Public Class GridEXSortKey
-    Public Property Column As GridEXColumn
-    Public Property SortOrder As SortOrder
 End Class
 
 Public Class ColumnActionEventArgs
@@ -472,7 +480,7 @@ End Class
 Public Class RowActionCancelEventArgs
     Inherits CancelEventArgs
 
-    Public Sub New(row As GridEXRow)
+    Friend Sub New(row As GridEXRow)
         Me.Row = row
     End Sub
 
@@ -483,7 +491,7 @@ End Class
 Public Class InitCustomEditEventArgs
     Inherits EventArgs
 
-    Public Sub New(row As GridEXRow, column As GridEXColumn, value As Object)
+    Friend Sub New(row As GridEXRow, column As GridEXColumn, value As Object)
         Me.Row = row
         Me.Column = column
         Me.Value = value
@@ -499,7 +507,7 @@ End Class
 Public Class EndCustomEditEventArgs
     Inherits EventArgs
 
-    Public Sub New(row As GridEXRow, column As GridEXColumn, editControl As Control)
+    Friend Sub New(row As GridEXRow, column As GridEXColumn, editControl As Control)
         Me.Row = row
         Me.Column = column
         Me.EditControl = editControl

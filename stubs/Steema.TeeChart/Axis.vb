@@ -106,7 +106,7 @@ Public Class Axis
 End Class
 
 Public Class Axes
-    Public Sub New(chart As TChart)
+    Friend Sub New(chart As TChart)
         Bottom = New Axis(chart, True)
         Top = New Axis(chart, True)
         Left = New Axis(chart, False)

@@ -4,21 +4,16 @@ Imports System.Drawing.Drawing2D
 
 Public Enum ZoomDirections
     Horizontal
-    Vertical
     Both
 End Enum
 
 Public Enum ScrollModes
     None
-    Horizontal
-    Vertical
     Both
 End Enum
 
 Public Enum LegendAlignments
-    Left
     Right
-    Top
     Bottom
 End Enum
 
@@ -32,19 +27,16 @@ Public Class ChartBrush
     Public Property Color As Color = Color.Empty
 End Class
 
-''' <summary>A font given by name, size and style, with the colour of its brush.</summary>
+''' <summary>An 8-point font given by name and underline, with the colour of its brush.</summary>
 Public Class ChartFont
     Public Property Name As String = "Verdana"
-    Public Property Size As Single = 8
-    Public Property Bold As Boolean
     Public Property Underline As Boolean
     Public ReadOnly Property Brush As New ChartBrush With {.Color = Color.Black}
 
     Friend Function ToFont() As Font
         Dim style = FontStyle.Regular
-        If Bold Then style = style Or FontStyle.Bold
         If Underline Then style = style Or FontStyle.Underline
-        Return New Font(Name, Size, style)
+        Return New Font(Name, 8, style)
     End Function
 End Class
 
@@ -57,7 +49,6 @@ Public Class ChartTitle
     Public Property Text As String = ""
     Public ReadOnly Property Font As New ChartFont
     Public ReadOnly Property Pen As New ChartPen
-    Public Property Visible As Boolean = True
 
     Public Property Lines As String()
         Get
@@ -166,7 +157,7 @@ End Class
 Public Class GetAxisLabelEventArgs
     Inherits EventArgs
 
-    Public Sub New(labelText As String)
+    Friend Sub New(labelText As String)
         Me.LabelText = labelText
     End Sub
 
@@ -176,7 +167,5 @@ End Class
 Namespace Drawing
     Public Enum BevelStyles
         None
-        Lowered
-        Raised
     End Enum
 End Namespace

@@ -58,9 +58,7 @@ Public Class TChart
     End Sub
 
     Private Sub ZoomTo(area As Rectangle)
-        If Zoom.Direction <> ZoomDirections.Vertical Then
-            Axes.Bottom.ZoomRange = Tuple.Create(Axes.Bottom.CalcPosPoint(area.Left), Axes.Bottom.CalcPosPoint(area.Right))
-        End If
+        Axes.Bottom.ZoomRange = Tuple.Create(Axes.Bottom.CalcPosPoint(area.Left), Axes.Bottom.CalcPosPoint(area.Right))
         If Zoom.Direction <> ZoomDirections.Horizontal Then
             Axes.Left.ZoomRange = Tuple.Create(Axes.Left.CalcPosPoint(area.Bottom), Axes.Left.CalcPosPoint(area.Top))
         End If
@@ -99,7 +97,7 @@ Public Class TChart
         End Using
 
         Dim top = area.Top + 8
-        If Header.Visible AndAlso Header.Text.Length > 0 Then
+        If Header.Text.Length > 0 Then
             Using font = Header.Font.ToFont(), brush As New SolidBrush(Header.Font.Brush.Color)
                 Dim size = g.MeasureString(Header.Text, font, area.Width)
                 g.DrawString(Header.Text, font, brush, New RectangleF(area.Left, top, area.Width, size.Height), New StringFormat With {.Alignment = StringAlignment.Center})
@@ -109,7 +107,7 @@ Public Class TChart
 
         ' The legend lists the series shown in it, in a row under the chart or a column at its right.
         Dim legendItems = Series.Where(Function(s) s.ShowInLegend).ToList()
-        Dim legendAtBottom = Legend.Alignment = LegendAlignments.Bottom OrElse Legend.Alignment = LegendAlignments.Top
+        Dim legendAtBottom = Legend.Alignment = LegendAlignments.Bottom
         Dim legendFont = Legend.Font.ToFont()
         Dim legendHeight = If(Legend.Visible AndAlso legendItems.Count > 0 AndAlso legendAtBottom, legendFont.Height + 8, 0)
         Dim legendWidth = If(Legend.Visible AndAlso legendItems.Count > 0 AndAlso Not legendAtBottom, CInt(legendItems.Max(Function(s) g.MeasureString(s.Title, legendFont).Width)) + 30, 0)
