@@ -1,6 +1,6 @@
 ''' <summary>
-''' Values 13 and 14 are unused by the catalog's categories (CatalogUtility gives offers 13);
-''' Books is 15. DigitalMembershipKit takes 14.
+''' 13 has no member (CatalogUtility gives offers 13); DigitalMembershipKit is 14 and Books is
+''' 15.
 ''' </summary>
 Public Enum enProductCategories
 

@@ -174,7 +174,8 @@ Partial Public Class OptionsAnalyzer
         End If
 
         If tradeInformation.StockData Is Nothing Then
-            ' No data on that day: the stock is priced from the settings' defaults.
+            ' No data on that day: the stock takes its last values before it, or the settings'
+            ' defaults.
             tradeInformation.StockData = _stockDataRepository.GetData(tradeInformation.Symbol, tradeInformation.TradeDate)
             tradeInformation.StockPrice = tradeInformation.StockData.StockPrice
             tradeInformation.BaseExpirationDate = tradeInformation.GetOptionChain(tradeInformation.TradeDate).GetExpirationDates.OrderBy(Function(x) x).FirstOrDefault

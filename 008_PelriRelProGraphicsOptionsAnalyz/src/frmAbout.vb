@@ -30,8 +30,6 @@ Public Class frmAbout
 
     Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
-        ' Close ends the dialog under Mono too, where disposing a modal form from its own click
-        ' leaves its owner disabled; the caller disposes it.
         Me.Close()
 
     End Sub

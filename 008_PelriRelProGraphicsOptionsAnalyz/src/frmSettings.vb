@@ -30,9 +30,7 @@ Partial Public Class frmSettings
 		End Get
 	End Property
 	Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
-		' Closes without writing anything back to the settings. Close ends the dialog under Mono
-		' too, where disposing a modal form from its own click leaves its owner disabled; the
-		' caller disposes it.
+		' Closes without writing anything back to the settings.
 		Me.Close()
 	End Sub
 
