@@ -48,11 +48,11 @@ Public Class cCancelPluginAction
         Dim NL As System.Xml.XmlNodeList = MyNode.ChildNodes
         For Each node As System.Xml.XmlNode In NL
             ' Every child needs a type attribute, or the lookup throws. The stop step is matched
-            ' by the literal "StopPluginTrialAction".
+            ' by the literal "StopPluginTrialAction" or by the type it is written under.
             Select Case node.Attributes("type").Value
                 Case "Refund"
                     Me.RefundAction.Init(node)
-                Case "StopPluginTrialAction"
+                Case "StopPluginTrialAction", cStopPluginAction.oaStopPlugin
                     Me.StopPluginAction.Init(node)
                 Case "BillingItemAction"
                     Dim BillingItemA As cBillingItemAction = New cBillingItemAction

@@ -55,12 +55,16 @@ Public Class cCancelTrialAction
     End Property
 
     ''' <summary>
-    ''' Every child must carry a "type" attribute, including SelectedReason, or reading .Value
-    ''' throws. Children with an unrecognised type are skipped.
+    ''' The SelectedReason element is read by its name; every other child must carry a "type"
+    ''' attribute, or reading .Value throws. Children with an unrecognised type are skipped.
     ''' </summary>
     Public Overrides Sub Init(ByRef myNode As System.Xml.XmlNode)
         StepOrder = myNode.Attributes("stepOrder").Value
         For Each oNode As Xml.XmlNode In myNode.ChildNodes
+            If oNode.Name = "SelectedReason" Then
+                Me.SelectedReason = oNode.InnerText
+                Continue For
+            End If
             Dim myType As String = oNode.Attributes("type").Value
             If myType = "StopTrial" Then
                 Me.StopTrialAction.Init(oNode)
@@ -71,8 +75,6 @@ Public Class cCancelTrialAction
                 oBIA.Init(oNode)
                 Me.BillingItems.Add(oBIA)
             End If
-            ' The reason is matched by element name, separately from the type dispatch above.
-            If oNode.Name = "SelectedReason" Then Me.SelectedReason = oNode.InnerText
         Next
     End Sub
 

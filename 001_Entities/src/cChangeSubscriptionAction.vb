@@ -88,12 +88,38 @@ Public Class cChangeSubscriptionAction
     End Property
 
     ''' <summary>
-    ''' Only stepOrder is read. The sub-steps and both lists are not filled from the node: single
-    ''' steps stay Nothing and lists stay empty on a new instance unless the caller assigns them.
+    ''' Sub-steps are rebuilt by their type attribute; billing items and subscription items
+    ''' accumulate in document order, and unknown types are skipped.
     ''' </summary>
     Public Overrides Sub Init(ByRef myNode As System.Xml.XmlNode)
         Me.StepOrder = myNode.Attributes("stepOrder").Value
-
+        For Each oNode As Xml.XmlNode In myNode
+            Select Case oNode.Attributes("type").Value
+                Case "Billing"
+                    Me.BillingAction = New cBillingAction
+                    Me.BillingAction.Init(oNode)
+                Case "Refund"
+                    Me.RefundAction = New cRefundAction
+                    Me.RefundAction.Init(oNode)
+                Case "StopSubscription"
+                    Me.StopSubscriptionAction = New cStopSubscriptionAction
+                    Me.StopSubscriptionAction.Init(oNode)
+                Case "CreateSubscription"
+                    Me.CreateSubscriptionAction = New cCreateSubscriptionAction
+                    Me.CreateSubscriptionAction.Init(oNode)
+                Case "OrderMethodAction"
+                    Me.OrderMethodAction = New cOrderMethodAction
+                    Me.OrderMethodAction.Init(oNode)
+                Case "BillingItemAction"
+                    Dim oBIA As New cBillingItemAction
+                    oBIA.Init(oNode)
+                    Me.BillingItems.Add(oBIA)
+                Case "AddSubscriptionItems"
+                    Dim oASI As New cAddSubscriptionItemsAction
+                    oASI.Init(oNode)
+                    Me.AddSubscriptionItems.Add(oASI)
+            End Select
+        Next
     End Sub
 
     Public Overrides Function MyElements() As String

@@ -45,11 +45,28 @@ Public Class cConvertPluginTrialAction
     End Sub
 
     ''' <summary>
-    ''' Only stepOrder is read. The sub-steps and BillingItems are not filled from the node; they
-    ''' keep whatever the caller assigned.
+    ''' Sub-steps are rebuilt by their type attribute; billing items accumulate in document order,
+    ''' and unknown types are skipped.
     ''' </summary>
     Public Overrides Sub Init(ByRef MyNode As System.Xml.XmlNode)
         Me.StepOrder = MyNode.Attributes("stepOrder").Value
+        For Each oNode As Xml.XmlNode In MyNode
+            Select Case oNode.Attributes("type").Value
+                Case "Billing"
+                    Me.BillingAction = New cBillingAction
+                    Me.BillingAction.Init(oNode)
+                Case "StopTrial"
+                    Me.StopTrialAction = New cStopTrialAction
+                    Me.StopTrialAction.Init(oNode)
+                Case "AddPlugin"
+                    Me.AddPluginAction = New cAddPluginAction
+                    Me.AddPluginAction.Init(oNode)
+                Case "BillingItemAction"
+                    Dim oBIA As New cBillingItemAction
+                    oBIA.Init(oNode)
+                    Me.BillingItems.Add(oBIA)
+            End Select
+        Next
     End Sub
 
     Public Overrides Function MyElements() As String

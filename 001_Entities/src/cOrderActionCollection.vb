@@ -151,8 +151,9 @@ Public Class cOrderActionCollection
                Dim aN As New cSendEmailAction
                aN.Init(oAction)
                AddItem(aN)
-            ' The XML type AddShipmentPackage builds a cAddShipmentPackageAction.
-            Case cAddShipmentPackageAction.oaAddShipmentPackage
+            ' The XML types ShipItem and AddShipmentPackage both build a
+            ' cAddShipmentPackageAction.
+            Case "ShipItem", cAddShipmentPackageAction.oaAddShipmentPackage
                Dim aN As New cAddShipmentPackageAction
                aN.Init(oAction)
                AddItem(aN)
@@ -198,6 +199,74 @@ Public Class cOrderActionCollection
                AddItem(aN)
             Case SendOptionDynamicsEmailAction.oaSendOptionDynamicsEmail
                Dim aN As New SendOptionDynamicsEmailAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case CreateOptionsProCredentialsAction.oaCreateOptionsProCredentals
+               Dim aN As New CreateOptionsProCredentialsAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cConvertPluginTrialAction.oaConvertPluginTrialAction
+               Dim aN As New cConvertPluginTrialAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cCancelPluginAction.oaCancelPluginAction
+               Dim aN As New cCancelPluginAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cStopPluginAction.oaStopPlugin
+               Dim aN As New cStopPluginAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cSwapPluginAction.oaSwapPluginAction
+               Dim aN As New cSwapPluginAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cApplyOopsCampaignAction.oaApplyOopsCampaign
+               Dim aN As New cApplyOopsCampaignAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cCancelClickAndBuyProfile.oaCancelClickAndBuyProfile
+               Dim aN As New cCancelClickAndBuyProfile
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cCancelPayPalProfile.oaCancelPayPalProfile
+               Dim aN As New cCancelPayPalProfile
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cChangeShippingMethodAction.oaChangeShippingMethod
+               Dim aN As New cChangeShippingMethodAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cUncancelSubscription.oaUncancelSubscription
+               Dim aN As New cUncancelSubscription
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cAddGuestsToRegAction.oaAddGuestsToRegAction
+               Dim aN As New cAddGuestsToRegAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cCancelEventRegAction.oaCancelEventRegAction
+               Dim aN As New cCancelEventRegAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cChangeEventGuestsAction.oaChangeEventGuestsAction
+               Dim aN As New cChangeEventGuestsAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cChangeEventRegAction.oaChangeEventRegAction
+               Dim aN As New cChangeEventRegAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cEditGuestAction.oaEditGuestregistration
+               Dim aN As New cEditGuestAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cRemoveGuestsFromRegAction.oaRemoveGuestsFromRegAction
+               Dim aN As New cRemoveGuestsFromRegAction
+               aN.Init(oAction)
+               AddItem(aN)
+            Case cRemoveRegAction.oaRemoveRegistration
+               Dim aN As New cRemoveRegAction
                aN.Init(oAction)
                AddItem(aN)
             Case "StopSubscription"

@@ -56,12 +56,31 @@ Public Class cPurchasePluginAction
       End Get
    End Property
    ''' <summary>
-   ''' Only stepOrder is read back. The sub-actions written by MyElements are not rebuilt from
-   ''' the node, so after Init the properties are Nothing and the lists are empty.
+   ''' Sub-actions are rebuilt by their type attribute; unknown types are skipped.
    ''' </summary>
    Public Overrides Sub Init(ByRef myNode As System.Xml.XmlNode)
       StepOrder = CType(myNode.Attributes("stepOrder").Value, Integer)
-
+      For Each oNode As Xml.XmlNode In myNode
+         Select Case oNode.Attributes("type").Value
+            Case "AddPlugin"
+               AddPluginAction = New cAddPluginAction
+               AddPluginAction.Init(oNode)
+            Case "Billing"
+               BillingAction = New cBillingAction
+               BillingAction.Init(oNode)
+            Case "BillingItemAction"
+               Dim oBIA As New cBillingItemAction
+               oBIA.Init(oNode)
+               BillingItems.Add(oBIA)
+            Case "AddCustomerShipment"
+               AddCustomerShipment = New cAddCustomerShipment
+               AddCustomerShipment.Init(oNode)
+            Case "AddShipmentPackage"
+               Dim oASP As New cAddShipmentPackageAction
+               oASP.Init(oNode)
+               AddShipmentPackage.Add(oASP)
+         End Select
+      Next
    End Sub
    ''' <summary>
    ''' Sub-actions are written in a fixed order: plugin, billing, billing items, customer

@@ -67,11 +67,36 @@ Public Class cPurchaseSubscriptionAction
 
    End Sub
    ''' <summary>
-   ''' Only stepOrder is read back, and the sub-actions are not rebuilt from the node.
+   ''' Sub-actions are rebuilt by their type attribute; unknown types are skipped.
    ''' </summary>
    Public Overrides Sub Init(ByRef MyNode As System.Xml.XmlNode)
       StepOrder = CType(MyNode.Attributes("stepOrder").Value, Integer)
-
+      AddSubscriptionItemActions = New ArrayList
+      For Each oNode As Xml.XmlNode In MyNode
+         Select Case oNode.Attributes("type").Value
+            Case "Billing"
+               BillingAction = New cBillingAction
+               BillingAction.Init(oNode)
+            Case "CreateSubscription"
+               CreateSubscription = New cCreateSubscriptionAction
+               CreateSubscription.Init(oNode)
+            Case "AddSubscriptionItems"
+               Dim oASI As New cAddSubscriptionItemsAction
+               oASI.Init(oNode)
+               AddSubscriptionItemActions.Add(oASI)
+            Case "BillingItemAction"
+               Dim oBIA As New cBillingItemAction
+               oBIA.Init(oNode)
+               BillingItems.Add(oBIA)
+            Case "AddCustomerShipment"
+               AddCustomerShipment = New cAddCustomerShipment
+               AddCustomerShipment.Init(oNode)
+            Case "AddShipmentPackage"
+               Dim oASP As New cAddShipmentPackageAction
+               oASP.Init(oNode)
+               AddShipmentPackage.Add(oASP)
+         End Select
+      Next
    End Sub
    ''' <summary>
    ''' Sub-actions are written in a fixed order: billing, create subscription, subscription

@@ -113,9 +113,39 @@ Imports System.Xml
     End Property
 
     Public Overrides Sub Init(ByRef myNode As System.Xml.XmlNode)
-        ' Only stepOrder is read here. Sub-actions written by MyElements are not restored from the
-        ' XML, so callers must set them through the properties.
+        ' Sub-actions are rebuilt by their type attribute, and unknown types are skipped.
         Me.StepOrder = CInt(myNode.Attributes("stepOrder").Value)
+        For Each oNode As Xml.XmlNode In myNode
+            Select Case oNode.Attributes("type").Value
+                Case "AddTrial"
+                    Me.AddTrialAction = New cAddTrialAction
+                    Me.AddTrialAction.Init(oNode)
+                Case "Billing"
+                    Me.BillingAction = New cBillingAction
+                    Me.BillingAction.Init(oNode)
+                Case "QueuePrint"
+                    Me.QueuePrintAction = New cQueuePrintAction
+                    Me.QueuePrintAction.Init(oNode)
+                Case "SendEmail"
+                    Me.SendEmailAction = New cSendEmailAction
+                    Me.SendEmailAction.Init(oNode)
+                Case "BillingItemAction"
+                    Dim oBIA As New cBillingItemAction
+                    oBIA.Init(oNode)
+                    Me.BillingItems.Add(oBIA)
+                Case "AddCustomerShipment"
+                    Me.AddCustomerShipment = New cAddCustomerShipment
+                    Me.AddCustomerShipment.Init(oNode)
+                Case "AddShipmentPackage"
+                    Dim oASP As New cAddShipmentPackageAction
+                    oASP.Init(oNode)
+                    Me.AddShipmentPackage.Add(oASP)
+                Case "AddAutoConversionInfo"
+                    Dim oACI As New cAddAutoConversionInfoAction
+                    oACI.Init(oNode)
+                    Me.AddAutoConvertChoice(oACI)
+            End Select
+        Next
     End Sub
 
     Public Overrides Function MyElements() As String

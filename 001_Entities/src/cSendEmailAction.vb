@@ -94,9 +94,16 @@ Public Class cSendEmailAction
 
         For Each node As XmlNode In myNode
             ' Both sides are upper-cased, so names match regardless of case; "orderid" and
-            ' "OrderID" are equal. Only the three ID elements are read, and all other elements are
-            ' skipped.
+            ' "OrderID" are equal. Unknown elements are skipped.
             Select Case node.Name.ToUpper()
+                Case "toaddress".ToUpper
+                    ToAddress = node.InnerText
+                Case "fromaddress".ToUpper
+                    FromAddress = node.InnerText
+                Case "subject".ToUpper
+                    Subject = node.InnerText
+                Case "body".ToUpper
+                    Body = node.InnerText
                 Case "orderid".ToUpper
                     OrderID = CInt(node.InnerText)
                 Case "customerid".ToUpper

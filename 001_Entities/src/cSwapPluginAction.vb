@@ -134,7 +134,7 @@ Public Class cSwapPluginAction
                 Case "BillingItemAction".ToUpper
                     ' A negative FinalPrice puts the item in the old add-on slot. Zero or a
                     ' positive value puts it in the new add-on slot.
-                    If CDbl(Xnode.SelectSingleNode("//FinalPrice").Value) < 0 Then
+                    If CDbl(Xnode.SelectSingleNode("FinalPrice").InnerText) < 0 Then
                         Me.OldPluginBillingItemAction = New cBillingItemAction
                         Me.OldPluginBillingItemAction.Init(Xnode)
                     Else

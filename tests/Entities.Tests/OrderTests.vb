@@ -17,6 +17,35 @@ Public Class OrderTests
         Assert.NotNull(rebuilt.OrderActionList.GetActionOfType(GetType(cPurchaseSubscriptionAction)))
     End Sub
 
+    ' E1, E10: an order holding a subscription purchase, a plugin trial conversion, a
+    ' subscription change, an e-mail and a cancelled trial is rebuilt from its XML, and the steps
+    ' read back write the same XML again.
+    <Fact>
+    Public Sub OrderWithEveryKindOfStepReadsBackItsXml()
+        Dim catalog = TestData.Catalog()
+        Dim customer = TestData.Customer()
+        Dim order = TestData.Order(catalog, "101:1")
+        order.BuildActions()
+        order.OrderActionList.AddItem(New AutoConversion.ConvertPluginTrialActionBuilder({New PluginPrice(201, 199D)}).BuildConvertPluginTrialAction(33, customer.BillingPrefs, 201))
+        Dim change As New cChangeSubscriptionAction With {.BillingAction = New cBillingAction With {.OrderAmount = 449.05D}, .RefundAction = New cRefundAction,
+            .StopSubscriptionAction = New cStopSubscriptionAction With {.SubscriptionID = 900}, .CreateSubscriptionAction = New cCreateSubscriptionAction With {.PaymentTypeID = 6}}
+        change.BillingItems.Add(New cBillingItemAction With {.SubItemTypeID = 101, .ListPrice = 499D, .PaymentFrequencyID = 2})
+        change.AddSubscriptionItems.Add(New cAddSubscriptionItemsAction With {.SubItemTypeID = 101})
+        order.OrderActionList.AddItem(change)
+        order.OrderActionList.AddItem(New cSendEmailAction With {.ToAddress = "jane.doe@example.com", .FromAddress = "orders@example.com", .Subject = "Order", .Body = "Thanks"})
+        Dim cancel As New cCancelTrialAction With {.SelectedReason = "No time"}
+        cancel.StopTrialAction.TrialID = 34
+        order.OrderActionList.AddItem(cancel)
+        Dim written As String = order.OrderActionList.BuildOrderXML
+
+        Dim read As New cOrderActionCollection
+        read.Init(written)
+        Assert.Equal(written, read.BuildOrderXML)
+        Dim rebuilt = New cOrderBuilder().BuildOrderFromActions(customer, read, catalog, 7, 0D)
+        Assert.Equal(201, CType(rebuilt.OrderActionList.GetActionOfType(GetType(cConvertPluginTrialAction)), cConvertPluginTrialAction).AddPluginAction.SubItemTypeID)
+        Assert.Equal("No time", CType(rebuilt.OrderActionList.GetActionOfType(GetType(cCancelTrialAction)), cCancelTrialAction).SelectedReason)
+    End Sub
+
     ' E2: tax is added as a sales tax item and as a billing item of the built actions.
     <Fact>
     Public Sub TaxAddedAfterActionsReachesTheBillingItems()
