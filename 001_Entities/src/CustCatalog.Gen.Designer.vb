@@ -84,6 +84,7 @@ Partial Public Class CustCatalog
         MyBase.Tables.Add(Me.tableRenewSubscriptionChoices)
         Me.tableElite_CurrentDiscounts = New Elite_CurrentDiscountsDataTable()
         MyBase.Tables.Add(Me.tableElite_CurrentDiscounts)
+        Me.tableElite_CurrentDiscounts.Columns.Add("EligiblePayFreq", GetType(Integer))
         Me.tableOrderCorrespondence = New OrderCorrespondenceDataTable()
         MyBase.Tables.Add(Me.tableOrderCorrespondence)
         Me.tableShippingPrices = New ShippingPricesDataTable()

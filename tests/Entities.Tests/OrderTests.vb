@@ -145,6 +145,28 @@ Public Class OrderTests
         Assert.Equal(273.85, order.OrderTotal, 2)
     End Sub
 
+    ' E2: an Elite customer gets the catalog's Elite discount on an item whose payment frequency
+    ' the discount row allows.
+    <Fact>
+    Public Sub EliteDealDiscountsEligibleItems()
+        Dim catalog = TestData.Catalog()
+        catalog.ReadXml(New IO.StringReader("<CustCatalog xmlns='http://tempuri.org/CustCatalog.xsd'>" &
+            "<ProductTypes><ProductTypeID>586</ProductTypeID><ProductType>Elite Discount</ProductType><SubItemClassID>12</SubItemClassID><CategoryID>12</CategoryID><Subscribable>false</Subscribable><AvailableToCustomer>false</AvailableToCustomer></ProductTypes>" &
+            "<ProductFrequencyPrices><SubItemPriceID>5861</SubItemPriceID><ProductTypeID>586</ProductTypeID><PaymentFrequencyID>4</PaymentFrequencyID><price>0</price><CurrencyID>1</CurrencyID><AvailableNewPurchase>true</AvailableNewPurchase><AvailableRenewal>false</AvailableRenewal><AvailableChange>false</AvailableChange><USDEquiv>0</USDEquiv><PricingGroupId>0</PricingGroupId></ProductFrequencyPrices>" &
+            "<Elite_CurrentDiscounts><EliteDiscountTypeID>1</EliteDiscountTypeID><ProductTypeID>201</ProductTypeID><Discount>25</Discount><DiscountTypeID>2</DiscountTypeID><CurrencyID>1</CurrencyID><EligiblePayFreq>0</EligiblePayFreq></Elite_CurrentDiscounts>" &
+            "<Elite_CurrentDiscounts><EliteDiscountTypeID>2</EliteDiscountTypeID><ProductTypeID>101</ProductTypeID><Discount>100</Discount><DiscountTypeID>1</DiscountTypeID><CurrencyID>1</CurrencyID><EligiblePayFreq>2</EligiblePayFreq></Elite_CurrentDiscounts></CustCatalog>"))
+        Dim customer = TestData.Customer()
+        customer.CustomerTypeID = EntCustomerType.Premier
+        customer.EventHistory = New EventHistory
+        customer.BillingHistory = New BillingHistory
+        Dim order = TestData.Order(catalog, "201:4", "101:1")
+
+        BuildOrderRules.CheckEliteDeal(order, customer, catalog, Nothing)
+
+        Assert.Equal({49.75D}, order.OrderItems.Where(Function(i) i.ProductTypeID = 586).Select(Function(i) i.ListPrice).ToArray())
+        Assert.Equal(199.2, order.OrderTotal, 2)
+    End Sub
+
     ' Tax on an order without actions yet is kept as an item; a zero rate adds nothing.
     <Fact>
     Public Sub TaxIsAnItemOfTheOrderAndZeroRateAddsNone()
