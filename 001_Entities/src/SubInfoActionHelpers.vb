@@ -327,6 +327,7 @@ Public Class SubInfoActionHelpers
             For Each billingItem As cBillingItemAction In p_BillingItems.GetAllBillingItems()
                 refundAmount += billingItem.FinalPrice
             Next
+            refundAction.OrderAmount = refundAmount
         End If
         Return refundAction
     End Function

@@ -986,7 +986,7 @@ Public Class SubInfoWrapper
         End If
 
         'also check if a trialhas expired and no new sub exists... limit access until sub is established.  Here we check for any "active" subscription
-        If (PelriRelTrialEnforcementDate And Not (Subscription() Is Nothing OrElse Subscription.SubStatusTypeID <> enSubscriptionStatus.Active OrElse Subscription.AccessEnd < Date.Today)) Then
+        If (PelriRelTrialEnforcementDate And Not (Subscription() Is Nothing OrElse Subscription.SubStatusTypeID <> enSubscriptionStatus.Active OrElse Subscription.AccessEnd < Date.Today OrElse Subscription.SubscriptionID <= 0)) Then
             Return enSubAccessType.Subscription
         End If
 

@@ -32,4 +32,27 @@ Public Class SubscriptionTests
         Assert.True(New SubInfoWrapper(TestData.Subscription(enSubscriptionStatus.Active, 1)).IsActiveSubscriber())
     End Sub
 
+    ' E5: a customer with no subscription has no access, and one on a live trial has trial access.
+    <Fact>
+    Public Sub CustomerWithoutSubscriptionIsNoSubscriber()
+        Assert.Equal(enSubAccessType.None, New SubInfoWrapper(New SubInfo).AccessType())
+        Dim onTrial As New SubInfo
+        onTrial.TrialInfo.AddTrialInfoRow(5001, 61, 131, Today.AddDays(-3), Today.AddDays(11), 1, 0, 1, "", 1, 1, 7, 1)
+        Assert.Equal(enSubAccessType.Trial, New SubInfoWrapper(onTrial).AccessType())
+    End Sub
+
+    ' E5: the refund step carries the sum of the refunded billing items.
+    <Fact>
+    Public Sub RefundActionCarriesTheRefundedAmount()
+        Dim catalog = TestData.Catalog()
+        Dim helper As New SubInfoActionHelpers
+        helper.setSubInfo(New SubInfoWrapper(TestData.Subscription(enSubscriptionStatus.Active, 1, "101:1001:49.95"), catalog))
+        helper.setCatalog(catalog)
+        Dim items As New cOrderActionCollection
+        items.AddItem(New cBillingItemAction With {.SubItemTypeID = 101, .CreditPrice = 33.3D, .FinalPrice = -33.3D})
+        items.AddItem(New cBillingItemAction With {.SubItemTypeID = 201, .CreditPrice = 20D, .FinalPrice = -20D})
+
+        Assert.Equal(-53.3D, helper.MyRefundAction(TestData.Customer().BillingPrefs, items).OrderAmount)
+    End Sub
+
 End Class
