@@ -2611,9 +2611,12 @@ Imports System.Xml
 
         With p_billingitem
             CatalogUtility.ConfigureOrderItem(p_Item, .SubItemTypeID, _catalog, .PaymentFrequencyID, CurrencyID)
-            ' The item ships in its choice's package, as the order rules set it, so that the
-            ' rebuilt order is packed again.
-            If p_Item.SelectedChoice IsNot Nothing Then p_Item.ShippingPackage = p_Item.SelectedChoice.ShippingPackage
+            ' The item ships in its choice's package under the choice's shipping rules, as the
+            ' order rules set them, so that the rebuilt order is packed again.
+            If p_Item.SelectedChoice IsNot Nothing Then
+                p_Item.ShippingPackage = p_Item.SelectedChoice.ShippingPackage
+                p_Item.ShippingRules = p_Item.SelectedChoice.ShippingRules
+            End If
             p_Item.PaymentFrequencyID = .PaymentFrequencyID
 
             p_Item.ListPrice = .ListPrice

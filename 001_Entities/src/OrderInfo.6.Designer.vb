@@ -386,6 +386,8 @@ Partial Public Class OrderInfo
             MyBase.Columns.Add(Me.columnPackageTypeID)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnPackageItemID}, true))
             Me.columnPackageItemID.AutoIncrement = true
+            Me.columnPackageItemID.AutoIncrementSeed = -1
+            Me.columnPackageItemID.AutoIncrementStep = -1
             Me.columnPackageItemID.AllowDBNull = false
             Me.columnPackageItemID.ReadOnly = true
             Me.columnPackageItemID.Unique = true

@@ -85,6 +85,27 @@ Public Class OrderTests
         Assert.Equal(CInt(cQueuePrintAction.enumLetter.Shipping_Label), CType(actions.GetActionOfType(GetType(cQueuePrintAction)), cQueuePrintAction).LetterID)
     End Sub
 
+    ' E11: two packages on one shipment are two package rows, and the order rebuilt from its
+    ' actions ships by the method of the catalog's rule.
+    <Fact>
+    Public Sub TwoPackagesShipByTheCatalogRule()
+        Dim catalog = TestData.Catalog()
+        Dim order = TestData.Order(catalog, "201:4", "201:4")
+        For Each item In order.OrderItems
+            item.ShippingPackage = item.SelectedChoice.ShippingPackage
+        Next
+        order.BuildMyShippingPackages()
+        Assert.Equal(2, order.OrderInfoData.ShippingPackage.Count)
+
+        order.BuildActions()
+        Dim actions As New cOrderActionCollection
+        actions.Init(order.OrderActionList.BuildOrderXML)
+        Dim rebuilt = New cOrderBuilder().BuildOrderFromActions(TestData.Customer(), actions, catalog, 7, 0D)
+        rebuilt.BuildMyShippingPackages()
+        Assert.Equal(2, rebuilt.OrderInfoData.ShippingPackage.Count)
+        Assert.Equal(2, rebuilt.CustomerShipment.ShippingMethodID)
+    End Sub
+
     ' The order's totals: discounts count against the total whatever their sign, and a
     ' customer credit item reduces it.
     <Fact>
