@@ -1,6 +1,5 @@
 ''' <summary>
-''' Values 13 and 14 are unused by the catalog's categories (CatalogUtility gives offers 13);
-''' Books is 15. DigitalMembershipKit takes 14.
+''' Values 13 and 14 are unused; Books is 15.
 ''' </summary>
 Public Enum enProductCategories
 
@@ -18,7 +17,7 @@ Public Enum enProductCategories
     Discounts = 12
     Books = 15
     ExchangeFee = 16
-    DigitalMembershipKit = 14
+    DigitalMembershipKit = 17
 End Enum
 
 #Region "Seminar Views Enums"
@@ -145,7 +144,7 @@ Public Enum PayPalTransType
 End Enum
 
 ''' <summary>
-''' Values are sparse. 702, 705 and 706 end in the same digit as Annual,
+''' Values are sparse and 9 is unused. 702, 705 and 706 end in the same digit as Annual,
 ''' ThirteenMonthEZ and AnnualEZ.
 ''' </summary>
 Public Enum PaymentFrequency
@@ -157,7 +156,7 @@ Public Enum PaymentFrequency
     AnnualEZ = 6
     TwoWeekTrial = 7
     ThirtyDayTrial = 8
-    LegacyNewMemberOrReminder = 9
+    LegacyNewMemberOrReminder = 11
     FiveWeekTrial = 10
     EliteAnnual = 702
     EliteThirteenMonthEZ = 705
