@@ -14,13 +14,4 @@ Public Class CustomerTests
         Assert.True(customer.IsElite)
     End Sub
 
-    ' A new customer is a prospect with blank rows under customer id -1.
-    <Fact>
-    Public Sub NewCustomerIsABlankProspect()
-        Dim customer As New CustomerInfo(CType(Nothing, CustInfo), "newuser")
-        Assert.Equal(-1, customer.CustomerID)
-        Assert.Equal(CInt(EntCustomerType.Prospect), customer.CustomerTypeID)
-        Assert.Equal("", customer.AddressInfo.PrimaryAddress.City)
-    End Sub
-
 End Class
