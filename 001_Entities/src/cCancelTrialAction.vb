@@ -55,17 +55,13 @@ Public Class cCancelTrialAction
     End Property
 
     ''' <summary>
-    ''' The SelectedReason element is read by its name; every other child must carry a "type"
-    ''' attribute, or reading .Value throws. Children with an unrecognised type are skipped.
+    ''' A child without a "type" attribute, such as SelectedReason, matches no type. Children with
+    ''' an unrecognised type are skipped.
     ''' </summary>
     Public Overrides Sub Init(ByRef myNode As System.Xml.XmlNode)
         StepOrder = myNode.Attributes("stepOrder").Value
         For Each oNode As Xml.XmlNode In myNode.ChildNodes
-            If oNode.Name = "SelectedReason" Then
-                Me.SelectedReason = oNode.InnerText
-                Continue For
-            End If
-            Dim myType As String = oNode.Attributes("type").Value
+            Dim myType As String = If(oNode.Attributes("type") Is Nothing, "", oNode.Attributes("type").Value)
             If myType = "StopTrial" Then
                 Me.StopTrialAction.Init(oNode)
             ElseIf myType = "Refund" Then
@@ -75,6 +71,8 @@ Public Class cCancelTrialAction
                 oBIA.Init(oNode)
                 Me.BillingItems.Add(oBIA)
             End If
+            ' The reason is matched by element name, separately from the type dispatch above.
+            If oNode.Name = "SelectedReason" Then Me.SelectedReason = oNode.InnerText
         Next
     End Sub
 
