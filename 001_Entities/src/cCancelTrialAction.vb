@@ -55,13 +55,13 @@ Public Class cCancelTrialAction
     End Property
 
     ''' <summary>
-    ''' Every child must carry a "type" attribute, including SelectedReason, or reading .Value
-    ''' throws. Children with an unrecognised type are skipped.
+    ''' A child without a "type" attribute, such as SelectedReason, matches no type. Children with
+    ''' an unrecognised type are skipped.
     ''' </summary>
     Public Overrides Sub Init(ByRef myNode As System.Xml.XmlNode)
         StepOrder = myNode.Attributes("stepOrder").Value
         For Each oNode As Xml.XmlNode In myNode.ChildNodes
-            Dim myType As String = oNode.Attributes("type").Value
+            Dim myType As String = If(oNode.Attributes("type") Is Nothing, "", oNode.Attributes("type").Value)
             If myType = "StopTrial" Then
                 Me.StopTrialAction.Init(oNode)
             ElseIf myType = "Refund" Then

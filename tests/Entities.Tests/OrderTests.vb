@@ -17,6 +17,35 @@ Public Class OrderTests
         Assert.NotNull(rebuilt.OrderActionList.GetActionOfType(GetType(cPurchaseSubscriptionAction)))
     End Sub
 
+    ' E1, E10: an order holding a subscription purchase, a plugin trial conversion, a
+    ' subscription change, an e-mail and a cancelled trial is rebuilt from its XML, and the steps
+    ' read back write the same XML again.
+    <Fact>
+    Public Sub OrderWithEveryKindOfStepReadsBackItsXml()
+        Dim catalog = TestData.Catalog()
+        Dim customer = TestData.Customer()
+        Dim order = TestData.Order(catalog, "101:1")
+        order.BuildActions()
+        order.OrderActionList.AddItem(New AutoConversion.ConvertPluginTrialActionBuilder({New PluginPrice(201, 199D)}).BuildConvertPluginTrialAction(33, customer.BillingPrefs, 201))
+        Dim change As New cChangeSubscriptionAction With {.BillingAction = New cBillingAction With {.OrderAmount = 449.05D}, .RefundAction = New cRefundAction,
+            .StopSubscriptionAction = New cStopSubscriptionAction With {.SubscriptionID = 900}, .CreateSubscriptionAction = New cCreateSubscriptionAction With {.PaymentTypeID = 6}}
+        change.BillingItems.Add(New cBillingItemAction With {.SubItemTypeID = 101, .ListPrice = 499D, .PaymentFrequencyID = 2})
+        change.AddSubscriptionItems.Add(New cAddSubscriptionItemsAction With {.SubItemTypeID = 101})
+        order.OrderActionList.AddItem(change)
+        order.OrderActionList.AddItem(New cSendEmailAction With {.ToAddress = "jane.doe@example.com", .FromAddress = "orders@example.com", .Subject = "Order", .Body = "Thanks"})
+        Dim cancel As New cCancelTrialAction With {.SelectedReason = "No time"}
+        cancel.StopTrialAction.TrialID = 34
+        order.OrderActionList.AddItem(cancel)
+        Dim written As String = order.OrderActionList.BuildOrderXML
+
+        Dim read As New cOrderActionCollection
+        read.Init(written)
+        Assert.Equal(written, read.BuildOrderXML)
+        Dim rebuilt = New cOrderBuilder().BuildOrderFromActions(customer, read, catalog, 7, 0D)
+        Assert.Equal(201, CType(rebuilt.OrderActionList.GetActionOfType(GetType(cConvertPluginTrialAction)), cConvertPluginTrialAction).AddPluginAction.SubItemTypeID)
+        Assert.Equal("No time", CType(rebuilt.OrderActionList.GetActionOfType(GetType(cCancelTrialAction)), cCancelTrialAction).SelectedReason)
+    End Sub
+
     ' E2: tax is added as a sales tax item and as a billing item of the built actions.
     <Fact>
     Public Sub TaxAddedAfterActionsReachesTheBillingItems()
@@ -54,6 +83,27 @@ Public Class OrderTests
         Assert.Equal(10, CType(actions.GetActionOfType(GetType(cAddShipmentPackageAction)), cAddShipmentPackageAction).PackageTypeID)
         Assert.NotNull(actions.GetActionOfType(GetType(cAddCustomerShipment)))
         Assert.Equal(CInt(cQueuePrintAction.enumLetter.Shipping_Label), CType(actions.GetActionOfType(GetType(cQueuePrintAction)), cQueuePrintAction).LetterID)
+    End Sub
+
+    ' E11: two packages on one shipment are two package rows, and the order rebuilt from its
+    ' actions ships by the method of the catalog's rule.
+    <Fact>
+    Public Sub TwoPackagesShipByTheCatalogRule()
+        Dim catalog = TestData.Catalog()
+        Dim order = TestData.Order(catalog, "201:4", "201:4")
+        For Each item In order.OrderItems
+            item.ShippingPackage = item.SelectedChoice.ShippingPackage
+        Next
+        order.BuildMyShippingPackages()
+        Assert.Equal(2, order.OrderInfoData.ShippingPackage.Count)
+
+        order.BuildActions()
+        Dim actions As New cOrderActionCollection
+        actions.Init(order.OrderActionList.BuildOrderXML)
+        Dim rebuilt = New cOrderBuilder().BuildOrderFromActions(TestData.Customer(), actions, catalog, 7, 0D)
+        rebuilt.BuildMyShippingPackages()
+        Assert.Equal(2, rebuilt.OrderInfoData.ShippingPackage.Count)
+        Assert.Equal(2, rebuilt.CustomerShipment.ShippingMethodID)
     End Sub
 
     ' The order's totals: discounts count against the total whatever their sign, and a
@@ -114,6 +164,28 @@ Public Class OrderTests
         BuildOrderRules.GetDealsToApply(order, customer, New GISData.GlobalRegionsDataTable, catalog, Nothing)
         Assert.Equal({101, 125, 201}, order.OrderItems.Select(Function(i) i.ProductTypeID).OrderBy(Function(i) i).ToArray())
         Assert.Equal(273.85, order.OrderTotal, 2)
+    End Sub
+
+    ' E2: an Elite customer gets the catalog's Elite discount on an item whose payment frequency
+    ' the discount row allows.
+    <Fact>
+    Public Sub EliteDealDiscountsEligibleItems()
+        Dim catalog = TestData.Catalog()
+        catalog.ReadXml(New IO.StringReader("<CustCatalog xmlns='http://tempuri.org/CustCatalog.xsd'>" &
+            "<ProductTypes><ProductTypeID>586</ProductTypeID><ProductType>Elite Discount</ProductType><SubItemClassID>12</SubItemClassID><CategoryID>12</CategoryID><Subscribable>false</Subscribable><AvailableToCustomer>false</AvailableToCustomer></ProductTypes>" &
+            "<ProductFrequencyPrices><SubItemPriceID>5861</SubItemPriceID><ProductTypeID>586</ProductTypeID><PaymentFrequencyID>4</PaymentFrequencyID><price>0</price><CurrencyID>1</CurrencyID><AvailableNewPurchase>true</AvailableNewPurchase><AvailableRenewal>false</AvailableRenewal><AvailableChange>false</AvailableChange><USDEquiv>0</USDEquiv><PricingGroupId>0</PricingGroupId></ProductFrequencyPrices>" &
+            "<Elite_CurrentDiscounts><EliteDiscountTypeID>1</EliteDiscountTypeID><ProductTypeID>201</ProductTypeID><Discount>25</Discount><DiscountTypeID>2</DiscountTypeID><CurrencyID>1</CurrencyID><EligiblePayFreq>0</EligiblePayFreq></Elite_CurrentDiscounts>" &
+            "<Elite_CurrentDiscounts><EliteDiscountTypeID>2</EliteDiscountTypeID><ProductTypeID>101</ProductTypeID><Discount>100</Discount><DiscountTypeID>1</DiscountTypeID><CurrencyID>1</CurrencyID><EligiblePayFreq>2</EligiblePayFreq></Elite_CurrentDiscounts></CustCatalog>"))
+        Dim customer = TestData.Customer()
+        customer.CustomerTypeID = EntCustomerType.Premier
+        customer.EventHistory = New EventHistory
+        customer.BillingHistory = New BillingHistory
+        Dim order = TestData.Order(catalog, "201:4", "101:1")
+
+        BuildOrderRules.CheckEliteDeal(order, customer, catalog, Nothing)
+
+        Assert.Equal({49.75D}, order.OrderItems.Where(Function(i) i.ProductTypeID = 586).Select(Function(i) i.ListPrice).ToArray())
+        Assert.Equal(199.2, order.OrderTotal, 2)
     End Sub
 
     ' Tax on an order without actions yet is kept as an item; a zero rate adds nothing.
