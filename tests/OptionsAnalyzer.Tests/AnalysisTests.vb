@@ -4,7 +4,7 @@ Imports PelriRel.ProGraphics.OptionsAnalyzer.Client
 Imports PelriRel.ProGraphics.OptionsAnalyzer.Probability
 Imports Xunit
 
-''' <summary>A trade analysed by price and by date, its probability bands and its reports.</summary>
+''' <summary>A trade analysed by price and by date, and its probability bands.</summary>
 <Collection("Options Analyzer shared state")>
 Public Class AnalysisTests
 
@@ -102,20 +102,6 @@ Public Class AnalysisTests
         Assert.Equal(1D, Math.Round(deviations.GetStdDevFromPercentage(0.6827D), 2))
         Assert.Equal(3D, Math.Round(deviations.GetStdDevFromPercentage(0.9973D), 2))
         Assert.Throws(Of ArgumentOutOfRangeException)(Function() deviations.GetStdDevFromPercentage(1D))
-    End Sub
-
-    <Fact>
-    Public Sub TheReportPagesShowTheAnalysis()
-        Dim plays = LongCall()
-        Dim functions As New clsOptionsFunctions
-        Dim page = functions.BuildPLHTMLPage(_expiration, functions.GetAnalysisReportData(45D, 55D, 5D, _expiration, plays), plays, 55D)
-        Assert.Contains("<tr style=""font-weight:bold""><td>$55.00</td><td style=""color:green"">$200</td>", page)
-        Assert.Contains("<td style=""color:red"">($300)</td>", page.Replace("-$300", "($300)"))
-        Assert.Contains(System.Net.WebUtility.HtmlEncode(plays.OptionLegs(0).TradeName), page)
-
-        Dim simulation = functions.BuildAnalysisPage(New AnalysisByDateCalculator().GetAnalysisByDateData("ABC", _tradeDate, _expiration, frmReportOptions.OA_TimeFrequency.Monthly, plays), plays)
-        Assert.Contains("<th>P/L</th>", simulation)
-        Assert.Contains("<td>12/21/2024</td>", simulation)
     End Sub
 
 End Class

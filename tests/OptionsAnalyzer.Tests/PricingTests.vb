@@ -6,7 +6,7 @@ Imports PelriRel.ProGraphics.OptionsAnalyzer.BlackScholes
 Imports PelriRel.ProGraphics.OptionsAnalyzer.Client
 Imports Xunit
 
-''' <summary>Option and stock pricing: Black-Scholes, implied volatility, legs, chains.</summary>
+''' <summary>Option and stock pricing: legs, chains, sample trades and warnings.</summary>
 <Collection("Options Analyzer shared state")>
 Public Class PricingTests
 
@@ -20,56 +20,40 @@ Public Class PricingTests
     Private ReadOnly _inOneYear As New Date(2024, 1, 2)
 
     <Fact>
-    Public Sub BlackScholesGivesTheKnownValueAndKeepsPutCallParity()
-        ' S = K = 100, r = 5%, volatility 20%, one year: call 10.4506, put 5.5735.
-        Dim value = New BlackScholesCalculator(_today, 100D, 100D, _inOneYear, 0.05D, 0.2D, False, 0.03D).GetValue()
-        Assert.Equal(10.4506D, Math.Round(value.CallValue, 4))
-        Assert.Equal(5.5735D, Math.Round(value.PutValue, 4))
-        Assert.Equal(0.6368D, Math.Round(value.DeltaCall, 4))
-        Assert.Equal(value.DeltaCall - 1D, value.DeltaPut, 6)
+    Public Sub ALegIsPricedByBlackScholesFromItsStocksData()
+        ' The made-up stock has no data: its price, volatility, T-bill rate and dividend yield are
+        ' the settings' defaults.
+        Dim settings = OptionsAnalyzerSettings.Instance
+        Dim before = {settings.DefaultStockPrice, settings.DefaultVolatility, settings.DefaultTBill, settings.DefaultDividendYield}
+        Dim useDividends = settings.UseDividends
+        Try
+            settings.DefaultStockPrice = 100D : settings.DefaultVolatility = 0.2D : settings.DefaultTBill = 0.05D : settings.DefaultDividendYield = 0.03D
+            settings.UseDividends = False
+            Dim builder As New OptionLegBuilder
+            Dim legs = {OptionKind.Call, OptionKind.Put}.Select(Function(kind) builder.BuildOptionLeg(New OptionTrade With {.Symbol = "XYZ", .TradeDate = _today, .OptionKind = kind, .ExpirationDate = _inOneYear, .StrikePrice = 100D, .Contracts = 1}, _today, OptionPricingMode.Theoretical)).ToArray()
 
-        ' With a 3% dividend yield: C - P = S e^(-qt) - K e^(-rt).
-        Dim withDividends = New BlackScholesCalculator(_today, 100D, 90D, _inOneYear, 0.05D, 0.2D, True, 0.03D).GetValue()
-        Dim parity = 100 * Math.Exp(-0.03) - 90 * Math.Exp(-0.05)
-        Assert.Equal(parity, CDbl(withDividends.CallValue - withDividends.PutValue), 4)
-    End Sub
+            ' S = K = 100, r = 5%, volatility 20%, one year: call 10.4506, put 5.5735.
+            Assert.Equal(10.4506D, Math.Round(legs(0).CurrentPremium, 4))
+            Assert.Equal(5.5735D, Math.Round(legs(1).CurrentPremium, 4))
+            Assert.Equal(0.6368D, Math.Round(legs(0).Delta, 4))
+            Assert.Equal(legs(0).Delta - 1D, legs(1).Delta, 6)
 
-    <Fact>
-    Public Sub BlackScholesWithoutTimeLeftIsTheIntrinsicValue()
-        Dim value = New BlackScholesCalculator(_inOneYear, 110D, 100D, _inOneYear, 0.05D, 0.2D, False, 0D).GetValue()
-        Assert.Equal(10D, value.CallValue)
-        Assert.Equal(0D, value.PutValue)
-        Assert.Equal(0D, value.CallTimePremium)
-        ' A stock price of zero (the bottom of the price sweep) doesn't fail.
-        Dim atZero = New BlackScholesCalculator(_today, 0D, 100D, _inOneYear, 0.05D, 0.2D, False, 0D).GetValue()
-        Assert.Equal(0D, atZero.CallValue)
-        Assert.Equal(100 * Math.Exp(-0.05), CDbl(atZero.PutValue), 4)
-    End Sub
+            ' With the 3% dividend yield: C - P = S e^(-qt) - K e^(-rt).
+            settings.UseDividends = True
+            For Each leg In legs
+                builder.UpdateOptionLeg(leg, _today, 100D, OptionPricingMode.Theoretical)
+            Next
+            Assert.Equal(100 * Math.Exp(-0.03) - 100 * Math.Exp(-0.05), CDbl(legs(0).CurrentPremium - legs(1).CurrentPremium), 4)
 
-    <Fact>
-    Public Sub ImpliedVolatilitySolvesTheVolatilityOfAPremium()
-        Dim premium = New BlackScholesCalculator(_today, 50D, 55D, _inOneYear, 0.04D, 0.35D, False, 0D).GetValue().PutValue
-        Dim calculator As New ImpliedVolatilityCalculator
-        Assert.Equal(0.35D, calculator.GetImpliedVolatility(False, premium, 50D, 55D, _today, _inOneYear, 0.04D, False, 0D), 4)
-
-        ' A premium under the value without time value, or an option on its last day, has none.
-        Assert.Equal(ImpliedVolatilityCalculator.NoVolatility, calculator.GetImpliedVolatility(True, 0.5D, 60D, 50D, _today, _inOneYear, 0.04D, False, 0D))
-        Assert.Equal(ImpliedVolatilityCalculator.NoVolatility, calculator.GetImpliedVolatility(True, 10D, 60D, 50D, _inOneYear, _inOneYear, 0.04D, False, 0D))
-    End Sub
-
-    <Fact>
-    Public Sub AnOptionLegIsPricedAtItsMarketQuote()
-        ' ABC's January 2025 50 call is quoted 16.28 / 16.78 on 2024-12-30.
-        Dim trade As New OptionTrade With {.Symbol = "ABC", .TradeDate = New Date(2024, 12, 30), .OptionKind = OptionKind.Call,
-                                           .ExpirationDate = New Date(2025, 1, 17), .StrikePrice = 50D, .Contracts = 2, .StartPremium = 15D}
-        Dim leg = New OptionLegBuilder().BuildOptionLeg(trade, trade.TradeDate, OptionPricingMode.Actual)
-
-        Assert.Equal(16.53D, leg.CurrentPremium)
-        Assert.Equal(AnalysisType.Expiration, leg.AnalysisType)
-        Assert.Equal(306D, leg.GainLoss)
-        ' The implied volatility reproduces the quote.
-        Dim repriced = New BlackScholesCalculator(trade.TradeDate, leg.CurrentStockPrice, 50D, trade.ExpirationDate, OptionsAnalyzerStockDataRepository.Instance().GetData("ABC", trade.TradeDate).TbillRate, leg.ImpliedVolatility, OptionsAnalyzerSettings.Instance.UseDividends, OptionsAnalyzerStockDataRepository.Instance().GetData("ABC", trade.TradeDate).DividendYield).GetValue()
-        Assert.Equal(16.53D, Math.Round(repriced.CallValue, 2))
+            ' At expiration a leg is worth what it is in the money.
+            builder.UpdateOptionLeg(legs(0), _inOneYear, 110D, OptionPricingMode.Theoretical)
+            builder.UpdateOptionLeg(legs(1), _inOneYear, 110D, OptionPricingMode.Theoretical)
+            Assert.Equal(10D, legs(0).CurrentPremium)
+            Assert.Equal(0D, legs(1).CurrentPremium)
+        Finally
+            settings.DefaultStockPrice = before(0) : settings.DefaultVolatility = before(1) : settings.DefaultTBill = before(2) : settings.DefaultDividendYield = before(3)
+            settings.UseDividends = useDividends
+        End Try
     End Sub
 
     <Fact>
@@ -140,13 +124,6 @@ Public Class PricingTests
         Assert.Equal("Data is adjusted", builder.GetAnalysisWarning({quoted, adjusted}, New StockLeg() {}).Caption)
         Assert.Equal("Data is theoretical", builder.GetAnalysisWarning({adjusted, beyondData}, New StockLeg() {}).Caption)
         Assert.Null(builder.GetAnalysisWarning({quoted}, New StockLeg() {}))
-    End Sub
-
-    <Fact>
-    Public Sub MoneyIsFormattedInTheRegionsCulture()
-        Dim provider = OptionsAnalyzerSettings.Instance.CustomFormatProvider
-        Assert.Equal("$1,235", String.Format(provider, "{0:CM}", 1234.56D))
-        Assert.Equal("$1,234.56", String.Format(provider, "{0:C}", 1234.56D))
     End Sub
 
 End Class

@@ -4,9 +4,12 @@ Imports PelriRel
 Imports PelriRel.ProGraphics.OptionsAnalyzer.Client
 
 ''' <summary>
-''' The analyzer control in a window, started the way FrmMain starts it. Init reads the user and
-''' region from the program's command line, which a test run lacks, so the host sets those two and
-''' runs the rest of Init's steps. Message boxes and dialogs the analyzer opens are answered by
+''' The Options Analyzer started in the test process as modStart starts it: the update check, which
+''' reads the command line and loads the settings, then FrmMain, whose Load brings the analyzer up
+''' through Init. Init reads the command line from Environment.GetCommandLineArgs, so the host
+''' first gives the process the program's command line (Mono keeps it in its runtime): the built
+''' program's path in the tests' folder, where the build copies Samples.xml, the HTML pages and the
+''' servers' data, then the arguments. Message boxes and dialogs the program opens are answered by
 ''' Answer, and their texts kept in Messages.
 ''' </summary>
 Friend NotInheritable Class UiHost
@@ -19,38 +22,33 @@ Friend NotInheritable Class UiHost
     Public Answer As Action(Of Form)
     Private ReadOnly _dialogTimer As System.Windows.Forms.Timer
 
-    Public Sub New(Optional userId As Integer = 1)
-        OptionsAnalyzerSettings.Instance.LoadSettings()
-        Window = New Form With {.Width = 1100, .Height = 760}
-        Analyzer = New Global.PelriRel.ProGraphics.OptionsAnalyzer.Client.OptionsAnalyzer With {.Dock = DockStyle.Fill}
-        Window.Controls.Add(Analyzer)
+    <Runtime.InteropServices.DllImport("__Internal")>
+    Private Shared Function mono_runtime_set_main_args(argc As Integer, argv As String()) As Integer
+    End Function
+
+    ''' <summary>Starts the program for that customer of the stand-in servers, in the US region.</summary>
+    Public Sub New(Optional userId As Integer = 1001)
+        Me.New({"/Id=" & userId, "/RegionCode=1"})
+    End Sub
+
+    ''' <summary>Starts the program with these command-line arguments.</summary>
+    Public Sub New(arguments As String())
+        Dim commandLine = {IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PelriRel.ProGraphics.OptionsAnalyzer.Shell.exe")}.Concat(arguments).ToArray()
+        mono_runtime_set_main_args(commandLine.Length, commandLine)
         _dialogTimer = New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler _dialogTimer.Tick, AddressOf AnswerDialogs
         _dialogTimer.Start()
-        Window.Show()
 
-        SetField("_userId", userId)
-        OptionsAnalyzerSettings.Instance.SelectedRegion = RegionCode.US
-        Global.PelriRel.ProGraphics.ThreadRegionizer.SetLocalization(OptionsAnalyzerSettings.Instance.ProductRegionCulture, True)
-        Analyzer.panelPL.Width = 0
-        Call_("FillGraphTypeCombo")
-        Call_("FillTotalLabels")
-        ' GetSamplesFromXML reads the program's folder; a test run's program is the test host,
-        ' so the same files are read from the tests' folder.
-        Dim samples As New DataSet
-        samples.ReadXmlSchema(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SamplesSchema.xml"))
-        samples.ReadXml(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Samples.xml"))
-        SetField("_samples", samples)
-        Call_("ApplySamplesFilter", 0S)
-        Analyzer.cboSampleGroups.SelectedIndex = 0
-        Analyzer.dpCurrentDate.Value = CDate(Call_("GetLatestDate"))
-        Analyzer.ShowSampleTradesPage()
-        Call_("LoadSavedGridLayouts")
-        Call_("FillGridContractsDropdown")
-        Analyzer.SelectedTradeInformationControl.Initialize(CDate(Call_("GetLatestDate")))
-        SetField("_optionsAnalyzerPresenter", New OptionsAnalyzerPresenter(Analyzer))
-        Call_("ResetGridLayout", Analyzer.grdStock)
-        Call_("ResetGridLayout", Analyzer.grdOptions)
+        If New cCheckForUpdates().CheckProgramUpdates() Then Throw New InvalidOperationException("The program asked to be updated.")
+        ' Each start shows all the sample trades, whatever group an earlier test left chosen.
+        OptionsAnalyzerSettings.Instance.LastTradeGroupSelected = 0
+        Window = New Global.PelriRel.ProGraphics.OptionsAnalyzer.Shell.FrmMain
+        Analyzer = AllControls(Window).OfType(Of Global.PelriRel.ProGraphics.OptionsAnalyzer.Client.OptionsAnalyzer)().Single()
+        Try
+            Window.Show()
+        Catch ex As NullReferenceException When Window.IsDisposed
+            ' Mono's Show fails on a window that closed itself in its Load; Application.Run doesn't.
+        End Try
         Pump()
     End Sub
 

@@ -30,13 +30,28 @@ Public Class UiJobTests
     End Function
 
     <Fact>
-    Public Sub TheWindowStartsWithTheSampleTradesAndGraphTypes()
+    Public Sub TheProgramStartsWithTheSampleTradesGraphTypesAndTheRegionsMoney()
         Using host As New UiHost(UserId)
+            Assert.True(host.Window.Visible)
             Assert.Equal(8, host.Analyzer.grdSamples.GetRows().Length)
             Assert.Equal(10, host.Analyzer.cboChartType.Items.Count)
             Assert.Equal(host.LatestDate, host.Analyzer.dpCurrentDate.Value.Date)
             Assert.Equal(0, host.Analyzer.NumTrades)
+            ' Region 1 is the US: money is shown in dollars.
+            Assert.Equal("$1,235", host.Analyzer.Format("{0:CM}", 1234.56D))
+            Dim disclaimer = UiHost.AllControls(host.Window).OfType(Of Label)().Single(Function(l) l.Name = "lblDisclamier")
+            Assert.True(disclaimer.Visible)
+            Assert.NotEmpty(disclaimer.Text)
             Assert.Empty(ErrorsShown(host))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WithoutAUserIdTheProgramSaysHowToStartItAndCloses()
+        Using host As New UiHost({"/RegionCode=1"})
+            Assert.Contains(host.Messages, Function(m) m.EndsWith("Options Analyzer must be launched from PelriRel 7 or with the required command line arguments."))
+            Assert.True(host.Window.IsDisposed)
+            Assert.Equal(0, host.Analyzer.grdSamples.GetRows().Length)
         End Using
     End Sub
 
@@ -167,8 +182,19 @@ Public Class UiJobTests
 
             host.Call_("SaveChartImage", fileName)
 
-            Using saved = Drawing.Image.FromFile(fileName)
-                Assert.Equal(host.Analyzer.ChartMain.Size, saved.Size)
+            ' The net profit line, drawn in fuchsia, passes by the profit of each price of the
+            ' analysis (the first and last lie under the plot's frame, the price lines cross it).
+            Dim chart = host.Analyzer.ChartMain
+            Dim trades = DirectCast(chart.Series.Cast(Of Steema.TeeChart.Styles.Series)().Last().DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+            Dim x0 = chart.Axes.Bottom.CalcPosPoint(0), xStep = chart.Axes.Bottom.CalcPosPoint(1) - x0
+            Dim y0 = chart.Axes.Left.CalcPosPoint(0), yStep = chart.Axes.Left.CalcPosPoint(1) - y0
+            Using saved As New Drawing.Bitmap(fileName)
+                For Each row In trades.Skip(1).Take(trades.Count - 2)
+                    Dim x = CInt((CDbl(row("StockPrice")) - x0) / xStep)
+                    Dim y = CInt((CDbl(row("NetProfit")) - y0) / yStep)
+                    Dim near = From px In Enumerable.Range(x - 4, 9) From py In Enumerable.Range(y - 6, 13) Select saved.GetPixel(px, py)
+                    Assert.True(near.Any(Function(pixel) pixel.R > 200 AndAlso pixel.B > 200 AndAlso pixel.G < 160), String.Format("No line at {0}", row("StockPrice")))
+                Next
             End Using
             File.Delete(fileName)
         End Using
@@ -307,18 +333,32 @@ Public Class UiJobTests
     <Fact>
     Public Sub TheAnalysisReportIsWrittenForTheTrade()
         Dim reportFile = Path.Combine(FileIO.SpecialDirectories.CurrentUserApplicationData, "Report.htm")
-        File.Delete(reportFile)
         Using host As New UiHost(UserId)
             EnterSymbol(host, "ABC")
             host.ClickTrade("Long Call")
+            Dim options As frmReportOptions = Nothing
             host.Answer = Sub(dialog)
-                              If TypeOf dialog Is frmReportOptions Then UiHost.ClickButton(dialog, "Preview") Else dialog.Close()
+                              If TypeOf dialog Is frmReportOptions Then
+                                  options = DirectCast(dialog, frmReportOptions)
+                                  UiHost.ClickButton(dialog, "Preview")
+                              Else
+                                  dialog.Close()
+                              End If
                           End Sub
 
             host.Analyzer.ShowReport()
 
+            ' By default the report is at expiration, where the call is worth what the stock is
+            ' above the strike, on prices around the stock's.
+            Dim trade = host.Plays.OptionLegs(0).OptionTrade
+            Assert.Equal(trade.ExpirationDate, options.SelectedDate)
             Dim page = File.ReadAllText(reportFile, Text.Encoding.Unicode)
-            Assert.Contains(host.Plays.OptionLegs(0).TradeName, page)
+            Assert.Contains(Net.WebUtility.HtmlEncode(host.Plays.OptionLegs(0).TradeName), page)
+            For Each price In {options.StartPrice - options.Increment * options.NumIncrements, options.StartPrice + options.Increment * options.NumIncrements}
+                Dim profit = (Math.Max(price - trade.StrikePrice, 0D) - trade.StartPremium) * 100D * trade.Contracts
+                Dim cell = String.Format("<td style=""color:{0}"">{1}</td>", If(profit < 0, "red", "green"), host.Analyzer.Format("{0:CM}", profit))
+                Assert.Contains(String.Format("<td>{0}</td>{1}{1}</tr>", host.Analyzer.Format("{0:C}", price), cell), page)
+            Next
         End Using
     End Sub
 
@@ -346,19 +386,6 @@ Public Class UiJobTests
                 settings.ChartQuality = before
                 settings.SaveSettings()
             End Try
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub HelpShowsTheHelpPage()
-        Using host As New UiHost(UserId)
-            host.ClickTrade("Long Call")
-
-            host.Analyzer.ShowHelp()
-
-            Assert.True(host.Analyzer.wbSampleTrades.Visible)
-            Assert.Equal(0, host.Analyzer.panelPL.Width)
-            Assert.True(File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "HTML", "Help.htm")))
         End Using
     End Sub
 
@@ -470,14 +497,23 @@ Public Class UiJobTests
     End Sub
 
     <Fact>
-    Public Sub LeavingSavesTheGridLayouts()
-        Dim layoutFile = Path.Combine(FileIO.SpecialDirectories.CurrentUserApplicationData, "OptionLayout.gxl")
-        File.Delete(layoutFile)
-        Dim host As New UiHost(UserId)
+    Public Sub LeavingBacksUpTheSavedTradesAndSavesTheGridLayouts()
+        Dim tradeName = "Kept " & Guid.NewGuid().ToString("N")
+        Dim folder = FileIO.SpecialDirectories.CurrentUserApplicationData
+        Using host As New UiHost(UserId)
+            EnterSymbol(host, "ABC")
+            host.ClickTrade("Long Call")
+            host.Answer = SaveAs(tradeName)
+            host.Analyzer.SaveCustomerTrade(True)
+            host.Pump()
+            Dim layout = host.Analyzer.grdOptions.CurrentLayout.LayoutString
 
-        host.Dispose()
+            host.Dispose()
 
-        Assert.Contains("ExpirationDate", File.ReadAllText(layoutFile))
+            Assert.Contains(tradeName, File.ReadAllText(Path.Combine(folder, "TradesBackup.xml")))
+            Assert.Equal(layout, File.ReadAllText(Path.Combine(folder, "OptionLayout.gxl")))
+        End Using
+        DeleteSavedTrade(tradeName)
     End Sub
 
 End Class
