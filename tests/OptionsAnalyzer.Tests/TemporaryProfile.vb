@@ -4,7 +4,8 @@ Imports Xunit
 ''' The user's folders the program writes (settings, grid layouts, reports, backups and the trade
 ''' server's saved trades), moved to a temporary folder for the tests and removed afterwards. Mono
 ''' finds the application data folder through XDG_CONFIG_HOME and the settings' folder through
-''' XDG_DATA_HOME.
+''' XDG_DATA_HOME. Its registry, where FrmMain keeps the window's size, follows HOME as the process
+''' started, which .ci/run sets.
 ''' </summary>
 Public NotInheritable Class TemporaryProfile
     Implements IDisposable
