@@ -81,18 +81,14 @@ Public Class OptionLegBuilder
         End If
 
         optionLeg.Lambda = bsValue.Lambda
-        optionLeg.Theta = theta
 
-        ' Only delta changes sign for a short position, so a delta of 0.6 becomes -0.6. Theta,
-        ' rho, gamma and vega keep their long-position values.
-        If optionLeg.OptionTrade.IsShort Then
-            optionLeg.Delta = delta * -1D
-        Else
-            optionLeg.Delta = delta
-        End If
-
-        optionLeg.Rho = rho
-        optionLeg.Gamma = bsValue.Gamma
+        ' A short position has the sensitivities of the long one with the sign changed, so a
+        ' delta of 0.6 becomes -0.6.
+        Dim sign As Decimal = If(optionLeg.OptionTrade.IsShort, -1D, 1D)
+        optionLeg.Theta = theta * sign
+        optionLeg.Delta = delta * sign
+        optionLeg.Rho = rho * sign
+        optionLeg.Gamma = bsValue.Gamma * sign
         optionLeg.TimePremium = timePremium
 
         ' The second run uses historical volatility. CurrentDate was set to AnalysisDate
@@ -113,7 +109,7 @@ Public Class OptionLegBuilder
 
         optionLeg.AnalysisType = pricingInfo.AnalysisType
         ' Vega comes from the historical-volatility run, not the analysis-volatility run.
-        optionLeg.Vega = bsValueHistorical.Vega
+        optionLeg.Vega = bsValueHistorical.Vega * sign
 
         optionLeg.BidPrice = pricingInfo.BidPrice
         optionLeg.AskPrice = pricingInfo.AskPrice

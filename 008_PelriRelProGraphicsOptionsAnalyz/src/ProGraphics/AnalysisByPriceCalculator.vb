@@ -44,9 +44,9 @@ Public NotInheritable Class AnalysisByPriceCalculator
     End Function
 
     ''' <summary>
-    ''' The highest profit and the lowest profit (the loss, negative) at analysisDate between
-    ''' minPrice and maxPrice; the strikes and the current price inside the range are always
-    ''' among the prices tried.
+    ''' The highest profit and the lowest profit (the loss, negative) at analysisDate between a
+    ''' stock price of 0 and maxPrice; the prices from minPrice up, 0, the strikes and the current
+    ''' price are tried.
     ''' </summary>
     Public Shared Function GetMaxGainLoss(analysisDate As Date, optionPlays As clsOptionPlays, calculationType As CalculationType, currentPrice As Decimal, minPrice As Decimal, maxPrice As Decimal) As clsOptionsFunctions.MaxGainLoss
         Dim prices As New List(Of Decimal)
@@ -54,10 +54,11 @@ Public NotInheritable Class AnalysisByPriceCalculator
         For i As Integer = 0 To _maxGainLossSteps
             prices.Add(minPrice + stepSize * i)
         Next
+        prices.Add(0)
         prices.Add(currentPrice)
         prices.AddRange(From leg In optionPlays.OptionLegs Select leg.OptionTrade.StrikePrice)
 
-        Dim profits = (From p In prices.Distinct() Where p >= minPrice AndAlso p <= maxPrice Select GetNetProfit(analysisDate, p, optionPlays)).ToList()
+        Dim profits = (From p In prices.Distinct() Where p <= maxPrice Select GetNetProfit(analysisDate, p, optionPlays)).ToList()
         Dim result As New clsOptionsFunctions.MaxGainLoss
         result.CalcType = calculationType
         result.MaxGain = profits.Max()
