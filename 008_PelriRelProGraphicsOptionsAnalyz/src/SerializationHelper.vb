@@ -44,9 +44,9 @@ Public Class ManualImpliedVolatilityParameterCache
     End Sub
 
     Public Function GetManualImpliedVolatilityParameterIfThere(tradeDate As Date, optionLeg As Options.OptionLeg) As ManualImpliedVolatilityParameter Implements IManualImpliedVolatilityParameterCache.GetManualImpliedVolatilityParameterIfThere
-        ' Legs match by reference, so an equal but separate OptionLeg object finds nothing. Dates
+        ' Legs match by their trade, so a leg built anew for the same trade finds the entry. Dates
         ' must match exactly, including the time part.
-        Return _manualImpliedVolatilities.Where(Function(x) x.OptionLeg Is optionLeg AndAlso x.TradingDate = tradeDate).FirstOrDefault()
+        Return _manualImpliedVolatilities.Where(Function(x) x.OptionLeg.OptionTrade Is optionLeg.OptionTrade AndAlso x.TradingDate = tradeDate).FirstOrDefault()
     End Function
 
 

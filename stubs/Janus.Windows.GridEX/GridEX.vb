@@ -504,12 +504,18 @@ Public Class GridEX
         _customEditor.Visible = True
         _customEditor.BringToFront()
         AddHandler _customEditor.Leave, AddressOf CustomEditor_Leave
+        AddHandler _customEditor.PreviewKeyDown, AddressOf CustomEditor_PreviewKeyDown
         AddHandler _customEditor.KeyDown, AddressOf CustomEditor_KeyDown
         _customEditor.Focus()
     End Sub
 
     Private Sub CustomEditor_Leave(sender As Object, e As EventArgs)
         EndCustomEditor(True)
+    End Sub
+
+    ''' <summary>Enter and Escape go to the editor; the grid would take them to move to the next row.</summary>
+    Private Sub CustomEditor_PreviewKeyDown(sender As Object, e As PreviewKeyDownEventArgs)
+        If e.KeyCode = Keys.Enter OrElse e.KeyCode = Keys.Escape Then e.IsInputKey = True
     End Sub
 
     Private Sub CustomEditor_KeyDown(sender As Object, e As KeyEventArgs)
@@ -523,6 +529,7 @@ Public Class GridEX
         If editor Is Nothing Then Return
         _customEditor = Nothing
         RemoveHandler editor.Leave, AddressOf CustomEditor_Leave
+        RemoveHandler editor.PreviewKeyDown, AddressOf CustomEditor_PreviewKeyDown
         RemoveHandler editor.KeyDown, AddressOf CustomEditor_KeyDown
         Dim column = ColumnAt(_customEditCell.ColumnIndex)
         editor.Visible = False

@@ -44,9 +44,9 @@ Public Class ActualPricingParameterFactory
             analysisVolatility = _impliedVolatilityCalculator.GetImpliedVolatility(optionLeg.OptionTrade.OptionKind = Options.OptionKind.Call, manualImpliedVolatility.OptionPremium, manualImpliedVolatility.StockPrice, optionLeg.OptionTrade.StrikePrice, manualImpliedVolatility.TradingDate, optionLeg.OptionTrade.ExpirationDate, stockDataOnAnalysisDate.TbillRate, _settings.UseDividends, stockDataOnAnalysisDate.DividendYield)
         Else
             ' Past the last available data there is no market price on the analysis date, so
-            ' volatility is implied as of the stock's last traded date.
+            ' volatility is implied from the option as priced on the stock's last traded date.
             Dim analysisVolatilityDate = (If(currentAnalysisType = AnalysisType.Hypothetical, stockDataOnAnalysisDate.LastDateTraded, analysisDate))
-            analysisVolatility = _impliedVolatilityCalculator.GetImpliedVolatility(analysisVolatilityDate, optionItem, stockDataOnAnalysisDate, _settings.UseDividends)
+            analysisVolatility = _impliedVolatilityCalculator.GetImpliedVolatility(analysisVolatilityDate, _stockOptionRepository.GetStockOption(optionLeg.OptionTrade, analysisVolatilityDate), stockDataOnAnalysisDate, _settings.UseDividends)
         End If
         result.AnalysisDate = analysisDate
         result.AnalysisStockPrice = analysisStockPrice
@@ -60,9 +60,10 @@ Public Class ActualPricingParameterFactory
         ' Attuned.
         If Not result.AnalysisType = AnalysisType.Hypothetical Then
             ' The market premium is forced only when the analysis price equals that day's actual
-            ' stock price and the date is not expiration. A user-changed stock price leaves
-            ' OptionPremium at zero unless the Storm branch below sets it.
-            If analysisStockPrice = stockDataOnAnalysisDate.StockPrice AndAlso Not analysisDate = optionLeg.OptionTrade.ExpirationDate Then
+            ' stock price, the date is not expiration and the user entered no premium. A
+            ' user-changed stock price leaves OptionPremium at zero unless the Storm branch below
+            ' sets it.
+            If analysisStockPrice = stockDataOnAnalysisDate.StockPrice AndAlso Not analysisDate = optionLeg.OptionTrade.ExpirationDate AndAlso manualImpliedVolatility Is Nothing Then
                 result.OptionPremium = optionItem.GetAdjustedOptionPrice(stockDataOnAnalysisDate.StockPrice)
                 result.UnadjustedOptionPremium = optionItem.OptionPrice
                 result.ForceOptionPremium = True
