@@ -352,7 +352,8 @@ Partial Public Class OptionsAnalyzer
          AddChartLines(analysisData, "Trades", "NetProfit", "StockPrice", True, False)
          clPrice.Pen.Visible = True
          ' The low and high lines are placed only while hidden, so positions the user dragged
-         ' survive a redraw. A price of 100 gives 95 and 105.
+         ' survive a redraw, and shown only with "Show probability" ticked. A price of 100 gives
+         ' 95 and 105.
          If clLowPrice.Pen.Visible = False Then
             With clLowPrice
 
@@ -364,7 +365,7 @@ Partial Public Class OptionsAnalyzer
                   .Value = _currentTradeInformation.StockPrice * 0.95@
                End If
 
-               .Pen.Visible = True
+               .Pen.Visible = chkShowProb.Checked
             End With
             With clHighPrice
 
@@ -374,7 +375,7 @@ Partial Public Class OptionsAnalyzer
                   .Value = _currentTradeInformation.StockPrice * 1.05@
                End If
 
-               .Pen.Visible = True
+               .Pen.Visible = chkShowProb.Checked
             End With
          End If
          ' Probability is read from the lines' current values, whether just placed or dragged.

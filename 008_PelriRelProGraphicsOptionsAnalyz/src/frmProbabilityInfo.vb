@@ -22,11 +22,12 @@ Partial Public Class frmProbabilityInfo
 
     ''' <summary>
     ''' Each Value set below raises that control's ValueChanged, and so DataChanged, when the value
-    ''' differs. Values outside Minimum..Maximum throw. Low is set before high, so a low at or above
-    ''' old high + 0.5 is clamped first: old high 60, new 70–80 gives low 59.5.
+    ''' differs. Values outside Minimum..Maximum throw. A low at or above the old high waits for the
+    ''' new high, so it isn't clamped below the old one.
     ''' </summary>
     Public Sub ChangeDisplay(ByVal p_decLowPrice As Decimal, ByVal p_decHighPrice As Decimal, ByVal p_decVolatility As Decimal, ByVal p_strBetweenDisplay As String, ByVal p_strCaption As String, ByVal p_decLowerPercent As Decimal, ByVal p_decHighPercent As Decimal)
 
+        If p_decLowPrice >= updnHighPrice.Value Then updnHighPrice.Value = p_decHighPrice
         updnLowPrice.Value = p_decLowPrice
         updnHighPrice.Value = p_decHighPrice
         updnVol.Value = p_decVolatility
