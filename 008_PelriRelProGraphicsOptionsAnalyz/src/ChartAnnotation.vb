@@ -6,6 +6,4 @@ Public Class ChartAnnotation
     Public Property Caption As String
     Public Property IsBreakEven As Boolean
     Public Property PriceAtPoint As Decimal
-    ''' <summary>The position of the label on the price axis.</summary>
-    Public Property Point As Double
 End Class

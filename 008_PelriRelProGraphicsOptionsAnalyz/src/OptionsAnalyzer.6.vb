@@ -540,8 +540,10 @@ Partial Public Class OptionsAnalyzer
 
         analysisDataTable = analysisDataset.Tables("Trades")
         ' _breakEvens is indexed like the "Trades" rows. An entry has a value only where the
-        ' profit changes sign between this row and the one before, or is exactly zero.
+        ' profit changes sign between this row and the one before, or is exactly zero; each such
+        ' value is also labelled on the chart.
         ReDim _breakEvens(analysisDataTable.Rows.Count - 1)
+        _chartAnnotations.Clear()
         For i = 0 To analysisDataTable.Rows.Count - 1
             ' Row 0 compares against a profit of 0, so it can only record a break-even when its
             ' own profit is exactly zero.
@@ -568,6 +570,7 @@ Partial Public Class OptionsAnalyzer
                 interpolatedBreakeven = CDec(analysisDataTable.Rows(i)("StockPrice"))
             End If
             _breakEvens(i) = interpolatedBreakeven
+            If interpolatedBreakeven.HasValue Then _chartAnnotations.Add(New ChartAnnotation With {.Caption = Format("Break-even {0:C}", interpolatedBreakeven.Value), .IsBreakEven = True, .PriceAtPoint = interpolatedBreakeven.Value})
         Next i
     End Sub
 

@@ -126,6 +126,21 @@ Partial Public Class OptionsAnalyzer
         End If
     End Sub
 
+    Private Sub ChartMain_Paint(sender As Object, e As PaintEventArgs) Handles ChartMain.Paint
+        ' Each break-even of the P/L graph is labelled over its price, one line lower than the one
+        ' before, from the top of the chart; a click on the label moves the price there
+        ' (ChartMain_MouseUp).
+        If ChartMain.Series.Count = 0 OrElse _optionPlays.CurrentGraphType <> GraphType.ProfitLossGraph Then Return
+        Dim top = CInt(ChartMain.Axes.Left.CalcPosValue(ChartMain.Axes.Left.Maximum)) + 2
+        For Each annotation In _chartAnnotations
+            Dim size = e.Graphics.MeasureString(annotation.Caption, ChartMain.Font).ToSize()
+            annotation.Rectangle = New Rectangle(CInt(ChartMain.Axes.Bottom.CalcPosValue(annotation.PriceAtPoint)) - size.Width \ 2, top, size.Width, size.Height)
+            top += size.Height
+            e.Graphics.FillRectangle(Brushes.White, annotation.Rectangle)
+            e.Graphics.DrawString(annotation.Caption, ChartMain.Font, Brushes.Black, annotation.Rectangle.Location)
+        Next
+    End Sub
+
     Private Sub ChartMain_SizeChanged(sender As Object, e As EventArgs) Handles ChartMain.SizeChanged
         With wbSampleTrades
             ' The browser is kept exactly over the chart so help pages cover it.
@@ -531,7 +546,7 @@ Partial Public Class OptionsAnalyzer
                         If .Axes.Bottom.CalcPosPoint(e.X) < .Axes.Bottom.Maximum And .Axes.Bottom.CalcPosPoint(e.X) > .Axes.Bottom.Minimum Then
                             If Not ChartMain.Axes.Bottom.IsDateTime Then
                                 'Move Y Axis
-                                Dim annotation = _chartAnnotations.Where(Function(a) (a.Point <= .Axes.Bottom.CalcPosPoint(e.X))).Select(Function(a) a).FirstOrDefault()
+                                Dim annotation = _chartAnnotations.Where(Function(a) a.Rectangle.Contains(e.Location)).Select(Function(a) a).FirstOrDefault()
                                 If annotation IsNot Nothing Then
                                     updnPrice.Value = annotation.PriceAtPoint
                                 Else

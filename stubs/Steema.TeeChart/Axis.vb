@@ -91,7 +91,7 @@ Public Class Axis
     End Function
 
     ''' <summary>The pixel of an axis value in the last drawing.</summary>
-    Friend Function CalcPosValue(value As Double) As Single
+    Public Function CalcPosValue(value As Double) As Single
         Dim range = GetRange()
         Dim fraction = (value - range.Item1) / If(range.Item2 = range.Item1, 1, range.Item2 - range.Item1)
         If Not Horizontal Then fraction = 1 - fraction

@@ -72,9 +72,10 @@ Public Class TChart
 
 #Region "Drawing"
 
+    ''' <summary>Paint handlers draw over the chart.</summary>
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
-        MyBase.OnPaint(e)
         Draw(e.Graphics, ClientRectangle)
+        MyBase.OnPaint(e)
         If _zoomStart.HasValue Then
             Using pen As New Pen(Color.Gray) With {.DashStyle = DashStyle.Dash}
                 e.Graphics.DrawRectangle(pen, GetRectangle(_zoomStart.Value, _zoomEnd))
