@@ -57,11 +57,7 @@ Public Class UiJobTests
             Assert.Equal(1000D - paid, NetProfitAt(host, strike + 10D))
             Assert.Equal(-paid, NetProfitAt(host, strike - 10D))
             Assert.Contains("Max Profit: Unlimited", host.Analyzer.ChartMain.Header.Text)
-            ' The bounded extreme is worked out in the background and written into the header.
-            Dim waitUntil = Date.Now.AddSeconds(20)
-            Do While host.Analyzer.ChartMain.Header.Text.Contains("Calculating") AndAlso Date.Now < waitUntil
-                host.Pump(100)
-            Loop
+            WaitForTheHeader(host)
             Assert.Contains(String.Format("Max Loss: {0}", host.Analyzer.Format("{0:CM}", -paid)), host.Analyzer.ChartMain.Header.Text)
             Assert.True(saveAsOffered)
             Assert.Empty(ErrorsShown(host))
@@ -478,6 +474,133 @@ Public Class UiJobTests
         host.Dispose()
 
         Assert.Contains("ExpirationDate", File.ReadAllText(layoutFile))
+    End Sub
+
+    ''' <summary>Waits for the header's bounded extremes, worked out in the background.</summary>
+    Private Shared Sub WaitForTheHeader(host As UiHost)
+        Dim waitUntil = Date.Now.AddSeconds(20)
+        Do While host.Analyzer.ChartMain.Header.Text.Contains("Calculating") AndAlso Date.Now < waitUntil
+            host.Pump(100)
+        Loop
+    End Sub
+
+    <Fact>
+    Public Sub TheBreakEvenIsLabelledOnTheChartAndAClickOnTheLabelMovesThePriceThere()
+        Using host As New UiHost(UserId)
+            host.ClickTrade("Long Call")
+            host.Analyzer.btnExpireDate.PerformClick()
+            host.Analyzer.ChartMain.Refresh()
+            Dim trade = host.Plays.OptionLegs(0).OptionTrade
+            Dim breakEven = trade.StrikePrice + trade.StartPremium
+
+            Dim label = DirectCast(host.GetField("_chartAnnotations"), List(Of ChartAnnotation)).Single()
+            Assert.Equal(host.Analyzer.Format("Break-even {0:C}", breakEven), label.Caption)
+            Assert.InRange(host.Analyzer.ChartMain.Axes.Bottom.CalcPosValue(breakEven), label.Rectangle.Left, label.Rectangle.Right)
+
+            Dim center = label.Rectangle.Location + New Drawing.Size(label.Rectangle.Width \ 2, label.Rectangle.Height \ 2)
+            host.Call_("ChartMain_MouseUp", host.Analyzer.ChartMain, New MouseEventArgs(MouseButtons.Left, 1, center.X, center.Y, 0))
+            Assert.Equal(Math.Round(breakEven, 2), Math.Round(host.Analyzer.updnPrice.Value, 2))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ALongPutsMaximumProfitIsWhereTheStockFallsToNothing()
+        Using host As New UiHost(UserId)
+            host.ClickTrade("Long Put")
+            WaitForTheHeader(host)
+            host.Analyzer.btnExpireDate.PerformClick()
+            WaitForTheHeader(host)
+
+            Dim trade = host.Plays.OptionLegs(0).OptionTrade
+            Assert.Contains(String.Format("Max Profit: {0}", host.Analyzer.Format("{0:CM}", (trade.StrikePrice - trade.StartPremium) * trade.Shares)), host.Analyzer.ChartMain.Header.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AShortStrangleHasTheGreeksOfALongOneTurnedOver()
+        Using host As New UiHost(UserId)
+            EnterSymbol(host, "ABC")
+            host.ClickTrade("Short Strangle")
+            host.Analyzer.btnTradeDate.PerformClick()
+
+            Assert.True(host.Plays.OptionLegs.All(Function(l) l.OptionTrade.IsShort AndAlso l.Gamma < 0 AndAlso l.Theta > 0 AndAlso l.Vega < 0))
+            Assert.True(CDec(host.Analyzer.lblGammaValue.Text) < 0)
+            Assert.True(CDec(host.Analyzer.lblThetaValue.Text) > 0)
+            Assert.True(CDec(host.Analyzer.lblVegaValue.Text) < 0)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheDayAfterTheLastQuotesKeepsTheLastDaysVolatility()
+        Using host As New UiHost(UserId)
+            EnterSymbol(host, "ABC")
+            host.ClickTrade("Long Call")
+            host.Analyzer.btnTradeDate.PerformClick()
+            Dim lastDaysVolatility = host.Plays.OptionLegs(0).ImpliedVolatility
+
+            host.Call_("hsDates_Scroll", host.Analyzer.hsDates, New ScrollEventArgs(ScrollEventType.SmallIncrement, host.Analyzer.hsDates.Value + 1))
+
+            Assert.Equal(host.LatestDate.AddDays(1), host.Analyzer.dpCurrentDate.Value.Date)
+            Assert.Equal(lastDaysVolatility, host.Plays.OptionLegs(0).ImpliedVolatility)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Presses a key in a control as the message loop hands it on: the control and its parents
+    ''' may take it first, else it goes to the control.
+    ''' </summary>
+    Private Shared Sub PressKey(control As Control, key As Keys)
+        Dim keyDown = Message.Create(control.Handle, &H100, New IntPtr(key), IntPtr.Zero)
+        If control.PreProcessControlMessage(keyDown) = PreProcessControlState.MessageProcessed Then Return
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {keyDown})
+    End Sub
+
+    <Fact>
+    Public Sub APremiumTypedInTheMarketPricesDialogIsWhatTheChartShows()
+        Using host As New UiHost(UserId)
+            EnterSymbol(host, "ABC")
+            host.ClickTrade("Long Call")
+            host.Analyzer.btnTradeDate.PerformClick()
+            Dim typed = Math.Round(host.Plays.OptionLegs(0).CurrentPremium + 1D, 2)
+            Dim answered As Boolean
+            host.Answer = Sub(dialog)
+                              If answered Then Return
+                              answered = True
+                              Dim form = DirectCast(dialog, frmMarketData)
+                              Dim view = UiHost.AllControls(form.grdTrades).OfType(Of DataGridView)().First()
+                              view.CurrentCell = view.Rows(0).Cells("CurrentPrice")
+                              view.BeginEdit(False)
+                              form.txtPriceEdit.Text = typed.ToString()
+                              PressKey(form.txtPriceEdit, Keys.Enter)
+                              UiHost.ClickButton(form, "OK")
+                          End Sub
+
+            host.Call_("lblMarketData_LinkClicked", host.Analyzer.lblMarketData, New LinkLabelLinkClickedEventArgs(Nothing))
+
+            Assert.Equal(typed, Math.Round(host.Plays.OptionLegs(0).CurrentPremium, 2))
+            ' The chart's P/L at the price the premium was entered at is the trade's P/L.
+            Assert.Equal(host.Plays.TotalProfit, NetProfitAt(host, host.Analyzer.updnPrice.Value))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheProbabilityLinesStartEitherSideOfThePriceAndStayHiddenWhenUnticked()
+        Using host As New UiHost(UserId)
+            host.Analyzer.chkShowProb.Checked = True
+            EnterSymbol(host, "DEF")
+            host.ClickTrade("Long Call")
+
+            Dim price = host.CurrentTrade.StockPrice
+            Assert.Equal(Math.Round(price * 0.95D, 2), Math.Round(CDec(host.Analyzer.clLowPrice.Value), 2))
+            Assert.Equal(Math.Round(price * 1.05D, 2), Math.Round(CDec(host.Analyzer.clHighPrice.Value), 2))
+            Assert.True(host.Analyzer.clLowPrice.Pen.Visible)
+
+            host.Analyzer.chkShowProb.Checked = False
+            host.Call_("chkShowProb_Click", host.Analyzer.chkShowProb, EventArgs.Empty)
+            host.Analyzer.btnTradeDate.PerformClick()
+            Assert.False(host.Analyzer.clLowPrice.Pen.Visible)
+            Assert.False(host.Analyzer.clHighPrice.Pen.Visible)
+        End Using
     End Sub
 
 End Class
