@@ -74,8 +74,8 @@ Public Class cCheckForUpdates
 
                 hasRequiredVersion = productUpdateInformation.IsRequiredMinimumVersion
 
-                ' Below the required version the user may decline; at or above it the message and
-                ' update page are always shown.
+                ' An optional update may be declined; a required one always shows the message and the
+                ' update page.
                 If Not hasRequiredVersion Then
                     Dim result As MsgBoxResult = MsgBox(productUpdateInformation.Message, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Options Analyzer 7 Update")
                     If result = MsgBoxResult.Yes Then

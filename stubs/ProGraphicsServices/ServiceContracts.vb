@@ -22,16 +22,15 @@ Namespace ServiceContracts
             Dim currentVersion As New Version(product.@currentVersion)
             If version >= currentVersion Then Return Nothing
 
-            ' True when the running version still meets the required minimum (as the client reads
-            ' it: hasRequiredVersion); the message fits the client's question or notice.
+            ' True when the running version is below the required minimum, so the update is required.
             Dim minimumVersion As New Version(product.@requiredMinimumVersion)
             Dim info As New ProductUpdateInformation
-            info.IsRequiredMinimumVersion = version >= minimumVersion
+            info.IsRequiredMinimumVersion = version < minimumVersion
             info.UpdateUrl = product.@updateUrl
             If info.IsRequiredMinimumVersion Then
-                info.Message = String.Format("Version {0} is available (you have version {1}). The update page will now open.", currentVersion, version)
+                info.Message = String.Format("Version {0} is available (you have version {1}); version {2} or later is required. The update page will now open.", currentVersion, version, minimumVersion)
             Else
-                info.Message = String.Format("Version {0} is available (you have version {1}); version {2} or later is required. Would you like to update now?", currentVersion, version, minimumVersion)
+                info.Message = String.Format("Version {0} is available (you have version {1}). Would you like to update now?", currentVersion, version)
             End If
             Return info
         End Function
