@@ -249,7 +249,7 @@ Public Class frmReportOptions
     Private Sub btnCancel_Click(ByVal sender As System.Object, _
                                 ByVal e As System.EventArgs) Handles btnCancel.Click
         m_bCancelled = True
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub btnReport_Click(ByVal sender As System.Object, _
@@ -274,8 +274,9 @@ Public Class frmReportOptions
             m_dteToDate = dpTo.Value
         End If
 
-        ' The form is hidden rather than closed, so the caller can still read the properties.
-        Me.Hide()
+        ' Close ends the modal dialog without disposing it, so the caller can still read the
+        ' properties.
+        Me.Close()
 
     End Sub
 

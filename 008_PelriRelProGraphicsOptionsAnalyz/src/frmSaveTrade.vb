@@ -45,9 +45,9 @@ Public Class frmSaveTrade
         m_strTradeName = Trim(txtTradeName.Text)
         m_strDecription = Trim(txtDescription.Text)
         m_bCancelled = False
-        ' Hides rather than closes, so the caller can still read TradeName, Description and
-        ' Cancelled.
-        Me.Hide()
+        ' Close ends the modal dialog without disposing it, so the caller can still read
+        ' TradeName, Description and Cancelled.
+        Me.Close()
     End Sub
 
     ''' <summary>
@@ -55,7 +55,7 @@ Public Class frmSaveTrade
     ''' </summary>
     Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         m_bCancelled = True
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub txtTradeName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTradeName.TextChanged
