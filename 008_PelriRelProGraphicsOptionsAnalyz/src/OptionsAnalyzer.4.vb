@@ -135,13 +135,13 @@ Partial Public Class OptionsAnalyzer
                 SelectedTradeInformationControl.SetTrade(_currentTradeInformation)
                 ' Read back from the control after SetTrade so later steps use the trade as the
                 ' control holds it.
-                _currentTradeInformation = SelectedTradeInformationControl.GetSelectedTradeInformation(True)
+                _currentTradeInformation = CreateTradeInformationFromUserInput()
+                If _currentTradeInformation Is Nothing Then Return False
                 _optionPlays = New clsOptionPlays(_currentTradeInformation.OptionTrades, _currentTradeInformation.StockTrades, _currentTradeInformation.GetPricingMode)
-                If _currentTradeInformation.InitialTradeId.HasValue AndAlso _currentTradeInformation.InitialTradeId.Value > 0 Then
+                If _startupTradeInformation.InitialTradeId.HasValue AndAlso _startupTradeInformation.InitialTradeId.Value > 0 Then
                     SelectedTradeInformationControl.LockTrade()
                     AddTrade(_startupTradeInformation.InitialTradeId.Value, OptionsAnalyzer.en_SampleTradesType.Samples)
                 End If
-                CreateTradeInformationFromUserInput(True)
                 Return True
             End If
             Return False
