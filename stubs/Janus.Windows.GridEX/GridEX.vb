@@ -263,7 +263,8 @@ Public Class GridEX
         For Each column In RootTable.Columns
             Dim field = If(column.DataMember Is Nothing, Nothing, fields.Find(column.DataMember, True))
             Dim gridColumn As DataGridViewColumn
-            If column.ColumnType = ColumnType.PictureBox OrElse (field IsNot Nothing AndAlso (GetType(Image).IsAssignableFrom(field.PropertyType) OrElse field.PropertyType Is GetType(Byte()))) Then
+            ' A picture column bound to a field of text shows the text.
+            If (field Is Nothing AndAlso column.ColumnType = ColumnType.PictureBox) OrElse (field IsNot Nothing AndAlso (GetType(Image).IsAssignableFrom(field.PropertyType) OrElse field.PropertyType Is GetType(Byte()))) Then
                 gridColumn = New DataGridViewImageColumn() With {.ImageLayout = DataGridViewImageCellLayout.Zoom}
             Else
                 gridColumn = New DataGridViewTextBoxColumn()
@@ -427,7 +428,8 @@ Public Class GridEX
         _grid.CurrentCell = _grid.Rows(e.RowIndex).Cells(e.ColumnIndex)
         ' As in the grid stood in for, a click starts the edit of a custom or drop-down cell.
         If Not _grid.CurrentCell.ReadOnly AndAlso (column.EditType = EditType.Custom OrElse column.ValueList.Count > 0) Then _grid.BeginEdit(False)
-        If column.ColumnType = ColumnType.Link Then RaiseEvent LinkClicked(Me, New ColumnActionEventArgs(column))
+        ' A card's caption is clicked as a link is.
+        If column.ColumnType = ColumnType.Link OrElse (_view = View.CardView AndAlso column.CardCaption) Then RaiseEvent LinkClicked(Me, New ColumnActionEventArgs(column))
         If column.HasButton Then RaiseEvent ColumnButtonClick(Me, New ColumnActionEventArgs(column))
     End Sub
 
