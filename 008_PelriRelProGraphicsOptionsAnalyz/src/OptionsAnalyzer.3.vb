@@ -547,6 +547,8 @@ Partial Public Class OptionsAnalyzer
         lblDaysTilExpValue.Text = _optionPlays.DaysTilExpiration(dpCurrentDate.Value)
         ' Market prices can be entered on any day but the expiration.
         Enable_DisableToolbarButtons()
+        ' A date picked in the picker itself is analysed at once.
+        If ActiveControl Is dpCurrentDate Then DateChanged()
     End Sub
 
     Private Sub updnPrice_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles updnPrice.ValueChanged
