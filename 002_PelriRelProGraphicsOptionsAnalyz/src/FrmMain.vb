@@ -232,8 +232,8 @@ Public Class FrmMain
         With frmH
             Try
                 .LoadPage(p_sURL)
-                .LoadPosition()
                 .Show()
+                .LoadPosition()
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
             End Try
@@ -248,8 +248,8 @@ Public Class FrmMain
         With frmH
             Try
                 .LoadPage(p_sURL)
-                .LoadPosition()
                 .Show()
+                .LoadPosition()
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
             End Try
