@@ -73,6 +73,8 @@ Partial Public Class OptionsAnalyzer
             cboSampleGroups.SelectedIndex = CType(_optionsAnalyzerSettings.LastTradeGroupSelected, Integer)
             dpCurrentDate.Value = Me.GetLatestDate()
             ShowSampleTradesPage()
+            ResetGridLayout(grdStock)
+            ResetGridLayout(grdOptions)
             LoadSavedGridLayouts()
             FillGridContractsDropdown()
             Me.FillTotalMarginText(0)
@@ -88,8 +90,6 @@ Partial Public Class OptionsAnalyzer
 
             ' Initiate presenter
             _optionsAnalyzerPresenter = New OptionsAnalyzerPresenter(Me)
-            ResetGridLayout(grdStock)
-            ResetGridLayout(grdOptions)
         Catch ex As Exception
             HandleError(ex, True)
             Return False
