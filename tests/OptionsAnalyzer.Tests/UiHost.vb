@@ -45,12 +45,12 @@ Friend NotInheritable Class UiHost
         Analyzer.cboSampleGroups.SelectedIndex = 0
         Analyzer.dpCurrentDate.Value = CDate(Call_("GetLatestDate"))
         Analyzer.ShowSampleTradesPage()
+        Call_("ResetGridLayout", Analyzer.grdStock)
+        Call_("ResetGridLayout", Analyzer.grdOptions)
         Call_("LoadSavedGridLayouts")
         Call_("FillGridContractsDropdown")
         Analyzer.SelectedTradeInformationControl.Initialize(CDate(Call_("GetLatestDate")))
         SetField("_optionsAnalyzerPresenter", New OptionsAnalyzerPresenter(Analyzer))
-        Call_("ResetGridLayout", Analyzer.grdStock)
-        Call_("ResetGridLayout", Analyzer.grdOptions)
         Pump()
     End Sub
 

@@ -480,4 +480,91 @@ Public Class UiJobTests
         Assert.Contains("ExpirationDate", File.ReadAllText(layoutFile))
     End Sub
 
+    <Fact>
+    Public Sub TheWindowIsUsableAgainAfterSaveAsIsCancelledAndAfterAReportPreview()
+        Using host As New UiHost(UserId)
+            EnterSymbol(host, "ABC")
+            host.ClickTrade("Long Call")
+            host.Answer = Sub(dialog) UiHost.ClickButton(dialog, "Cancel")
+
+            host.Analyzer.SaveCustomerTrade(True)
+            Assert.True(host.Window.Enabled)
+
+            host.Answer = Sub(dialog)
+                              If TypeOf dialog Is frmReportOptions Then UiHost.ClickButton(dialog, "Preview") Else dialog.Close()
+                          End Sub
+            host.Analyzer.ShowReport()
+            Assert.True(host.Window.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ASavedTradeOpensFromAClickOnItsCardAndTheSampleCardsKeepTheirNames()
+        Dim tradeName = "Card " & Guid.NewGuid().ToString("N")
+        Using host As New UiHost(UserId)
+            host.ClickTrade("Long Put")
+            host.Answer = SaveAs(tradeName)
+            host.Analyzer.SaveCustomerTrade(True)
+            host.Analyzer.ClearTrades()
+            Dim view = UiHost.AllControls(host.Analyzer.grdSamples).OfType(Of DataGridView)().First()
+            Dim row = host.Analyzer.grdSamples.GetRows().First(Function(r) CStr(r.Cells("TradeName").Value) = tradeName).RowIndex
+
+            GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(view, {New DataGridViewCellEventArgs(view.Columns("TradeName").Index, row)})
+            host.Pump()
+
+            Assert.Equal(1, host.Analyzer.NumTrades)
+            Assert.Equal(OptionKind.Put, host.CurrentTrade.OptionTrades.Single().OptionTrade.OptionKind)
+            host.Analyzer.cboSampleGroups.SelectedIndex = 0
+            host.Pump()
+            Assert.Contains("Long Call", view.Rows.Cast(Of DataGridViewRow)().Select(Function(r) TryCast(r.Cells("TradeName").FormattedValue, String)))
+        End Using
+        DeleteSavedTrade(tradeName)
+    End Sub
+
+    <Fact>
+    Public Sub ALaunchTradeOnAnUnknownSymbolIsRefused()
+        Using host As New UiHost(UserId)
+            host.SetField("_startupTradeInformation", New TradeInformation("QZQZ", #10/1/2024#, 6, Nothing, Nothing))
+
+            host.Analyzer.CheckForInitialTrade()
+
+            Assert.Contains(host.Messages, Function(m) m.StartsWith("Symbol not found"))
+            Assert.Empty(ErrorsShown(host))
+            Assert.Equal(0, host.Analyzer.NumTrades)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ADatePickedInThePickerIsAnalysedAtOnce()
+        Using host As New UiHost(UserId)
+            EnterSymbol(host, "ABC")
+            host.ClickTrade("Long Call")
+            Dim picker = host.Analyzer.dpCurrentDate
+            Dim picked = picker.MinDate.Date.AddDays(1)
+            picker.Select()
+
+            picker.Value = picked
+            host.Pump()
+
+            Assert.Equal(picked, host.Plays.OptionLegs(0).CurrentDate.Date)
+            Assert.Equal(host.Analyzer.Format("{0:CM}", host.Plays.TotalProfit), host.Analyzer.lblPLValue.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GridLayoutsLeftOnExitAreThereOnTheNextStart()
+        Dim layoutFile = Path.Combine(FileIO.SpecialDirectories.CurrentUserApplicationData, "OptionLayout.gxl")
+        Try
+            Using host As New UiHost(UserId)
+                UiHost.AllControls(host.Analyzer.grdOptions).OfType(Of DataGridView)().First().Columns("TradeName").Width = 333
+            End Using
+
+            Using host As New UiHost(UserId)
+                Assert.Equal(333, host.Analyzer.grdOptions.RootTable.Columns("TradeName").Width)
+            End Using
+        Finally
+            File.Delete(layoutFile)
+        End Try
+    End Sub
+
 End Class
