@@ -2,6 +2,6 @@
 Public Class ProductUpdateInformation
     Public Property Message As String
     Public Property UpdateUrl As String
-    ''' <summary>True when the running version is still allowed to run.</summary>
+    ''' <summary>True when the update is required: the running version is below the required minimum.</summary>
     Public Property IsRequiredMinimumVersion As Boolean
 End Class
