@@ -719,7 +719,7 @@ Public Class UiJobTests
             End Using
 
             Using host As New UiHost(UserId)
-                Assert.Equal(333, host.Analyzer.grdOptions.RootTable.Columns("TradeName").Width)
+                Assert.Equal(333, UiHost.AllControls(host.Analyzer.grdOptions).OfType(Of DataGridView)().First().Columns("TradeName").Width)
             End Using
         Finally
             File.Delete(layoutFile)
