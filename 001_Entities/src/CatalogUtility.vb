@@ -195,7 +195,7 @@ Public Class CatalogUtility
             'this is an issue. We only select subscriptions here by frequencyID. Since we know we MUST be short term or 13 mo, default to short term
             iFreqID = 6
         End If
-        Dim strFilter As String = String.Format("PaymentFrequencyID={0} and MaskValue={1} and CurrencyID={2}", p_FreqID, p_ulselectionMask, p_CurrencyID)
+        Dim strFilter As String = String.Format("PaymentFrequencyID={0} and MaskValue={1} and CurrencyID={2}", iFreqID, p_ulselectionMask, p_CurrencyID)
 
         If p_Catalog.NewSubscriptionChoices.Select(strFilter) Is Nothing = False Then
             ' Unlike GetSubRowFromNewSubChoices, several matches are accepted and the first row
