@@ -17,6 +17,7 @@ Public Class GuaranteeViewModel
         _guaranteeId = guaranteeDTO.GuaranteeId
         _customerId = guaranteeDTO.CustomerId
         _regionCode = guaranteeDTO.RegionCode
+        _portfolioId = guaranteeDTO.PortfolioId
         Me.IsActive = guaranteeDTO.IsActive
         Me.AuthorizationDate = guaranteeDTO.AuthorizationDate
         ' The trading system and the portfolio id from the DTO are kept together in
@@ -49,7 +50,7 @@ Public Class GuaranteeViewModel
     End Property
 
     ''' <summary>
-    ''' The view model's own portfolio field is not set in the constructor; the DTO's portfolio id
+    ''' The view model's own portfolio field is set in the constructor from the DTO; the DTO's portfolio id
     ''' is reachable through SelectedSystem.PortfolioId.
     ''' </summary>
     Public ReadOnly Property PortfolioId As Integer
