@@ -214,12 +214,14 @@
 
     End Sub
     ''' <summary>
-    ''' Returns Nothing when there is no choice list or it is empty.
+    ''' Returns Nothing when there is no choice list, it is empty, or no choice is picked.
     ''' </summary>
     Public ReadOnly Property SelectedChoice() As cFrequencyChoice
         Get
             If m_FrequencyChoices Is Nothing OrElse m_FrequencyChoices.Count < 1 Then Return Nothing
-            Return Me.m_FrequencyChoices(SelectedChoiceID)
+            Dim iIndex As Integer = SelectedChoiceID
+            If iIndex < 0 Then Return Nothing
+            Return Me.m_FrequencyChoices(iIndex)
         End Get
     End Property
     Private _subItemPriceID As Integer
