@@ -38,9 +38,9 @@ Public Class OutOfProcBinaryViewer
         ' FileMode.Create overwrites an earlier copy with the same name.
         Dim FileNameNoExtension As String = Contact.ReferenceTableName & Contact.ReferenceID
         Dim FilePath As String = GetTempPath(String.Format("{0}.{1}", FileNameNoExtension, FileExtension))
-        Dim fs As New IO.FileStream(FilePath, IO.FileMode.Create)
-        fs.Write(Contact.ContactBytes, 0, Contact.ContactBytes.Length)
-        fs.Close()
+        Using fs As New IO.FileStream(FilePath, IO.FileMode.Create)
+            fs.Write(Contact.ContactBytes, 0, Contact.ContactBytes.Length)
+        End Using
         Return FilePath
     End Function
     Private Sub DisplayContact(ByRef FilePath As String)
