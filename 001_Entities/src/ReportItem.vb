@@ -74,9 +74,10 @@ Public Class ReportItem
                 Me.m_Parent = ""
             Else
                 ' Example: URL "/Enterprise Reports/Sales/Summary" with text "Summary" leaves
-                ' "Sales/", giving "Sales". Deeper folders lose their slashes and join into one
-                ' name.
-                Dim parentName As String = relativePath.Replace(p_text, "").Replace("/", "")
+                ' "Sales/", giving "Sales". Deeper paths give the folder directly above the
+                ' report.
+                Dim folderPath As String = relativePath.Substring(0, Math.Max(relativePath.LastIndexOf("/"), 0))
+                Dim parentName As String = folderPath.Substring(folderPath.LastIndexOf("/") + 1)
                 Me.m_Parent = parentName
             End If
 
