@@ -22,7 +22,7 @@ Public Class SubInfoDatasetAdapter
         .TrialStart = t.TrialStart,
         .TrialEnd = t.TrialEnd,
         .TrialStatusTypeID = t.TrialStatusTypeID,
-        .PaymentHistoryID = t.PaymentFrequencyID,
+        .PaymentHistoryID = t.PaymentHistoryID,
         .ModifiedBy = t.ModifiedBy,
         .ModifiedDate = CDate(t.ModifiedDate)
          }).ToList
