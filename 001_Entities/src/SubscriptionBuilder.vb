@@ -213,7 +213,7 @@ Public Class SubscriptionBuilder
                             ulMarketAccessMask = _catalog.MarketAccessMasks.Select(String.Format("MarketID={0} and AccessMethodID={1}", IntMarketID, IntAccessMethodID))(0)("MaskTotal")
                         End If
 
-                        If (ulMarketAccessMask And p_uMaskTotal) = ulMarketAccessMask Then
+                        If ulMarketAccessMask <> 0 AndAlso (ulMarketAccessMask And p_uMaskTotal) = ulMarketAccessMask Then
                             RowSub = GetBaseSubscriptionDataRow(ulMarketAccessMask, p_FReq)
                         End If
                     Next
@@ -271,7 +271,7 @@ Public Class SubscriptionBuilder
                             ulMarketAccessMask = _catalog.MarketAccessMasks.Select(String.Format("MarketID={0} and AccessMethodID={1}", IntMarketID, IntAccessMethodID))(0)("MaskTotal")
                         End If
 
-                        If (ulMarketAccessMask And p_uMaskTotal) = ulMarketAccessMask Then
+                        If ulMarketAccessMask <> 0 AndAlso (ulMarketAccessMask And p_uMaskTotal) = ulMarketAccessMask Then
                             RowSub = GetBaseSubscriptionDataRow(ulMarketAccessMask, p_FReq)
                         End If
 
