@@ -58,6 +58,7 @@ Public Class SubscriptionInfo
     Private _subscriptionItems As IList(Of SubscriptionItem) = New List(Of SubscriptionItem)()
 End Class
 
+<Serializable()>
 <DataContract()>
 Public Class SubscriptionItem
     Public Sub New(ByVal subscriptionItemId As Integer, ByVal subscriptionId As Integer, ByVal subItemTypeId As Integer, _
