@@ -102,7 +102,7 @@ Public Class cCancelSubscriptionAction
             Me.AddSubAction(basicBillingItem, sb, 3 + i)
         Next
         ' A reason of Nothing formats as an empty string, giving an empty SelectedReason element.
-        sb.Append(String.Format("<SelectedReason>{0}</SelectedReason>", Me.SelectedReason))
+        sb.Append(String.Format("<SelectedReason>{0}</SelectedReason>", System.Security.SecurityElement.Escape(Me.SelectedReason)))
         Return sb.ToString
     End Function
 
