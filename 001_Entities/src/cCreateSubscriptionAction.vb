@@ -277,6 +277,8 @@ Public Class cCreateSubscriptionAction
                     AccessStart = node.InnerText
                 Case "AccessEnd"
                     AccessEnd = node.InnerText
+                Case "MaskValue"
+                    MaskValue = node.InnerText
                 Case "CurrencyID"
                     CurrencyID = node.InnerText
                 Case Else
@@ -312,6 +314,7 @@ Public Class cCreateSubscriptionAction
         xtw.WriteElementString("ContinueService", CInt(ContinueService))
         xtw.WriteElementString("AccessStart", AccessStart)
         xtw.WriteElementString("AccessEnd", AccessEnd)
+        xtw.WriteElementString("MaskValue", MaskValue)
         ' Always written, so an unset currency goes out as 1. After it is read back, it is flagged
         ' as set.
         xtw.WriteElementString("CurrencyID", CurrencyID)
