@@ -248,9 +248,9 @@
                 Next
             End If
             If PackageID = -1 Then
-                If .GetChanges(DataRowState.Deleted) Is Nothing = False Then
-                    .GetChanges(DataRowState.Deleted).AcceptChanges()
-                End If
+                For i As Integer = .Rows.Count - 1 To 0 Step -1
+                    If .Rows(i).RowState = DataRowState.Deleted Then .Rows(i).AcceptChanges()
+                Next
             End If
             If m_ShippingItems.Count > 0 Then
                 For Each P_Item As cShippingPackage In m_ShippingItems
