@@ -169,7 +169,7 @@ Public Class cLetterFile
         newText = p_originalText
         For Each column As DataColumn In row.Table.Columns
             Dim toFind As String = String.Format("**{0}**", column.ColumnName)
-            Dim toInsert As String = row.Item(column.ColumnName)
+            Dim toInsert As String = If(row.IsNull(column), String.Empty, CStr(row.Item(column.ColumnName)))
             newText = newText.Replace(toFind, toInsert)
         Next
         Return newText
