@@ -71,14 +71,19 @@ Public Class cOrderAddressInfo
 #Region " Properties "
 
     ''' <summary>
-    ''' Reading this property adds a blank primary row to the table whenever no usable primary
-    ''' address exists.
+    ''' Reading this property adds a blank primary row to the table only when no primary row
+    ''' exists; an existing unusable primary row is returned as it is.
     ''' </summary>
     Public ReadOnly Property PrimaryAddress() As iAddress Implements iAddressInfo.PrimaryAddress
         Get
             Dim t As cOrderAddress = Me.GetAddressOfType(enAddressTypes.Primary)
             If t Is Nothing Then
-                t = Me.CreateNewAddress(enAddressTypes.Primary, True)
+                Dim rows() As DataRow = m_Addresses.Select("AddressTypeID=" & CInt(enAddressTypes.Primary))
+                If rows.Length > 0 Then
+                    t = New cOrderAddress(rows(0))
+                Else
+                    t = Me.CreateNewAddress(enAddressTypes.Primary, True)
+                End If
             End If
             Return t
         End Get
@@ -224,8 +229,10 @@ Public Class cOrderAddressInfo
     Public Sub SaveAddress(ByRef p_Address As cOrderAddress)
 
         ' Rows from CreateNewAddress are already in the table. ADO.NET raises an ArgumentException
-        ' when a row is added to a table it already belongs to.
-        Me.m_Addresses.AddOrderAddressInfoRow(p_Address.MyRow)
+        ' when a row is added to a table it already belongs to, so only a detached row is added.
+        If p_Address.MyRow.RowState = DataRowState.Detached Then
+            Me.m_Addresses.AddOrderAddressInfoRow(p_Address.MyRow)
+        End If
 
     End Sub
 
