@@ -185,11 +185,12 @@ Public Class cOrderBillingPref
             Select Case CType(PaymentTypeID, enPaymentTypes)
                 Case enPaymentTypes.CreditCard
                     p_Content = p_Template.Replace("**PAYMENTTYPE**", "Credit Card")
+                    p_Content = p_Content.Replace("**CHECKINHAND**", CheckInHand)
                     Dim p_CCPayment As String = p_CCDetails.Replace("**CCNUM**", CCNum)
-                    p_CCPayment = p_CCPayment.Replace("**CARDTYPE**", CardType)
+                    p_CCPayment = p_CCPayment.Replace("**CARDTYPE**", System.Security.SecurityElement.Escape(CardType))
                     p_CCPayment = p_CCPayment.Replace("**CARDNAME**", NameOnCard)
-                    p_CCPayment = p_CCPayment.Replace("**CID**", CIDCode)
-                    p_CCPayment = p_CCPayment.Replace("**ZIPCODE**", ZipCode)
+                    p_CCPayment = p_CCPayment.Replace("**CID**", System.Security.SecurityElement.Escape(CIDCode))
+                    p_CCPayment = p_CCPayment.Replace("**ZIPCODE**", System.Security.SecurityElement.Escape(ZipCode))
                     p_CCPayment = p_CCPayment.Replace("**LAST4**", Last4)
                     p_Content = p_Content.Replace("**CCINFO**", p_CCPayment)
                     ' Decimal and integer values are turned into text implicitly with the current
@@ -286,7 +287,7 @@ Public Class cOrderBillingPref
                     ' carries CCNum. The PaymentType text is the enum member name.
                     p_Content = p_Template.Replace("**CHECKINHAND**", CheckInHand)
                     p_Content = p_Content.Replace("**PAYMENTTYPE**", System.Enum.GetName(GetType(enPaymentTypes), PaymentTypeID))
-                    Dim p_CheckPayment As String = p_CheckDetails.Replace("**DATA**", CCNum)
+                    Dim p_CheckPayment As String = p_CheckDetails.Replace("**DATA**", System.Security.SecurityElement.Escape(CCNum))
                     p_Content = p_Content.Replace("**CCINFO**", p_CheckPayment)
                     p_Content = p_Content.Replace("**CURRENCYID**", CurrencyID)
                     p_Content = p_Content.Replace("**PAYMENTAMT**", PaymentAmount)
