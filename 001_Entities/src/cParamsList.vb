@@ -33,7 +33,7 @@ Public Class cParamsList
                     p_sOrWhere &= " OR " & p_Search.WhereSnippet
                 End If
                 If Left(p_sWhere, 5) = " AND " Then
-                    p_sWhere = p_sWhere.Replace(Left(p_sWhere, 5), "")
+                    p_sWhere = p_sWhere.Substring(5)
                 End If
                 If Right(p_sWhere, 5) = " AND " Then
                     p_sWhere = p_sWhere.Replace(Right(p_sWhere, 5), "")
