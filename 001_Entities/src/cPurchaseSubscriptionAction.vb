@@ -13,10 +13,10 @@ Public Class cPurchaseSubscriptionAction
    Private m_BillingActionItems As New ArrayList
    Private m_CreateSubscription As cCreateSubscriptionAction
    ''' <summary>
-   ''' Unlike the other lists, this one starts as Nothing. AddSubscriptionItemActions must be set
-   ''' before MyElements runs, or its loop throws NullReferenceException.
+   ''' Like the other lists, this one starts empty. If AddSubscriptionItemActions is set to
+   ''' Nothing before MyElements runs, its loop throws NullReferenceException.
    ''' </summary>
-   Private m_SubscriptionItems As ArrayList
+   Private m_SubscriptionItems As New ArrayList
    Private m_AddCustomerShipment As cAddCustomerShipment
    Private m_AddShipmentPackage As New ArrayList
 
