@@ -506,7 +506,7 @@ Public Class cVVAllTick
             idx = idx + 2
             DG = BitConverter.ToInt16(p_SerializedData, idx)
             idx = idx + 2
-            EPS = ConvertFromTransportToPrice(BitConverter.ToInt32(p_SerializedData, idx))
+            EPS = BitConverter.ToInt32(p_SerializedData, idx)
             idx = idx + 4
             GRT = BitConverter.ToInt16(p_SerializedData, idx)
             idx = idx + 2
@@ -871,10 +871,10 @@ Public Class cVVAllTick
 
         lSymbolLength = CByte(Len(VV_Symbol))
 
-        ' This is an upper bound of 109 bytes plus the symbol length; with a 4-character symbol,
-        ' 113 bytes are allocated. The array is trimmed to the bytes actually written before it is
+        ' This is an upper bound of 110 bytes plus the symbol length; with a 4-character symbol,
+        ' 114 bytes are allocated. The array is trimmed to the bytes actually written before it is
         ' returned.
-        ReDim lByteArray(1 + 4 + 8 + 4 + 92 + lSymbolLength - 1)
+        ReDim lByteArray(1 + 4 + 8 + 4 + 93 + lSymbolLength - 1)
 
 
         lByteArray(0) = AllTickMessageType
@@ -917,6 +917,12 @@ Public Class cVVAllTick
             End If
             If priceChanged OrElse askPriceChanged Then
                 BitConverter.GetBytes(ConvertPriceForTransport(Ask_Price)).CopyTo(lByteArray, lIndex)
+                lIndex = lIndex + 4
+            End If
+            If priceChanged Then
+                BitConverter.GetBytes(Bid_Size).CopyTo(lByteArray, lIndex)
+                lIndex = lIndex + 4
+                BitConverter.GetBytes(Ask_Size).CopyTo(lByteArray, lIndex)
                 lIndex = lIndex + 4
             End If
         End If
@@ -1351,11 +1357,11 @@ Public Class cVVAllTick
     End Property
 
     ''' <summary>
-    ''' The complete form still sends the full layout. Otherwise the message carries only bid and/or
-    ''' ask price after the header.
+    ''' The complete form, or a mask still equal to AllFields, sends the full layout that the reader
+    ''' expects. Otherwise the message carries only bid and/or ask price after the header.
     ''' </summary>
     Public Function GetSerializedDataBidPriceAskPriceOnly(p_Complete As Boolean, p_BidPriceChanged As Boolean, p_AskPriceChanged As Boolean) As Byte()
-        If p_Complete Then
+        If p_Complete OrElse Me.ChangedFields = AllFields Then
             Return GetSerializedDataCompleteNoCheck()
         Else
             Return GetSerializedDataBidPriceAskPriceOnly(Me.ChangedFields, p_BidPriceChanged, p_AskPriceChanged)
