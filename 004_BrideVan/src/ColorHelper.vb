@@ -10,8 +10,8 @@ Imports System.Runtime.CompilerServices
 ''' </summary>
 Public Class ColorHelper
     ''' <summary>
-    ''' Flattens topColor over bottomColor into an opaque brush. A channel is blended only where the
-    ''' top value is higher; otherwise the top value is used as is. Example: top R 200 at alpha 128
+    ''' Flattens topColor over bottomColor into an opaque brush. Each channel is blended by the top
+    ''' alpha, whichever value is higher. Example: top R 200 at alpha 128
     ''' over bottom R 100 gives 128/255 * 100 + 100, about 150.
     ''' </summary>
     Public Shared Function Combine(topColor As Color, bottomColor As Color) As Brush
@@ -22,21 +22,21 @@ Public Class ColorHelper
         If topColor.R > bottomColor.R Then
             r = CByte(topAlpha * (topColor.R - bottomColor.R) + bottomColor.R)
         Else
-            r = topColor.R
+            r = CByte(bottomColor.R - topAlpha * (bottomColor.R - topColor.R))
         End If
 
         Dim g As Byte
         If topColor.G > bottomColor.G Then
             g = CByte(topAlpha * (topColor.G - bottomColor.G) + bottomColor.G)
         Else
-            g = topColor.G
+            g = CByte(bottomColor.G - topAlpha * (bottomColor.G - topColor.G))
         End If
 
         Dim b As Byte
         If topColor.B > bottomColor.B Then
             b = CByte(topAlpha * (topColor.B - bottomColor.B) + bottomColor.B)
         Else
-            b = topColor.B
+            b = CByte(bottomColor.B - topAlpha * (bottomColor.B - topColor.B))
         End If
 
         Return New SolidColorBrush(Color.FromArgb(255, r, g, b))
@@ -141,9 +141,9 @@ Public Class ColorHelper
         Dim G_LumComponent As Double
         Dim B_LumComponent As Double
 
-        R_LumComponent = ConvertScValueToLumComponent(color.ScR)
-        G_LumComponent = ConvertScValueToLumComponent(color.ScG)
-        B_LumComponent = ConvertScValueToLumComponent(color.ScB)
+        R_LumComponent = ConvertScValueToLumComponent(CSng(color.R / 255))
+        G_LumComponent = ConvertScValueToLumComponent(CSng(color.G / 255))
+        B_LumComponent = ConvertScValueToLumComponent(CSng(color.B / 255))
 
         ' Weights from the WCAG relative-luminance formula. Green dominates, so pure green comes
         ' out far lighter than pure blue.
