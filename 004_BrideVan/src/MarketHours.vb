@@ -363,13 +363,27 @@ Imports System.Runtime.Serialization
                     End If
                 Case MarketMode.Closed
                     ' A Closed minute here is always after the post-market close, because earlier
-                    ' minutes returned above. Only when both extended windows are empty does it
-                    ' report just NormalHours; otherwise all three sessions are listed.
+                    ' minutes returned above. Empty extended windows are left out of the list, as
+                    ' in the cases above.
                     If ( _
                         PreMarketOpenMinuteId = MarketOpenMinuteId AndAlso _
                         PostMarketCloseMinuteId = MarketCloseMinuteId _
                     ) Then
                         Return New List(Of MarketMode) From { _
+                            MarketMode.NormalHours
+                        }
+                    ElseIf ( _
+                        PreMarketOpenMinuteId = MarketOpenMinuteId _
+                    ) Then
+                        Return New List(Of MarketMode) From { _
+                            MarketMode.NormalHours, _
+                            MarketMode.PostMarket
+                        }
+                    ElseIf ( _
+                        PostMarketCloseMinuteId = MarketCloseMinuteId _
+                    ) Then
+                        Return New List(Of MarketMode) From { _
+                            MarketMode.PreMarket, _
                             MarketMode.NormalHours
                         }
                     Else
