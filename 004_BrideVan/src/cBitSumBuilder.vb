@@ -3,7 +3,7 @@ Public Class cBitSumBuilder
         Dim iResult As Integer
 
         For Each n As Integer In p_lstNumbers
-            iResult += 2 ^ n
+            iResult += (1 << n)
         Next
 
         Return iResult
