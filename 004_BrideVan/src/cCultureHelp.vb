@@ -1,4 +1,5 @@
 Imports System.Globalization
+Imports System.Text.RegularExpressions
 Imports System.Threading
 
 Public Class cCultureHelp
@@ -15,7 +16,8 @@ Public Class cCultureHelp
 
         If p_TwoDigitDays Then
             If sFormat.Contains("d") AndAlso Not sFormat.Contains("dd") Then
-                sFormat = sFormat.Replace("d", "dd")
+                ' Quoted literals and escaped characters are kept; only the d specifier is doubled.
+                sFormat = Regex.Replace(sFormat, "('[^']*'|""[^""]*""|\\.)|d", Function(m) If(m.Groups(1).Success, m.Value, "dd"))
             End If
         End If
         Return sFormat
