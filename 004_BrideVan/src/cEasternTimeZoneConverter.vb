@@ -55,8 +55,8 @@ Public Class cEasternTimeZoneConverter
     End Sub
 
     ''' <summary>
-    ''' Both boundaries are 2:00 Local. ToLocalTime keeps Local values but treats Unspecified as
-    ''' UTC, so the result depends on p_dte.Kind.
+    ''' Both boundaries are 2:00 Local. p_dte is compared as Eastern wall time, so the result
+    ''' does not depend on p_dte.Kind.
     ''' </summary>
     Private Shared Function GetUtcOffsetFromEtDate(ByVal p_dte As Date) As Integer
         'THIS NEW DATE MAY BREAK
@@ -65,7 +65,7 @@ Public Class cEasternTimeZoneConverter
         GetDstdates(p_dte, dteDSTStart, dteDSTEnd)
         dteDSTEnd = New Date(dteDSTEnd.Year, dteDSTEnd.Month, dteDSTEnd.Day, 2, 0, 0, DateTimeKind.Local)
         dteDSTStart = New Date(dteDSTStart.Year, dteDSTStart.Month, dteDSTStart.Day, 2, 0, 0, DateTimeKind.Local)
-        If p_dte.ToLocalTime >= dteDSTStart.ToLocalTime AndAlso p_dte.ToLocalTime <= dteDSTEnd.ToLocalTime Then
+        If p_dte >= dteDSTStart AndAlso p_dte <= dteDSTEnd Then
             Return -240
         End If
         Return _bias
