@@ -533,10 +533,11 @@ Public Class cField
             .Caption = Caption,
             .Column_Format = Column_Format,
             .ColumnName = ColumnName,
-            .DataType = DataType.Clone(),
+            .DataType = If(DataType Is Nothing, Nothing, DataType.Clone()),
             .ParameterId = ParameterId,
             .Query_Caption = Query_Caption,
-            .Table_Mask = Table_Mask
+            .Table_Mask = Table_Mask,
+            .m_Group = m_Group
             }
     End Function
 
