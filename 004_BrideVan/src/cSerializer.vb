@@ -20,7 +20,7 @@ Public Class cSerializer
         Try
             bf.Serialize(ms, p_Object)
             ms.Position = 0
-            ReDim bytes(ms.Length)
+            ReDim bytes(ms.Length - 1)
             ms.Read(bytes, 0, ms.Length)
             Return bytes
         Catch ex As Exception
