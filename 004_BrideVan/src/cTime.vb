@@ -78,13 +78,16 @@ Public Class cTime
         Else
             ' A null week_count takes the largest week_count among rows with a smaller Time_ID.
             ' For example, if earlier rows have counts 1 to 52, this gives 52.
-            _weekCount = p_drEOD.Table.Compute("Max(week_count)", String.Format("Time_ID < {0}", p_drEOD.time_ID))
+            ' With no earlier value, WeekCount stays 0.
+            Dim maxWeek As Object = p_drEOD.Table.Compute("Max(week_count)", String.Format("Time_ID < {0}", p_drEOD.time_ID))
+            If Not IsDBNull(maxWeek) Then _weekCount = maxWeek
         End If
 
         If Not p_drEOD.Ismonth_countNull() Then
             _monthCount = p_drEOD.month_count
         Else
-            _monthCount = p_drEOD.Table.Compute("Max(month_count)", String.Format("Time_ID < {0}", p_drEOD.time_ID))
+            Dim maxMonth As Object = p_drEOD.Table.Compute("Max(month_count)", String.Format("Time_ID < {0}", p_drEOD.time_ID))
+            If Not IsDBNull(maxMonth) Then _monthCount = maxMonth
         End If
         ' The two minute tables link to the EOD row by the same Time_ID. Max(minute_Count) and
         ' Max(minute_ID) therefore pick the day's last minute in the chosen table.
@@ -169,12 +172,14 @@ Public Class cTime
         If Not p_drIntraday.Time_With_Counts_EODRow.Isweek_countNull Then
             _weekCount = p_drIntraday.Time_With_Counts_EODRow.week_count
         Else
-            _weekCount = p_drIntraday.Time_With_Counts_EODRow.Table.Compute("Max(week_count)", String.Format("Time_ID < {0}", p_drIntraday.Time_With_Counts_EODRow.time_ID))
+            Dim maxWeek As Object = p_drIntraday.Time_With_Counts_EODRow.Table.Compute("Max(week_count)", String.Format("Time_ID < {0}", p_drIntraday.Time_With_Counts_EODRow.time_ID))
+            If Not IsDBNull(maxWeek) Then _weekCount = maxWeek
         End If
         If Not p_drIntraday.Time_With_Counts_EODRow.Ismonth_countNull Then
             _monthCount = p_drIntraday.Time_With_Counts_EODRow.month_count
         Else
-            _monthCount = p_drIntraday.Time_With_Counts_EODRow.Table.Compute("Max(month_count)", String.Format("Time_ID < {0}", p_drIntraday.Time_With_Counts_EODRow.time_ID))
+            Dim maxMonth As Object = p_drIntraday.Time_With_Counts_EODRow.Table.Compute("Max(month_count)", String.Format("Time_ID < {0}", p_drIntraday.Time_With_Counts_EODRow.time_ID))
+            If Not IsDBNull(maxMonth) Then _monthCount = maxMonth
         End If
         _isExtendedHours = False
         ' Close is set only when Market_Hours has a row for this Time_ID and its end minute is
@@ -202,12 +207,14 @@ Public Class cTime
         If Not p_drIntraday.Time_With_Counts_EODRow.Isweek_countNull Then
             _weekCount = p_drIntraday.Time_With_Counts_EODRow.week_count
         Else
-            _weekCount = p_drIntraday.Time_With_Counts_EODRow.Table.Compute("Max(week_count)", String.Format("Time_ID < {0}", p_drIntraday.Time_With_Counts_EODRow.time_ID))
+            Dim maxWeek As Object = p_drIntraday.Time_With_Counts_EODRow.Table.Compute("Max(week_count)", String.Format("Time_ID < {0}", p_drIntraday.Time_With_Counts_EODRow.time_ID))
+            If Not IsDBNull(maxWeek) Then _weekCount = maxWeek
         End If
         If Not p_drIntraday.Time_With_Counts_EODRow.Ismonth_countNull Then
             _monthCount = p_drIntraday.Time_With_Counts_EODRow.month_count
         Else
-            _monthCount = p_drIntraday.Time_With_Counts_EODRow.Table.Compute("Max(month_count)", String.Format("Time_ID < {0}", p_drIntraday.Time_With_Counts_EODRow.time_ID))
+            Dim maxMonth As Object = p_drIntraday.Time_With_Counts_EODRow.Table.Compute("Max(month_count)", String.Format("Time_ID < {0}", p_drIntraday.Time_With_Counts_EODRow.time_ID))
+            If Not IsDBNull(maxMonth) Then _monthCount = maxMonth
         End If
         _isExtendedHours = True
     End Sub
@@ -304,7 +311,7 @@ Public Class cTime
         Dim targetDayCount As Integer = timeDataSet.Time_With_Counts_EOD.FindBytime_ID(Me.Time_ID).day_count + value
         Dim thisTimeRow As dsTime.Time_With_Counts_EODRow = _
             (From t In timeDataSet.Time_With_Counts_EOD _
-            Where t.day_count = targetDayCount _
+            Where Not t.Isday_countNull() AndAlso t.day_count = targetDayCount _
             Select t).First
         Dim newCTime As cTime = New cTime(thisTimeRow)
         Return newCTime
