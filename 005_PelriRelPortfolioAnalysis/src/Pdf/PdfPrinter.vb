@@ -13,10 +13,12 @@ Namespace Pdf
 
         Public Sub ConcatenatePdfFiles(destinationFileName As String, files As List(Of String)) Implements IPdfPrinter.ConcatenatePdfFiles
             Dim doc As Document = New Document()
+            Dim output As FileStream = Nothing
 
             Try
                 ' FileMode.Create overwrites any existing file at the destination.
-                Dim writer As PdfWriter = PdfWriter.GetInstance(doc, New FileStream(destinationFileName, FileMode.Create))
+                output = New FileStream(destinationFileName, FileMode.Create)
+                Dim writer As PdfWriter = PdfWriter.GetInstance(doc, output)
                 doc.Open()
 
                 Dim cb As PdfContentByte = writer.DirectContent
@@ -55,12 +57,15 @@ Namespace Pdf
                             cb.AddTemplate(page, 1.0F, 0, 0, 1.0F, 0, 0)
                         End If
                     End While
+                    writer.FreeReader(reader)
+                    reader.Close()
                 Next
             Catch ex As Exception
                 Throw ex
             Finally
                 ' Close runs on every path, including after an exception.
                 doc.Close()
+                If output IsNot Nothing Then output.Close()
             End Try
         End Sub
 
@@ -68,8 +73,10 @@ Namespace Pdf
             Dim content As Byte() = fileBytes
             ' Appending ".pdf" gives a path different from the empty file GetTempFileName creates.
             ' The bytes go to that new path.
-            Dim tempFilePath As String = Path.GetTempFileName() & ".pdf"
+            Dim emptyTempFilePath As String = Path.GetTempFileName()
+            Dim tempFilePath As String = emptyTempFilePath & ".pdf"
             File.WriteAllBytes(tempFilePath, content)
+            File.Delete(emptyTempFilePath)
 
             Return tempFilePath
         End Function
