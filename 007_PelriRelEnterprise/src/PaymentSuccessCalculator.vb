@@ -26,9 +26,9 @@ Public Class PaymentSuccessCalculator
                 'be considered as successful, or for record integrity should not be considered successful.
                 If ApprovalIsValidChargedCreditCardApproval(approval) AndAlso StatusIsValidCreditCardStatus(status) Then
                     Return True
-                ElseIf paymentTotal = 0 AndAlso status.ToUpper() = _noCharge.ToUpper() Then
+                ElseIf paymentTotal = 0 AndAlso UCase(status) = _noCharge.ToUpper() Then
                     Return True
-                ElseIf paymentTotal < 0 AndAlso status.ToUpper = _approved.ToUpper Then
+                ElseIf paymentTotal < 0 AndAlso UCase(status) = _approved.ToUpper Then
                     Return True
                 End If
                 Return False
@@ -59,7 +59,7 @@ Public Class PaymentSuccessCalculator
     End Function
 
     Private Function StatusIsValidCreditCardStatus(status As String) As Boolean
-        Select Case status.ToUpper
+        Select Case UCase(status)
             Case _void.ToUpper, _fail.ToUpper
                 Return False
             Case Else
