@@ -1,3 +1,4 @@
+Imports System.Globalization
 Imports System.Runtime.Serialization
 Imports BrideVan
 Imports Entities
@@ -79,12 +80,12 @@ Public Class PurchaseAuthorizationRequest
         Get
             ' Digits before the point are optional and two after are forced and rounded: 1234.5
             ' gives "1234.50", 12345.678 gives "12345.68", 0.5 gives ".50" and 0 gives ".00". The
-            ' decimal separator follows the current culture.
-            Return Amount.ToString("####.00")
+            ' decimal separator is always a point, whatever the current culture.
+            Return Amount.ToString("####.00", CultureInfo.InvariantCulture)
         End Get
         Set(value As String)
-            ' CDec parses with the current culture and throws on text that is not a number.
-            Amount = CDec(value)
+            ' Parsed with a point as the decimal separator, matching the getter; throws on text that is not a number.
+            Amount = Decimal.Parse(value, NumberStyles.Number, CultureInfo.InvariantCulture)
         End Set
     End Property
 
