@@ -1,3 +1,4 @@
+Imports System.Globalization
 Imports System.Runtime.Serialization
 
 <DataContract()> _
@@ -45,14 +46,14 @@ Public Class RefundAuthorizationRequest
     <QueryStringInfo("szAmount", True)> _
     Public Property FormattedAmount() As String Implements IRefundAuthorizationRequest.FormattedAmount
         Get
-            ' Uses the current culture's decimal separator. For example, 1234.5 gives "1234.50"
-            ' and 0.5 gives ".50", with no leading zero.
-            Return m_Amount.ToString("####.00")
+            ' Uses a point as the decimal separator, whatever the current culture. For example,
+            ' 1234.5 gives "1234.50" and 0.5 gives ".50", with no leading zero.
+            Return m_Amount.ToString("####.00", CultureInfo.InvariantCulture)
         End Get
         Set(value As String)
-            ' Converts text using the current culture and throws on non-numeric input. This setter
-            ' and RefundAmount share m_Amount, so the later assignment wins.
-            m_Amount = value
+            ' Converts text with a point as the decimal separator and throws on non-numeric input.
+            ' This setter and RefundAmount share m_Amount, so the later assignment wins.
+            m_Amount = Decimal.Parse(value, NumberStyles.Number, CultureInfo.InvariantCulture)
         End Set
     End Property
 
