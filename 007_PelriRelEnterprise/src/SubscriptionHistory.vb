@@ -1,11 +1,18 @@
 Imports Entities
+Imports System.Runtime.Serialization
 
 <Serializable()> _
 Public Class SubscriptionHistory
     Implements ISubscriptionHistory
 
     Private _subscriptionInfo As IEnumerable(Of SubscriptionInfo)
+    <NonSerialized()> _
     Private _subscriptionUtilities As ISubscriptionUtilities
+
+    <OnDeserialized()> _
+    Private Sub RestoreUtilities(context As StreamingContext)
+        If _subscriptionUtilities Is Nothing Then _subscriptionUtilities = SubscriptionUtilities.Instance
+    End Sub
 
     Public Sub New(subscriptionInfo As IEnumerable(Of SubscriptionInfo))
         Me.New(subscriptionInfo, SubscriptionUtilities.Instance)
