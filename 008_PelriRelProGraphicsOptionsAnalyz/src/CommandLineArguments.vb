@@ -86,9 +86,9 @@ Public Class CommandLineArguments
 
     Private Shared Function GetStringValue(desiredArg As String) As String
 
-        ' The pattern can match anywhere in an argument, not only at its start, and ignores case.
+        ' The pattern must match at the start of an argument, and ignores case.
         Dim val = Environment.GetCommandLineArgs.
-                Where(Function(s1) System.Text.RegularExpressions.Regex.IsMatch(s1, "(/?)" + desiredArg + "=(\w*)", System.Text.RegularExpressions.RegexOptions.IgnoreCase)).
+                Where(Function(s1) System.Text.RegularExpressions.Regex.IsMatch(s1, "^(/?)" + desiredArg + "=(\w*)", System.Text.RegularExpressions.RegexOptions.IgnoreCase)).
                 FirstOrDefault()
 
         If val IsNot Nothing Then
@@ -148,7 +148,7 @@ Public Class CommandLineArguments
     Private Shared Function GetFlagValue(desiredArg As String) As Boolean
 
         Dim val = Environment.GetCommandLineArgs.
-                Where(Function(s1) System.Text.RegularExpressions.Regex.IsMatch(s1, "(/?)" + desiredArg, RegexOptions.IgnoreCase)).
+                Where(Function(s1) System.Text.RegularExpressions.Regex.IsMatch(s1, "^(/?)" + desiredArg + "$", RegexOptions.IgnoreCase)).
                 FirstOrDefault()
 
         If val IsNot Nothing Then
