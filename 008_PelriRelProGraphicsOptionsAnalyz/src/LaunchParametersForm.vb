@@ -65,7 +65,7 @@ Public Class LaunchParametersForm
             RequiredErrorProvider.SetError(UserIdTextBox, "Please enter a user id")
             OptionalGroupBox.Enabled = False
             Return False
-        ElseIf Not IsNumeric(UserIdTextBox.Text) Then
+        ElseIf Not Integer.TryParse(UserIdTextBox.Text, Nothing) Then
             RequiredErrorProvider.SetError(UserIdTextBox, "Please enter a valid user id")
             OptionalGroupBox.Enabled = False
             Return False
@@ -92,7 +92,7 @@ Public Class LaunchParametersForm
 
     Private Sub RefreshOptionalInformation()
         Dim dataBus = New OptionsBus.clsGetData(CByte(RegionComboBox.SelectedItem))
-        Dim sampleDs = dataBus.GetSampleTrades(_UserId)
+        Dim sampleDs = dataBus.GetSampleTrades(CInt(UserIdTextBox.Text))
         ' The data set must hold a TradeNames table with TradeName and PK_Trade_Id columns;
         ' PK_Trade_Id becomes the trade type passed at launch.
         TradeTypeComboBox.DataSource = sampleDs.Tables("TradeNames").DefaultView
