@@ -78,6 +78,7 @@ Public Class OptionChain
         If atTheMoneyOption Is Nothing Then
             atTheMoneyOption = (From o In _optionData Where o.ExpirationDate = expirationDate And o.OptionKind = optionKind Order By Math.Abs(_stockPrice - o.StrikePrice)).Select(Function(o) o).FirstOrDefault()
         End If
+        If atTheMoneyOption Is Nothing Then Return strikesOut
 
         If optionKind = Options.OptionKind.Call Then
             If atTheMoneyOption.StrikePrice > _stockPrice AndAlso strikesOut > 0 Then Return strikesOut + 1
