@@ -98,10 +98,10 @@ Partial Public Class OptionsAnalyzer
          Else
             'Delete the selected trade and save it again
             With grdSamples
-               ' The stored row is removed, then the trade is saved again under the same name and
-               ' description, so it is replaced rather than duplicated.
-               objData.DeleteCustomerTrade(gexRow.Cells("PK_Trade_ID").Value, _userId)
+               ' The trade is saved again under the same name and description, then the stored row
+               ' is removed, so it is replaced rather than duplicated.
                objData.SaveCustomerTrade(_optionPlays.BuildCustomerTradeDS(gexRow.Cells("TradeName").Value, gexRow.Cells("Trade_Description").Value, _userId), 4, _userId, GetImageForSaving(90, 90))
+               objData.DeleteCustomerTrade(gexRow.Cells("PK_Trade_ID").Value, _userId)
             End With
             MsgBox("Trade saved successfully.", MsgBoxStyle.Information, "Save Trade")
          End If
@@ -585,7 +585,7 @@ Partial Public Class OptionsAnalyzer
    Private Sub SetMinMaxDates()
       Try
          Dim startDate As Date = #1/1/1990#
-         Dim endDate As Date = #1/1/2025#
+         Dim endDate As Date = DateTimePicker.MaximumDateTime
          Cursor = Cursors.WaitCursor
 
          If _optionPlays.NumOptionTrades = 0 Then
