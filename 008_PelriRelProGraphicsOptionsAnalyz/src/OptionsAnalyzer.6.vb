@@ -640,8 +640,8 @@ Partial Public Class OptionsAnalyzer
     Public Sub ShowReport()
         Dim selectedReportDlg As New frmReportOptions
         Dim htmlReportString As String = ""
-        Dim fStream As System.IO.FileStream
-        Dim sWriter As System.IO.StreamWriter
+        Dim fStream As System.IO.FileStream = Nothing
+        Dim sWriter As System.IO.StreamWriter = Nothing
         Dim funcs As New clsOptionsFunctions
         Dim ds As DataSet
 
@@ -706,6 +706,11 @@ Partial Public Class OptionsAnalyzer
             HandleError(ex, True)
         Finally
             selectedReportDlg.Dispose()
+            Try
+                If sWriter IsNot Nothing Then sWriter.Dispose()
+            Catch ioEx As System.IO.IOException
+            End Try
+            If fStream IsNot Nothing Then fStream.Dispose()
         End Try
 
     End Sub
