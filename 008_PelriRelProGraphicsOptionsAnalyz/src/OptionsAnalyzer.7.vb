@@ -244,12 +244,13 @@ Partial Public Class OptionsAnalyzer
             If _probabilityForm IsNot Nothing Then
                 _probabilityForm.Dispose()
             End If
-
-            ' Grid layouts and settings are saved after the child forms are disposed. If the
-            ' backup or a form disposal throws, these saves are skipped.
+        Catch ex As Exception
+            HandleError(ex, False)
+        Finally
+            ' Grid layouts and settings are saved after the child forms are disposed, also when
+            ' the backup or a form disposal throws.
             SaveGridLayouts()
             _optionsAnalyzerSettings.SaveSettings()
-        Catch
         End Try
     End Sub
 
