@@ -24,7 +24,7 @@ Public Class OptionsAnalyzerStockDataRepository
     Public Shared Function Instance() As IOptionsAnalyzerStockDataRepository
         If _instance Is Nothing Then
             SyncLock _instanceLock
-                _instance = New OptionsAnalyzerStockDataRepository
+                If _instance Is Nothing Then _instance = New OptionsAnalyzerStockDataRepository
             End SyncLock
         End If
         Return _instance
