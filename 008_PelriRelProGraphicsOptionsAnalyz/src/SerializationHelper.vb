@@ -14,7 +14,9 @@ Public Class ManualImpliedVolatilityParameterCache
         Get
             If _instance Is Nothing Then
                 SyncLock (_instanceLock)
-                    _instance = New ManualImpliedVolatilityParameterCache
+                    If _instance Is Nothing Then
+                        _instance = New ManualImpliedVolatilityParameterCache
+                    End If
                 End SyncLock
             End If
 
