@@ -79,7 +79,9 @@ Public Class cCheckForUpdates
                 If Not hasRequiredVersion Then
                     Dim result As MsgBoxResult = MsgBox(productUpdateInformation.Message, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Options Analyzer 7 Update")
                     If result = MsgBoxResult.Yes Then
-                        System.Windows.Forms.Help.ShowHelp(New frmAbout(), productUpdateInformation.UpdateUrl)
+                        Using helpParent As New frmAbout()
+                            System.Windows.Forms.Help.ShowHelp(helpParent, productUpdateInformation.UpdateUrl)
+                        End Using
 
                         ' True only when the update page was opened; every other path, including
                         ' errors, returns False.
@@ -87,7 +89,9 @@ Public Class cCheckForUpdates
                     End If
                 ElseIf hasRequiredVersion Then
                     MsgBox(productUpdateInformation.Message, MsgBoxStyle.Information, "Options Analyzer 7 Update")  ' Show Message 
-                    Help.ShowHelp(New frmAbout(), productUpdateInformation.UpdateUrl)
+                    Using helpParent As New frmAbout()
+                        Help.ShowHelp(helpParent, productUpdateInformation.UpdateUrl)
+                    End Using
                     Return True
                 End If
             End If
