@@ -221,6 +221,8 @@ Partial Public Class frmEditOption
         _temporaryTrade.ExpirationDate = option_Renamed.ExpirationDate
         _temporaryTrade.OptionKind = option_Renamed.OptionKind
         _temporaryTrade.StrikePrice = option_Renamed.StrikePrice
+        _temporaryTrade.Contracts = SelectedContracts
+        _temporaryTrade.IsShort = SelectedTradeIsShort
         ' Any change of date, type, expiration or strike replaces a typed premium with the quoted
         ' price.
         _temporaryTrade.StartPremium = option_Renamed.OptionPrice
