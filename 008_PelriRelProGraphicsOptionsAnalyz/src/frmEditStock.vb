@@ -83,6 +83,11 @@ Public Class frmEditStock
     Private Sub SaveStockTrade()
         ' btnOk's DialogResult closes the dialog once this handler returns, so the trade is
         ' written before the caller sees OK.
+        If SelectedPrice = _invalidNumericValue OrElse SelectedShares = _invalidNumericValue Then
+            MsgBox("Please enter a valid price and number of shares.", MsgBoxStyle.Information, "Options Analyzer 7")
+            Me.DialogResult = DialogResult.None
+            Return
+        End If
         _stockTrade.TradeDate = dpTradeDate.Value
         _stockTrade.Price = SelectedPrice
         _stockTrade.Shares = SelectedShares
