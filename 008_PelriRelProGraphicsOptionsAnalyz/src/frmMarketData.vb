@@ -213,9 +213,9 @@ Partial Public Class frmMarketData
         Dim decPrice As Decimal
         ' The listener fills decPrice through ByRef; with no handler it stays 0.
         RaiseEvent GetStockPrice(decPrice)
-        ' Currency formatting uses the settings' format provider, so the text matches the format
-        ' used elsewhere in the program.
-        txtStockPrice.Text = Format("{0:C}", decPrice)
+        ' The price is written as a plain number, as in Init, so the numeric check and the
+        ' Decimal conversions can read it back.
+        txtStockPrice.Text = decPrice.ToString
         RaiseEvent StockPriceChanged(decPrice)
         grdTrades.Refetch()
     End Sub
