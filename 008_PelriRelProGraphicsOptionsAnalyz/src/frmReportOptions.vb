@@ -1,4 +1,5 @@
 Imports System.ComponentModel
+Imports System.Globalization
 Imports PelriRel.Diagnostics
 Imports PelriRel.ProGraphics.OptionsAnalyzer.Probability
 
@@ -263,8 +264,8 @@ Public Class frmReportOptions
             m_eSelectedReportType = OA_ReportType.Analysis
 
             m_dteAnalysisDate = dtReportDate.SelectionStart
-            m_decStartPrice = CDec(cboStartPrice.Text)
-            m_decIncrement = CDec(cboPriceIncrement.Text)
+            m_decStartPrice = Decimal.Parse(cboStartPrice.Text, NumberStyles.Currency, OptionsAnalyzerSettings.Instance.CustomFormatProvider)
+            m_decIncrement = Decimal.Parse(cboPriceIncrement.Text, NumberStyles.Currency, OptionsAnalyzerSettings.Instance.CustomFormatProvider)
             m_intNumIncrements = CInt(cboNumIncrement.Text)
         Else ' Simulation Report
 
