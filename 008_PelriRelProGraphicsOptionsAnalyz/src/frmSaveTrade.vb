@@ -1,7 +1,7 @@
 Public Class frmSaveTrade
     Inherits System.Windows.Forms.Form
 
-    Private m_bCancelled As Boolean
+    Private m_bCancelled As Boolean = True
     Private m_strTradeName As String
     Private m_strDecription As String
 
