@@ -247,4 +247,19 @@ Public Class OrderTests
         Assert.True(BuildOrderRules.AdHocDiscountTooHigh(order))
     End Sub
 
+    ' An item offered at two prices of its frequency has no selected choice until one is picked,
+    ' and its price id is then the picked one.
+    <Fact>
+    Public Sub ItemWithTwoPricesHasNoChoiceUntilOneIsPicked()
+        Dim catalog = TestData.Catalog()
+        catalog.ReadXml(New IO.StringReader("<CustCatalog xmlns='http://tempuri.org/CustCatalog.xsd'><ProductFrequencyPrices><SubItemPriceID>1003</SubItemPriceID><ProductTypeID>101</ProductTypeID><PaymentFrequencyID>1</PaymentFrequencyID><price>39.95</price><CurrencyID>1</CurrencyID><AvailableNewPurchase>true</AvailableNewPurchase><AvailableRenewal>true</AvailableRenewal><AvailableChange>true</AvailableChange><USDEquiv>39.95</USDEquiv><PricingGroupId>0</PricingGroupId></ProductFrequencyPrices></CustCatalog>"))
+        Dim item = TestData.Order(catalog, "101:1").OrderItems(0)
+        Assert.True(item.HasChoices)
+        Assert.Null(item.SelectedChoice)
+        Assert.Equal(0, item.ProductPriceID)
+
+        item.SelectedChoiceID = 1
+        Assert.Equal(1003, item.ProductPriceID)
+    End Sub
+
 End Class

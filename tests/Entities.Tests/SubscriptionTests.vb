@@ -55,4 +55,25 @@ Public Class SubscriptionTests
         Assert.Equal(-53.3D, helper.MyRefundAction(TestData.Customer().BillingPrefs, items).OrderAmount)
     End Sub
 
+    ' A subscription holding items goes through binary serialization with its items.
+    <Fact>
+    Public Sub SubscriptionWithItemsSerializesToBinary()
+        Dim info As New SubscriptionInfo With {.SubscriptionID = 900}
+        info.SubscriptionItems.Add(New SubscriptionItem(1, 900, 101, 1001, 0UL, 49.95D))
+        Dim formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        Using stream As New IO.MemoryStream
+            formatter.Serialize(stream, info)
+            stream.Position = 0
+            Assert.Equal(1001, CType(formatter.Deserialize(stream), SubscriptionInfo).SubscriptionItems(0).SubItemPriceID)
+        End Using
+    End Sub
+
+    ' The trial records of a subscription keep their payment history ids.
+    <Fact>
+    Public Sub TrialRecordsKeepTheirPaymentHistory()
+        Dim data As New SubInfo
+        data.TrialInfo.AddTrialInfoRow(5001, 61, 131, Today.AddDays(-3), Today.AddDays(11), 1, 44, 1, "2026-01-05", 1, 1, 7, 1)
+        Assert.Equal(44, New SubInfoDatasetAdapter(data).GetTrialInfo().Single().PaymentHistoryID)
+    End Sub
+
 End Class
