@@ -86,7 +86,7 @@ Public Class cCancelTrialAction
             Dim orderItem As cBillingItemAction = DirectCast(Me.BillingItems.Item(ADX), cBillingItemAction)
             Me.AddSubAction(orderItem, sBuilder, 3 + ADX)
         Next
-        sBuilder.Append(String.Format("<SelectedReason>{0}</SelectedReason>", Me.SelectedReason))
+        sBuilder.Append(String.Format("<SelectedReason>{0}</SelectedReason>", System.Security.SecurityElement.Escape(Me.SelectedReason)))
         Return sBuilder.ToString
     End Function
 
