@@ -154,11 +154,12 @@ Imports PelriRel.Enterprise.Guarantee
 
 			If PaymentTypeID = 6 Then
 				P_Retval = CCInfoTemplate.Replace("**PAYMENTTYPE**", "Credit Card")
+				P_Retval = P_Retval.Replace("**CHECKINHAND**", CheckInHand)
 				P_CreditCardData = CreditCardData.Replace("**CCNUM**", CCNum)
-				P_CreditCardData = P_CreditCardData.Replace("**CARDTYPE**", CardType)
+				P_CreditCardData = P_CreditCardData.Replace("**CARDTYPE**", System.Security.SecurityElement.Escape(CardType))
 				P_CreditCardData = P_CreditCardData.Replace("**CARDNAME**", NameOnCard)
-				P_CreditCardData = P_CreditCardData.Replace("**CID**", CIDCode)
-				P_CreditCardData = P_CreditCardData.Replace("**ZIPCODE**", ZipCode)
+				P_CreditCardData = P_CreditCardData.Replace("**CID**", System.Security.SecurityElement.Escape(CIDCode))
+				P_CreditCardData = P_CreditCardData.Replace("**ZIPCODE**", System.Security.SecurityElement.Escape(ZipCode))
 				P_CreditCardData = P_CreditCardData.Replace("**LAST4**", Last4)
 				P_Retval = P_Retval.Replace("**CCINFO**", P_CreditCardData)
 			Else
@@ -167,7 +168,7 @@ Imports PelriRel.Enterprise.Guarantee
 				' then leaves PaymentType empty.
 				P_Retval = P_Retval.Replace("**PAYMENTTYPE**", [Enum].GetName(GetType(enPaymentTypes), PaymentTypeID))
 
-				P_NoncreditcardData = NonCCData.Replace("**DATA**", CCNum)
+				P_NoncreditcardData = NonCCData.Replace("**DATA**", System.Security.SecurityElement.Escape(CCNum))
 				P_Retval = P_Retval.Replace("**CCINFO**", P_NoncreditcardData)
 			End If
 			P_Retval = P_Retval.Replace("**CurrencyID**", CurrencyID)
