@@ -148,11 +148,13 @@ Public Class CustAddressInfo
 	End Function
 
 	''' <summary>
-	''' Only for rows not yet in the table. Adding a row that already belongs to it, such as one
-	''' from CreateNewAddress, throws ArgumentException.
+	''' Adds a row not yet in the table. A row that already belongs to it, such as one from
+	''' CreateNewAddress, holds its changes already and is not added again.
 	''' </summary>
 	Public Sub SaveAddress(ByRef p_Address As cAddress)
-		Me.m_Addresses.AddCustAddressRow(p_Address.MyRow)
+		If p_Address.MyRow.RowState = DataRowState.Detached Then
+			Me.m_Addresses.AddCustAddressRow(p_Address.MyRow)
+		End If
 	End Sub
 
 End Class
