@@ -57,4 +57,17 @@ Public Class ActionTests
         Assert.Contains("<ProfileID>P-42</ProfileID>", cancel.BuildXML())
     End Sub
 
+    ' A cancellation reason with an ampersand, a subscription's access mask and a purchase
+    ' without subscription items come back from the steps' XML.
+    <Fact>
+    Public Sub CancelReasonMaskAndBarePurchaseAreReadBack()
+        Dim read = RoundTrip(New cCancelSubscriptionAction With {.SelectedReason = "Price & support"},
+                             New cCreateSubscriptionAction With {.MaskValue = 12UL},
+                             New cPurchaseSubscriptionAction)
+
+        Assert.Equal("Price & support", CType(read.GetActionOfType(GetType(cCancelSubscriptionAction)), cCancelSubscriptionAction).SelectedReason)
+        Assert.Equal(12UL, CType(read.GetActionOfType(GetType(cCreateSubscriptionAction)), cCreateSubscriptionAction).MaskValue)
+        Assert.NotNull(read.GetActionOfType(GetType(cPurchaseSubscriptionAction)))
+    End Sub
+
 End Class

@@ -262,4 +262,17 @@ Public Class OrderTests
         Assert.Equal(1003, item.ProductPriceID)
     End Sub
 
+    ' A check payment whose data holds an ampersand is stored with the order and read back.
+    <Fact>
+    Public Sub CheckDataWithAnAmpersandIsReadBack()
+        Dim order = TestData.Order(TestData.Catalog(), "201:4")
+        order.OrderPaymentPref.PaymentTypeID = enPaymentTypes.Check
+        order.OrderPaymentPref.CCNum = "Smith & Sons 1001"
+        order.OrderPaymentPref.CheckInHand = True
+        order.SynchData()
+
+        Dim reloaded As New CustomerOrder(order.OrderInfoData)
+        Assert.Equal("Smith & Sons 1001", reloaded.OrderPaymentPref.CCNum)
+    End Sub
+
 End Class
