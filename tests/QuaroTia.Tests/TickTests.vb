@@ -195,4 +195,18 @@ Public Class TickTests
         Assert.Empty(New cAllAggregateTicks().GetAllSerializedData())
     End Sub
 
+    <Fact>
+    Public Sub DecodedFullTickSerialisedByItsMaskReadsBackWhole()
+        Dim relay As New cVVAllTick()
+        relay.Update(NewFullTick().GetSerializedData())
+        Dim received As New cVVAllTick()
+
+        received.Update(relay.GetSerializedData(False))
+
+        Assert.Equal(300, received.Bid_Size)
+        Assert.Equal(400, received.Ask_Size)
+        Assert.Equal(10.1D, received.Open_Price)
+        Assert.Equal("MSFT", received.VV_Symbol)
+    End Sub
+
 End Class
