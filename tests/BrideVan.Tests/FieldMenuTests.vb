@@ -69,4 +69,15 @@ Public Class FieldMenuTests
         Assert.Throws(Of ArgumentException)(Function() cFieldValidator.ValidateCustomField("ROUND(RV,1)" & vbLf & "ROUND(RS,2)"))
     End Sub
 
+    <Fact>
+    Public Sub CloneOfALayoutFieldWithoutDataType()
+        Dim layout As New dsLayout
+        Dim field As New cField(layout.Field.AddFieldRow(100, "Price", "Price", 2, Nothing, "N2", "Last Price", 0, 3, True))
+
+        Dim copy As cField = field.Clone()
+
+        Assert.Null(copy.DataType)
+        Assert.False(copy.IsCustomField)
+    End Sub
+
 End Class

@@ -55,4 +55,20 @@ Public Class HelperAndProductTests
         Assert.Throws(Of ArgumentNullException)(Function() New FeatureToggleDto(1, Nothing).HasAutoTraderAccess)
     End Sub
 
+    <Fact>
+    Public Sub TwoDigitDaysKeepQuotedText()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES", False)
+        Try
+            Assert.Equal("dd 'de' MMM", cCultureHelp.GetAbbrMonthDayFormat(True))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BitSumTakesTheTopBit()
+        Assert.Equal(Integer.MinValue Or 1, cBitSumBuilder.BuildBitSum(New List(Of Integer) From {0, 31}))
+    End Sub
+
 End Class

@@ -90,4 +90,22 @@ Public Class MarketClockTests
         Assert.Equal("1 Day", New TimePeriod(1, TimeIntervals.Days).BuildCaption())
     End Sub
 
+    <Fact>
+    Public Sub NullCountsWithoutEarlierValues()
+        Dim times As New dsTime
+        Dim monday = times.Time_With_Counts_EOD.AddTime_With_Counts_EODRow(9000, #10/26/2026#, False, False, 20, 4, 1)
+        monday.Setweek_countNull()
+        monday.Setmonth_countNull()
+        times.Time_With_Counts_EOD.AddTime_With_Counts_EODRow(9001, #10/27/2026#, False, False, 21, 4, 1).Setday_countNull()
+        times.Time_With_Counts_EOD.AddTime_With_Counts_EODRow(9002, #10/28/2026#, False, False, 22, 4, 1)
+        Dim minute = times.Time_With_Minute_Counts_Ext.AddTime_With_Minute_Counts_ExtRow(monday, 1000, 7, #10/26/2026#, #10/26/2026 4:40:00 PM#)
+
+        Dim day As New cTime(monday)
+
+        Assert.Equal(0, day.WeekCount)
+        Assert.Equal(0, day.MonthCount)
+        Assert.Equal(0, New cTime(minute).WeekCount)
+        Assert.Equal(9002, day.AddTradingDays(2, times).Time_ID)
+    End Sub
+
 End Class
