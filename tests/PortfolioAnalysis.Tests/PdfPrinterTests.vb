@@ -67,6 +67,18 @@ Public Class PdfPrinterTests
     End Sub
 
     <Fact>
+    Public Sub ConcatenatingAgainToTheSameFileReplacesIt()
+        Dim first As String = MakePdf("first.pdf", PageSize.A4, 2)
+        Dim second As String = MakePdf("second.pdf", PageSize.Letter, 1)
+        Dim target As String = Path.Combine(_folder, "all.pdf")
+
+        Call New PdfPrinter().ConcatenatePdfFiles(target, New List(Of String) From {first, second})
+        Call New PdfPrinter().ConcatenatePdfFiles(target, New List(Of String) From {second})
+
+        Assert.Equal(1, New PdfReader(target).NumberOfPages)
+    End Sub
+
+    <Fact>
     Public Sub TempPdfFileHoldsTheGivenBytes()
         Dim bytes As Byte() = File.ReadAllBytes(MakePdf("source.pdf", PageSize.A4, 1))
 
