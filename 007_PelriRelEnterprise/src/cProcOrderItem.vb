@@ -93,8 +93,8 @@ Public Class cProcOrderItem
         ' replaced by a later step.
         oResponse.Replace("**Description**", Me.Description)
         ' Always gives two decimals: 99.5 gives "99.50" and 0.5 gives ".50". The decimal separator
-        ' follows the current culture.
-        oResponse.Replace("**Cost**", Me.ItemCost.ToString("####.00"))
+        ' is always a point, whatever the current culture.
+        oResponse.Replace("**Cost**", Me.ItemCost.ToString("####.00", Globalization.CultureInfo.InvariantCulture))
         oResponse.Replace("**Quantity**", Me.Quantity.ToString())
         oResponse.Replace("**Taxable**", CStr(IIf(Me.Taxable, "Y", "N")))
         Return oResponse.ToString()
