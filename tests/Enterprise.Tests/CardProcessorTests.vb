@@ -7,7 +7,7 @@ Imports Xunit
 Public Class CardProcessorTests
     Implements IDisposable
 
-    ' Amounts are formatted by the current culture; the tests read them with a decimal point.
+    ' Each test starts under the invariant culture and gives the thread its culture back after.
     Private ReadOnly _culture As CultureInfo = Thread.CurrentThread.CurrentCulture
 
     Public Sub New()
@@ -57,6 +57,22 @@ Public Class CardProcessorTests
         Assert.Contains("&CVV2=&", sent)
         Assert.Contains("&TransactionAmount=99.50", sent)
         Assert.DoesNotContain("City=", sent)
+    End Sub
+
+    <Fact>
+    Public Sub AmountsGoOutWithADecimalPoint_UnderACommaCulture()
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+        Dim refund = New RefundAuthorizationRequest With {.RefundAmount = 12.5D}
+        Assert.Contains("&szAmount=12.50&", Query(refund))
+        refund.FormattedAmount = "0.75"
+        Assert.Equal(0.75D, refund.RefundAmount)
+
+        Dim purchase = New PurchaseAuthorizationRequest With {.Amount = 99.5D}
+        purchase.AddLineItem(819, "Fee", 0.5D, 1, False)
+        Assert.Contains("&TransactionAmount=99.50", Query(purchase))
+        Assert.Equal("819~Fee~.50~1~N||", purchase.OrderString)
+        purchase.FormattedAmount = "1234.50"
+        Assert.Equal(1234.5D, purchase.Amount)
     End Sub
 
 End Class

@@ -19,6 +19,13 @@ Public Class PaymentSuccessTests
         Assert.False(calculator.GetSuccess("Approved", enPaymentTypes.Check, 50D, "058123"))
     End Sub
 
+    <Fact>
+    Public Sub CardPaymentWithoutStatus_IsJudgedByItsApproval()
+        Dim calculator = New PaymentSuccessCalculator()
+        Assert.True(calculator.GetSuccess(Nothing, enPaymentTypes.CreditCard, 99D, "058123"))
+        Assert.False(calculator.GetSuccess(Nothing, enPaymentTypes.CreditCard, 0D, ""))
+    End Sub
+
 End Class
 
 Public Class SubscriptionHistoryTests
@@ -34,6 +41,17 @@ Public Class SubscriptionHistoryTests
         Assert.Equal({3, 2}, history.GetActiveSubscriptionHistory().Select(Function(s) s.SubscriptionID))
         Assert.Equal({3}, history.GetActiveProductSubscriptionHistory(Catalog.UsRealTime).Select(Function(s) s.SubscriptionID))
         Assert.Equal(3, history.GetAllSubscriptionHistory().Count())
+    End Sub
+
+    <Fact>
+    Public Sub History_SurvivesBinarySerialization()
+        Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
+        Dim stream As New System.IO.MemoryStream()
+        formatter.Serialize(stream, Catalog.History(Older, Current, Adjoining))
+        stream.Position = 0
+
+        Dim copy = CType(formatter.Deserialize(stream), SubscriptionHistory)
+        Assert.Equal({3, 2}, copy.GetActiveSubscriptionHistory().Select(Function(s) s.SubscriptionID))
     End Sub
 
     <Fact>
