@@ -56,6 +56,20 @@ Public Class UiJobTests
     End Sub
 
     <Fact>
+    Public Sub EachCommandLineArgumentIsReadByItsWholeName()
+        ' TradeId ends in Id and ExpirationDate in Date; neither is read as the user id or trade date.
+        Using host As New UiHost({"/TradeId=2", "/Id=" & UserId, "/RegionCode=1", "/Symbol=ABC", "/ExpirationDate=2024-11-15", "/TradeDate=2024-10-01"})
+            Assert.Equal(UserId, CInt(host.GetField("_userId")))
+            Assert.Equal(#10/1/2024#, host.CurrentTrade.TradeDate)
+        End Using
+        ' A symbol holding the letters of the QA switch opens no launch dialog.
+        Using host As New UiHost({"/Id=" & UserId, "/RegionCode=1", "/Symbol=SQA", "/TradeDate=2024-10-01"})
+            Assert.False(host.Window.IsDisposed)
+            Assert.Contains(host.Messages, Function(m) m.StartsWith("Symbol not found"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ASampleTradeAddedWithNoSymbolIsAnalysedOnTheMadeUpStock()
         Using host As New UiHost(UserId)
             Dim saveAsOffered As Boolean
@@ -707,6 +721,20 @@ Public Class UiJobTests
 
             Assert.Equal(picked, host.Plays.OptionLegs(0).CurrentDate.Date)
             Assert.Equal(host.Analyzer.Format("{0:CM}", host.Plays.TotalProfit), host.Analyzer.lblPLValue.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ATradeDatedIn2025IsAnalysedFromItsTradeDate()
+        Using host As New UiHost(UserId)
+            host.ClickTrade("Long Call")
+            host.Analyzer.ClearTrades()
+            host.Analyzer.SelectedTradeInformationControl.SetTrade("XYZ", #3/3/2025#)
+            host.ClickTrade("Long Call")
+
+            Assert.Empty(ErrorsShown(host))
+            Assert.Equal(#3/3/2025#, host.Analyzer.dpCurrentDate.MinDate.Date)
+            Assert.Equal(host.Plays.MinExpireDate, host.Analyzer.dpCurrentDate.MaxDate.Date)
         End Using
     End Sub
 
