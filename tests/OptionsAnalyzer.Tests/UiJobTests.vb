@@ -672,6 +672,76 @@ Public Class UiJobTests
     End Sub
 
     <Fact>
+    Public Sub ASaveAsClosedByItsCloseBoxSavesNothing()
+        Using host As New UiHost(UserId)
+            host.ClickTrade("Long Put")
+            Dim before = SavedTradeNames()
+            host.Answer = Sub(dialog) dialog.Close()
+
+            host.Analyzer.SaveCustomerTrade(True)
+
+            Assert.Equal(before, SavedTradeNames())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ContractsAndLongOrShortChosenInTheEditDialogStayWhenTheStrikeChanges()
+        Using host As New UiHost(UserId)
+            EnterSymbol(host, "ABC")
+            host.ClickTrade("Long Call")
+            host.Answer = Sub(dialog)
+                              Dim edit = DirectCast(dialog, frmEditOption)
+                              edit.cboContracts.SelectedItem = 20
+                              edit.cboTradeType.SelectedValue = True
+                              edit.cboStrikePrice.SelectedIndex += 1
+                              GetType(frmEditOption).GetMethod("cboStrikePrice_SelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(edit, {edit.cboStrikePrice, EventArgs.Empty})
+                              UiHost.ClickButton(edit, "OK")
+                          End Sub
+            UiHost.SelectRow(host.Analyzer.grdOptions, Function(r) True)
+
+            host.Call_("grdOptions_LinkClicked", host.Analyzer.grdOptions, New Janus.Windows.GridEX.ColumnActionEventArgs(Nothing))
+
+            Dim trade = host.Plays.OptionLegs(0).OptionTrade
+            Assert.Equal(20, trade.Contracts)
+            Assert.True(trade.IsShort)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AStockLegKeepsItsSharesWhenTheSharesAreLeftBlank()
+        Using host As New UiHost(UserId)
+            EnterSymbol(host, "ABC")
+            host.ClickTrade("Covered Call")
+            Dim stock = host.Plays.StockLegs(0).StockTrade
+            Dim shares = stock.Shares
+            Dim stage = 0
+            host.Answer = Sub(dialog)
+                              If TypeOf dialog IsNot frmEditStock Then
+                                  UiHost.ClickButton(dialog, Nothing)
+                              ElseIf stage = 0 Then
+                                  stage = 1
+                                  DirectCast(dialog, frmEditStock).txtShares.Text = ""
+                                  ' Clicked after this tick, so that the timer can answer the warning.
+                                  dialog.BeginInvoke(New MethodInvoker(Sub()
+                                                                           UiHost.ClickButton(dialog, "OK")
+                                                                           stage = 2
+                                                                       End Sub))
+                              ElseIf stage = 2 Then
+                                  ' Still open after the warning, as .NET keeps it; Mono closes it.
+                                  stage = 3
+                                  UiHost.ClickButton(dialog, "Cancel")
+                              End If
+                          End Sub
+            UiHost.SelectRow(host.Analyzer.grdStock, Function(r) True)
+
+            host.Call_("grdStock_LinkClicked", host.Analyzer.grdStock, New Janus.Windows.GridEX.ColumnActionEventArgs(Nothing))
+
+            Assert.Contains("Please enter a valid price and number of shares.", host.Messages)
+            Assert.Equal(shares, stock.Shares)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ASavedTradeOpensFromAClickOnItsCardAndTheSampleCardsKeepTheirNames()
         Dim tradeName = "Card " & Guid.NewGuid().ToString("N")
         Using host As New UiHost(UserId)
