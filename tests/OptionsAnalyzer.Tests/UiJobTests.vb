@@ -56,6 +56,20 @@ Public Class UiJobTests
     End Sub
 
     <Fact>
+    Public Sub EachCommandLineArgumentIsReadByItsWholeName()
+        ' TradeId ends in Id and ExpirationDate in Date; neither is read as the user id or trade date.
+        Using host As New UiHost({"/TradeId=2", "/Id=" & UserId, "/RegionCode=1", "/Symbol=ABC", "/ExpirationDate=2024-11-15", "/TradeDate=2024-10-01"})
+            Assert.Equal(UserId, CInt(host.GetField("_userId")))
+            Assert.Equal(#10/1/2024#, host.CurrentTrade.TradeDate)
+        End Using
+        ' A symbol holding the letters of the QA switch opens no launch dialog.
+        Using host As New UiHost({"/Id=" & UserId, "/RegionCode=1", "/Symbol=SQA", "/TradeDate=2024-10-01"})
+            Assert.False(host.Window.IsDisposed)
+            Assert.Contains(host.Messages, Function(m) m.StartsWith("Symbol not found"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ASampleTradeAddedWithNoSymbolIsAnalysedOnTheMadeUpStock()
         Using host As New UiHost(UserId)
             Dim saveAsOffered As Boolean
@@ -658,6 +672,76 @@ Public Class UiJobTests
     End Sub
 
     <Fact>
+    Public Sub ASaveAsClosedByItsCloseBoxSavesNothing()
+        Using host As New UiHost(UserId)
+            host.ClickTrade("Long Put")
+            Dim before = SavedTradeNames()
+            host.Answer = Sub(dialog) dialog.Close()
+
+            host.Analyzer.SaveCustomerTrade(True)
+
+            Assert.Equal(before, SavedTradeNames())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ContractsAndLongOrShortChosenInTheEditDialogStayWhenTheStrikeChanges()
+        Using host As New UiHost(UserId)
+            EnterSymbol(host, "ABC")
+            host.ClickTrade("Long Call")
+            host.Answer = Sub(dialog)
+                              Dim edit = DirectCast(dialog, frmEditOption)
+                              edit.cboContracts.SelectedItem = 20
+                              edit.cboTradeType.SelectedValue = True
+                              edit.cboStrikePrice.SelectedIndex += 1
+                              GetType(frmEditOption).GetMethod("cboStrikePrice_SelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(edit, {edit.cboStrikePrice, EventArgs.Empty})
+                              UiHost.ClickButton(edit, "OK")
+                          End Sub
+            UiHost.SelectRow(host.Analyzer.grdOptions, Function(r) True)
+
+            host.Call_("grdOptions_LinkClicked", host.Analyzer.grdOptions, New Janus.Windows.GridEX.ColumnActionEventArgs(Nothing))
+
+            Dim trade = host.Plays.OptionLegs(0).OptionTrade
+            Assert.Equal(20, trade.Contracts)
+            Assert.True(trade.IsShort)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AStockLegKeepsItsSharesWhenTheSharesAreLeftBlank()
+        Using host As New UiHost(UserId)
+            EnterSymbol(host, "ABC")
+            host.ClickTrade("Covered Call")
+            Dim stock = host.Plays.StockLegs(0).StockTrade
+            Dim shares = stock.Shares
+            Dim stage = 0
+            host.Answer = Sub(dialog)
+                              If TypeOf dialog IsNot frmEditStock Then
+                                  UiHost.ClickButton(dialog, Nothing)
+                              ElseIf stage = 0 Then
+                                  stage = 1
+                                  DirectCast(dialog, frmEditStock).txtShares.Text = ""
+                                  ' Clicked after this tick, so that the timer can answer the warning.
+                                  dialog.BeginInvoke(New MethodInvoker(Sub()
+                                                                           UiHost.ClickButton(dialog, "OK")
+                                                                           stage = 2
+                                                                       End Sub))
+                              ElseIf stage = 2 Then
+                                  ' Still open after the warning, as .NET keeps it; Mono closes it.
+                                  stage = 3
+                                  UiHost.ClickButton(dialog, "Cancel")
+                              End If
+                          End Sub
+            UiHost.SelectRow(host.Analyzer.grdStock, Function(r) True)
+
+            host.Call_("grdStock_LinkClicked", host.Analyzer.grdStock, New Janus.Windows.GridEX.ColumnActionEventArgs(Nothing))
+
+            Assert.Contains("Please enter a valid price and number of shares.", host.Messages)
+            Assert.Equal(shares, stock.Shares)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ASavedTradeOpensFromAClickOnItsCardAndTheSampleCardsKeepTheirNames()
         Dim tradeName = "Card " & Guid.NewGuid().ToString("N")
         Using host As New UiHost(UserId)
@@ -707,6 +791,20 @@ Public Class UiJobTests
 
             Assert.Equal(picked, host.Plays.OptionLegs(0).CurrentDate.Date)
             Assert.Equal(host.Analyzer.Format("{0:CM}", host.Plays.TotalProfit), host.Analyzer.lblPLValue.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ATradeDatedIn2025IsAnalysedFromItsTradeDate()
+        Using host As New UiHost(UserId)
+            host.ClickTrade("Long Call")
+            host.Analyzer.ClearTrades()
+            host.Analyzer.SelectedTradeInformationControl.SetTrade("XYZ", #3/3/2025#)
+            host.ClickTrade("Long Call")
+
+            Assert.Empty(ErrorsShown(host))
+            Assert.Equal(#3/3/2025#, host.Analyzer.dpCurrentDate.MinDate.Date)
+            Assert.Equal(host.Plays.MinExpireDate, host.Analyzer.dpCurrentDate.MaxDate.Date)
         End Using
     End Sub
 
