@@ -178,7 +178,7 @@ Public Class BuildOrderRules
         ' Walking from the end means the id returned is that of the qualifying item with the
         ' lowest index.
         For i As Integer = p_OrderItems.Count - 1 To 0 Step -1
-            If p_Catalog.ProductTypes.FindByProductTypeID(p_OrderItems(i).ProductTypeID).CategoryID = 5 Then
+            If p_Catalog.ProductTypes.FindByProductTypeID(p_OrderItems(i).ProductTypeID).CategoryID = enProductCategories.vvEvent Then
                 ' roadshow
                 Select Case p_Catalog.ProductTypes.FindByProductTypeID(p_OrderItems(i).ProductTypeID).SubItemClassID
                     Case 2, 25
@@ -847,7 +847,7 @@ Public Class BuildOrderRules
                     ' Usage is: (Sales Tax ID = 125)
                     lTaxItem = p_OrderItems(i)
                 Else
-                    If p_OrderItems(i).CategoryID <> 12 Then
+                    If p_OrderItems(i).CategoryID <> enProductCategories.Discounts Then
                         lRunningTotal += p_OrderItems(i).FinalPrice
                     Else
                         lRunningTotal -= Math.Abs(p_OrderItems(i).FinalPrice)
@@ -1067,7 +1067,7 @@ Public Class BuildOrderRules
                 bafflewads = True
                 totalAdHocDiscount = Math.Abs(lineItem.FinalPrice)
             Else
-                If lineItem.CategoryID = 12 Then
+                If lineItem.CategoryID = enProductCategories.Discounts Then
                     ' discount
                     totalNormalDiscount -= Math.Abs(lineItem.FinalPrice)
                 Else

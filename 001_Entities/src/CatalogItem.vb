@@ -48,7 +48,7 @@ Public Class CatalogItem
 	''' </summary>
 	Public Sub New(p_OrderItem As OrderItem)
 		m_oOrderItem = p_OrderItem
-		If m_oOrderItem.CategoryID = 8 Then
+		If m_oOrderItem.CategoryID = enProductCategories.Trials Then
 			ItemName = m_oOrderItem.ProductTypeName + " " + m_oOrderItem.PaymentFrequencyName
 		Else
 			ItemName = m_oOrderItem.ProductTypeName

@@ -284,8 +284,8 @@ Public Class CatalogUtility
                             'If customer is outside the USA, use the international rules
                             'If customer is in Canada and rule is domestic and product is in category 8
                             If (p_Country = "USA" AndAlso rule.Domestic) Or _
-                                (p_Country <> "USA" AndAlso Not rule.Domestic AndAlso Not (item.CategoryID = 8 AndAlso p_Country = "Canada")) Or _
-                                (p_Country = "Canada" AndAlso rule.Domestic AndAlso item.CategoryID = 8) Then
+                                (p_Country <> "USA" AndAlso Not rule.Domestic AndAlso Not (item.CategoryID = enProductCategories.Trials AndAlso p_Country = "Canada")) Or _
+                                (p_Country = "Canada" AndAlso rule.Domestic AndAlso item.CategoryID = enProductCategories.Trials) Then
                                 ' The first eligible rule taken must have RegionID -1 or equal a
                                 ' positive p_RegionID; rules for other regions are never chosen.
                                 ' After that, a rule replaces it only if it costs more and its
@@ -594,7 +594,7 @@ Public Class CatalogUtility
         Dim PT_Row As CustCatalog.ProductTypesRow = DirectCast(p_Catalog.ProductTypes.Select("ProductTypeID=" & p_ProductTypeID)(0), ProductTypesRow)
         Dim frequencyChoiceArray As List(Of cFrequencyChoice)
         ' Category 3 products are limited to frequency 4 choices.
-        If p_Catalog.ProductTypes.FindByProductTypeID(p_ProductTypeID).CategoryID = 3 Then
+        If p_Catalog.ProductTypes.FindByProductTypeID(p_ProductTypeID).CategoryID = enProductCategories.Plugin Then
             frequencyChoiceArray = ProductChoices(p_ProductTypeID, p_Catalog, 4, p_CurrencyID)
         Else
             frequencyChoiceArray = ProductChoices(p_ProductTypeID, p_Catalog, p_CurrencyID)
@@ -709,7 +709,7 @@ Public Class CatalogUtility
     Public Shared Sub ConfigureDummySubscriptionOrderItem(ByVal p_item As OrderItem, ByVal p_Catalog As CustCatalog)
 
         With p_item
-            .CategoryID = 1
+            .CategoryID = enProductCategories.Subscription
             .CategoryName = p_Catalog.typProductCategories.FindByCategoryID(.CategoryID).Category
             .ProductTypeName = "Add/Edit Subscription"
             .ProductTypeID = -1  'This needs to be a negative number
@@ -723,7 +723,7 @@ Public Class CatalogUtility
     Public Shared Function GetAddTrialCatalogPlaceholder(ByVal productCatalog As CustCatalog) As OrderItem
         Dim trialOrderItem As New OrderItem()
 
-        trialOrderItem.CategoryID = 8
+        trialOrderItem.CategoryID = enProductCategories.Trials
         trialOrderItem.CategoryName = productCatalog.typProductCategories.FindByCategoryID(trialOrderItem.CategoryID).Category
         trialOrderItem.ProductTypeName = "Configure New Trial"
         trialOrderItem.ProductTypeID = -10 'This needs to be a negative number, following the same convention as the dummy subscription item
@@ -802,7 +802,7 @@ Public Class CatalogUtility
 
             ' Category 8 products use the unfiltered query, so their choices include prices not
             ' open to new purchase.
-            If p_Catalog.ProductTypes.FindByProductTypeID(p_ProductTypeID).CategoryID = 8 Then filterUnLimitedOnly = filter ' This needs to be covered, and this hack is the most consistent patch available, very very very bad
+            If p_Catalog.ProductTypes.FindByProductTypeID(p_ProductTypeID).CategoryID = enProductCategories.Trials Then filterUnLimitedOnly = filter ' This needs to be covered, and this hack is the most consistent patch available, very very very bad
 
             For Each FreqPriceRow As CustCatalog.ProductFrequencyPricesRow In p_Catalog.ProductFrequencyPrices.Select(filterUnLimitedOnly)
                 Dim newFreqChoice As New cFrequencyChoice
@@ -1001,7 +1001,7 @@ Public Class CatalogUtility
     ''' Always one unit at the credit's value, under category 12.
     ''' </summary>
     Public Shared Sub ConfigureOrderCustomerCredit(ByRef p_OrderItem As CustomerCreditOrderItem, ByVal p_CustomerCredit As cCustomerCredit, ByVal p_Catalog As CustCatalog)
-        p_OrderItem.CategoryID = 12
+        p_OrderItem.CategoryID = enProductCategories.Discounts
         p_OrderItem.CategoryName = p_Catalog.typProductCategories.FindByCategoryID(p_OrderItem.CategoryID).Category
         p_OrderItem.ProductTypeID = p_CustomerCredit.ProductTypeID
         p_OrderItem.Quantity = 1
@@ -1124,7 +1124,7 @@ Public Class CatalogUtility
         Dim bDiscount As Boolean
         Dim type As CustCatalog.ProductTypesRow
         type = p_Catalog.ProductTypes.FindByProductTypeID(p_ProductTypeID)
-        If type.CategoryID = 12 Then
+        If type.CategoryID = enProductCategories.Discounts Then
             Try
                 If p_Catalog.NewSubscriptionAddOnChoices.Select("ProductTypeID=" & p_ProductTypeID.ToString).Length > 0 Then
                     bDiscount = True

@@ -302,7 +302,7 @@ Public Class ChangeSubscriptionManager
         If p_Items IsNot Nothing Then
             For Each oldItem As cBillingItemAction In p_Items.GetAllActionsOfType(GetType(cBillingItemAction))
                 Dim prodTypeCategory As Integer = CatalogUtility.GetProductCategory((oldItem.SubItemTypeID), m_Catalog)
-                If prodTypeCategory <> 16 Then
+                If prodTypeCategory <> enProductCategories.ExchangeFee Then
                     If oldItem.ListPrice = 0 And oldItem.FinalPrice < 0 Then
                         totalChargeAmount += oldItem.FinalPrice
                     ElseIf oldItem.ListPrice > 0 And oldItem.FinalPrice > 0 Then
@@ -320,7 +320,7 @@ Public Class ChangeSubscriptionManager
                 For Each newItem As cBillingItemAction In p_Items.GetAllActionsOfType(GetType(cBillingItemAction))
                     If newItem.ListPrice > 0 Then
                         Dim prodTypeCategory As Integer = CatalogUtility.GetProductCategory((newItem.SubItemTypeID), m_Catalog)
-                        If prodTypeCategory <> 16 Then
+                        If prodTypeCategory <> enProductCategories.ExchangeFee Then
                             If Not CatalogUtility.ProductIsSubAddOn(newItem.SubItemTypeID, m_Catalog) Then
                                 If (newItem.Discount >= Math.Abs(leftover)) Then
                                     newItem.Discount -= Math.Abs(leftover)
@@ -347,7 +347,7 @@ Public Class ChangeSubscriptionManager
                 For Each newItem As cBillingItemAction In p_Items.GetAllActionsOfType(GetType(cBillingItemAction))
                     If newItem.ListPrice > 0 Then
                         Dim prodTypeCategory As Integer = CatalogUtility.GetProductCategory((newItem.SubItemTypeID), m_Catalog)
-                        If prodTypeCategory <> 16 Then
+                        If prodTypeCategory <> enProductCategories.ExchangeFee Then
                             If Not CatalogUtility.ProductIsSubAddOn(newItem.SubItemTypeID, m_Catalog) Then
                                 If (newItem.ListPrice >= Math.Abs(leftover)) Then
                                     newItem.Discount += Math.Abs(leftover)

@@ -487,7 +487,7 @@ Imports System.Xml
     End Function
     Private Function ItemIsNotDiscount(ByVal p_oItem As OrderItem) As Boolean
         ' Either test alone marks an item as a discount.
-        If p_oItem.CategoryName = "Discount" Or p_oItem.CategoryID = 12 Then
+        If p_oItem.CategoryName = "Discount" Or p_oItem.CategoryID = enProductCategories.Discounts Then
             Return False
         Else
             Return True

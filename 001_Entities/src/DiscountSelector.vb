@@ -168,7 +168,7 @@ Public Class DiscountSelector
             Throw New ArgumentException(String.Format("Product Type {0} not found.", productTypeId))
         End If
 
-        Return productType.CategoryId = 12
+        Return productType.CategoryId = enProductCategories.Discounts
 
     End Function
 

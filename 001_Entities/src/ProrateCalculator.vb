@@ -101,7 +101,7 @@ Public Class ProrateCalculator
             ' and sub item type 23 are left out of the sum.
             subscriptionPriceToBill = (From i In items Join pt In newSubInfoWrapper.ProductCatalog.ProductTypes _
                                                On DirectCast(i, cBillingItemAction).SubItemTypeID Equals pt.ProductTypeID _
-                                                   Where Not pt.CategoryID = 16 And Not DirectCast(i, cBillingItemAction).SubItemTypeID = 23 _
+                                                   Where Not pt.CategoryID = enProductCategories.ExchangeFee And Not DirectCast(i, cBillingItemAction).SubItemTypeID = 23 _
                                                    Select DirectCast(i, cBillingItemAction).FinalPrice).Sum()
         End If
         Return subscriptionPriceToBill
@@ -124,7 +124,7 @@ Public Class ProrateCalculator
             Dim items As IEnumerable(Of cOrderActionBase) = subItemsAsBillingItemActions.GetAllActionsOfType(GetType(cBillingItemAction))
             subscriptionPrice = (From i In items Join pt In currentSubInfoWrapper.ProductCatalog.ProductTypes _
                                                On DirectCast(i, cBillingItemAction).SubItemTypeID Equals pt.ProductTypeID _
-                                                   Where Not pt.CategoryID = 16 And Not DirectCast(i, cBillingItemAction).SubItemTypeID = 23 _
+                                                   Where Not pt.CategoryID = enProductCategories.ExchangeFee And Not DirectCast(i, cBillingItemAction).SubItemTypeID = 23 _
                                                    Select DirectCast(i, cBillingItemAction).FinalPrice).Sum()
         End If
         Return subscriptionPrice

@@ -308,7 +308,7 @@ Public Class SubInfoActionHelpers
             ' Category 12 and type 588 lines always subtract their absolute value, whatever their
             ' sign. For example, 30 + 20 with a 588 line of 5 gives 45. A type missing from
             ' typProductTypes throws.
-            If mycategoryID = 12 Or myaction.SubItemTypeID = 588 Then
+            If mycategoryID = enProductCategories.Discounts Or myaction.SubItemTypeID = 588 Then
                 returnval -= Math.Abs(myaction.FinalPrice)
             Else
                 returnval += myaction.FinalPrice
@@ -390,7 +390,7 @@ Public Class SubInfoActionHelpers
         Dim nextCredit As Decimal
         Dim nextDiscount As Decimal
         Dim nextPrice As Decimal
-        Dim subItemIsMonthToMonth As Boolean = (curitemtype.CategoryId = 16)
+        Dim subItemIsMonthToMonth As Boolean = (curitemtype.CategoryId = enProductCategories.ExchangeFee)
         Dim numberOfMonthsInFrequency = NumberOfMonthsFromFrequency(_subInfoWrapper.Subscription.PaymentFrequencyID)
         If isRefund Then
             nextPrice = 0D
@@ -518,7 +518,7 @@ Public Class SubInfoActionHelpers
         ' percentage below throw DivideByZeroException.
         Dim totalSubscriptionItemsCost = (From i In _subInfoWrapper.SubscriptionItems
                                           Join pt In _subInfoWrapper.ProductCatalog.ProductTypes On i.SubItemTypeID Equals pt.ProductTypeID
-                                          Where pt.CategoryID <> 16 And i.SubItemTypeID <> 23
+                                          Where pt.CategoryID <> enProductCategories.ExchangeFee And i.SubItemTypeID <> 23
                                           Select i.Price).Sum
 
         Dim myBilledSubItemsTable As SubInfo.BilledSubscriptionItemsDataTable = _subInfoWrapper.SubInfo.BilledSubscriptionItems()
@@ -538,7 +538,7 @@ Public Class SubInfoActionHelpers
                                          Where i.SubscriptionId = subscriptionId _
                                              AndAlso i.PaymentHistoryId = selectedPaymentId _
                                              AndAlso i.FinalPrice < 0 _
-                                             AndAlso p.CategoryId = 1
+                                             AndAlso p.CategoryId = enProductCategories.Subscription
                                        Select Math.Abs(i.FinalPrice)).Sum
 
 

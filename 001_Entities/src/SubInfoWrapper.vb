@@ -575,9 +575,9 @@ Public Class SubInfoWrapper
                 ' category 12 items are always subtracted as a positive amount, and every
                 ' other item adds its price. Example: items priced 50, 10 (category 16) and -5
                 ' (category 12) total 55 with fees and 45 without.
-                If productIsAddon = (includeExchangeFees = False AndAlso productCategory = 16) Then
+                If productIsAddon = (includeExchangeFees = False AndAlso productCategory = enProductCategories.ExchangeFee) Then
                     nFinalPrice += 0
-                ElseIf productIsAddon = (productCategory = 12) Then
+                ElseIf productIsAddon = (productCategory = enProductCategories.Discounts) Then
                     nFinalPrice += (Decimal.MinusOne * Math.Abs(SubscriptionItems.Item(i).Price))
                 Else
                     nFinalPrice += SubscriptionItems.Item(i).Price

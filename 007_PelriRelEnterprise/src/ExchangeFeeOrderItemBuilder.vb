@@ -29,7 +29,7 @@ Public Class ExchangeFeeOrderItemBuilder
                              Where price.PaymentFrequencyId = paymentFrequencyId
                              Select New Entities.OrderItem() With {
                                    .AccessRightsValue = 0UL,
-                                   .CategoryID = 16,
+                                   .CategoryID = Entities.enProductCategories.ExchangeFee,
                                    .PaymentFrequencyID = paymentFrequencyId,
                                    .ProductTypeID = product.ProductTypeId,
                                    .ProductPriceID = price.ProductFrequencyPriceId,
