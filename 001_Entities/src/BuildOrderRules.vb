@@ -171,7 +171,7 @@ Public Class BuildOrderRules
 
         ' Should only be checking [OPT-i - Enterprise Rep Toolkit Purchase] no other ones!
         Dim optiPurchasesInPaymentHist As EnumerableRowCollection(Of BillingHistory.PaymentHistoryItemsRow) = (From row As BillingHistory.PaymentHistoryItemsRow _
-                                                  In p_Custinfo.BillingHistory.PaymentHistoryItems Where row.SubItemTypeID = 340)
+                                                  In p_Custinfo.BillingHistory.PaymentHistoryItems Where row.SubItemTypeID = ProductType.OptionCourseCdSet)
 
         Dim safety As Integer = optiPurchasesInPaymentHist.Count
 
@@ -207,7 +207,7 @@ Public Class BuildOrderRules
                 End Select
             End If
 
-            If p_OrderItems(i).ProductTypeID = 340 Then
+            If p_OrderItems(i).ProductTypeID = ProductType.OptionCourseCdSet Then
                 ' "OPT-i - Enterprise Rep Toolkit Purchase"
                 ' see if customer previously purchased a seminar
                 Dim purchasedSeminars As IEnumerable(Of OrderItem) = From item As OrderItem In p_OrderItems _
@@ -323,7 +323,7 @@ Public Class BuildOrderRules
                             ' discount found
                             eliteDiscountInfo = DirectCast(eliteDiscounts.Select(whereStatement)(0), CustCatalog.Elite_CurrentDiscountsRow)
                             discount = New OrderItem
-                            CatalogUtility.ConfigureOrderItem(discount, 586, productCatalog, 4, _
+                            CatalogUtility.ConfigureOrderItem(discount, ProductType.EliteDiscountProductTypeId, productCatalog, 4, _
                                                               custInfo.BillingPrefs.CurrencyID)
                             discount.PaymentFrequencyID = 4
                             If TypeOf curOrderItem Is SeminarOrderItem Then
@@ -424,7 +424,7 @@ Public Class BuildOrderRules
                         ' discount found
                         eliteDiscountInfo = DirectCast(eliteDiscounts.Select("ProductTypeID=" & processedORderItem.ProductTypeID)(0), CustCatalog.Elite_CurrentDiscountsRow)
                         discount = New OrderItem
-                        CatalogUtility.ConfigureOrderItem(discount, 586, p_Catalog, 4, p_Custinfo.BillingPrefs.CurrencyID)
+                        CatalogUtility.ConfigureOrderItem(discount, ProductType.EliteDiscountProductTypeId, p_Catalog, 4, p_Custinfo.BillingPrefs.CurrencyID)
 
                         discount.PaymentFrequencyID = 4
 
@@ -484,9 +484,9 @@ Public Class BuildOrderRules
 
             'set the plugin charge for the billing history    Auto-Tester
             For Each _item As OrderItem In p_CustOrder.OrderItems
-                If _item.ProductTypeID = 237 Then
+                If _item.ProductTypeID = ProductType.SimulatorId Then
                     If Not p_Customer.BillingHistory Is Nothing Then
-                        _item.Discount = p_Customer.SubInfo.PluginCharge(334)
+                        _item.Discount = p_Customer.SubInfo.PluginCharge(ProductType.AutoTesterId)
                     End If
                 End If
             Next
@@ -494,9 +494,9 @@ Public Class BuildOrderRules
 
 
         For Each item In p_CustOrder.OrderItems
-            If item.ProductTypeID = 334 Then
+            If item.ProductTypeID = ProductType.AutoTesterId Then
                 For Each oItem In p_CustOrder.OrderItems
-                    If oItem.ProductTypeID = 237 Then
+                    If oItem.ProductTypeID = ProductType.SimulatorId Then
                         PackageDeduction = CType(p_Catalog.ProductFrequencyPrices.Select("productTypeID=" & item.ProductTypeID), CustCatalog.ProductFrequencyPricesRow())
                         If PackageDeduction.Length > 0 Then
                             lItemtoRemove = item
@@ -793,7 +793,7 @@ Public Class BuildOrderRules
 
                 With taxItem
                     .ProductTypeName = "Sales Tax"
-                    .ProductTypeID = 125 ' Usage is: (Sales Tax ID = 125)
+                    .ProductTypeID = enStaticProductTypes.SalesTax ' Usage is: (Sales Tax ID = 125)
                     .PaymentFrequencyID = 4 ' FREE
                     .ListPrice = Math.Round(subTotal * calculatedTaxRate, 2)
                     .Discount = 0
@@ -843,7 +843,7 @@ Public Class BuildOrderRules
             ' Scanning from the end, the tax line kept is the one with the lowest index if several
             ' 125 lines exist.
             For i = p_OrderItems.Count - 1 To 0 Step -1
-                If p_OrderItems(i).ProductTypeID = 125 Then
+                If p_OrderItems(i).ProductTypeID = enStaticProductTypes.SalesTax Then
                     ' Usage is: (Sales Tax ID = 125)
                     lTaxItem = p_OrderItems(i)
                 Else
@@ -871,7 +871,7 @@ Public Class BuildOrderRules
 
                 With lTaxItem
                     .ProductTypeName = "Sales Tax"
-                    .ProductTypeID = 125 ' Usage is: (Sales Tax ID = 125)
+                    .ProductTypeID = enStaticProductTypes.SalesTax ' Usage is: (Sales Tax ID = 125)
                     .PaymentFrequencyID = 4 ' FREE
                     .ListPrice = Math.Round(lRunningTotal * lCalculatedTaxRate, 2)
                     .Discount = 0
@@ -898,7 +898,7 @@ Public Class BuildOrderRules
         Dim discounter As DiscountSelector = DiscountSelectorBuilder.GetDiscountSelector(catalog)
 
         For Each billAction As cBillingItemAction In billingActions
-            If (billAction.SubItemTypeID = 125) Then
+            If (billAction.SubItemTypeID = enStaticProductTypes.SalesTax) Then
                 taxBillingItemAction = billAction
             Else ' don't total up the tax, just take the running total.
                 If (discounter.IsDiscountItem(billAction.SubItemTypeID) = True) Then
@@ -915,7 +915,7 @@ Public Class BuildOrderRules
         If taxBillingItemAction Is Nothing Then
             taxBillingItemAction = New cBillingItemAction
             taxBillingItemAction.Quantity = 1
-            taxBillingItemAction.SubItemTypeID = 125 ' Usage is: (Sales Tax ID = 125)
+            taxBillingItemAction.SubItemTypeID = enStaticProductTypes.SalesTax ' Usage is: (Sales Tax ID = 125)
             taxBillingItemAction.PaymentFrequencyID = 4
             billingActions.Add(taxBillingItemAction)
         End If
@@ -1178,9 +1178,9 @@ Public Class BuildOrderRules
         End If
 
         ' The credit goes into billing item actions only when the order already has actions.
-        Dim credit As New OrderItem(669)
+        Dim credit As New OrderItem(ProductType.AnnualRenewalDiscount)
 
-        CatalogUtility.ConfigureOrderItem(credit, 669, catalog, 4, customer.BillingPrefs.CurrencyID)
+        CatalogUtility.ConfigureOrderItem(credit, ProductType.AnnualRenewalDiscount, catalog, 4, customer.BillingPrefs.CurrencyID)
         With credit
             .PaymentFrequencyID = 4
             .ListPrice = 100

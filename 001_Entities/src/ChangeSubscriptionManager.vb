@@ -89,7 +89,7 @@ Public Class ChangeSubscriptionManager
         Dim pairedItems = From oldBillingItem As cBillingItemAction In originalBillingItems.GetAllActionsOfType(GetType(cBillingItemAction))
                           Join newBillingItem As cBillingItemAction In newBillingItems.GetAllActionsOfType(GetType(cBillingItemAction))
                           On oldBillingItem.SubItemTypeID Equals newBillingItem.SubItemTypeID And oldBillingItem.PaymentFrequencyID Equals newBillingItem.PaymentFrequencyID
-                          Where oldBillingItem.SubItemTypeID <> 137
+                          Where oldBillingItem.SubItemTypeID <> enStaticProductTypes.PelriRelProGraphicsSeatLicense
         ' Seat license billing items can only be paired up if there is a 1 to 1 mapping (ordered by product being and descending list price)
         ' (eg) Owner change where owner does not have a seat license and member is changed to owner.
 
@@ -109,7 +109,7 @@ Public Class ChangeSubscriptionManager
     ''' </summary>
     Private Function GetSeatLicenseActionsWithId(actions As cOrderActionCollection, isNewActions As Boolean) As IEnumerable(Of Tuple(Of Integer, cBillingItemAction))
         Dim seatLicenseActions As IEnumerable(Of cBillingItemAction) = From license As cBillingItemAction In actions.GetAllActionsOfType(GetType(cBillingItemAction))
-                                                                       Where license.SubItemTypeID = 137
+                                                                       Where license.SubItemTypeID = enStaticProductTypes.PelriRelProGraphicsSeatLicense
         Dim orderedSeatLicenseActions As IEnumerable(Of cBillingItemAction)
         If isNewActions Then
             ' Ascending Order

@@ -1597,11 +1597,11 @@ Imports System.Xml
     Private Function IsOrderItemSubscriptionPluginHybrid(productTypeId As Integer) As Boolean
         Dim isSubscriptionPluginHybrid = False
         Select Case productTypeId
-            Case 334,
-                78,
-                132,
-                648,
-                698
+            Case ProductType.AutoTesterId,
+                ProductType.OptionsAnalyzerId,
+                ProductType.ProTrader6Id,
+                ProductType.ProTrader7Id,
+                ProductType.WatchdogId
                 isSubscriptionPluginHybrid = True
         End Select
 
@@ -1673,7 +1673,7 @@ Imports System.Xml
     End Function
 
     Private Function CollectionHasOptionDynamics(ByVal productTypeIds As IEnumerable(Of Integer)) As Boolean
-        Return productTypeIds.Any(Function(x) x = 852)
+        Return productTypeIds.Any(Function(x) x = ProductType.OptionDynamics)
     End Function
 
 #End Region
@@ -1733,7 +1733,7 @@ Imports System.Xml
     End Function
     Private Function OrderHasDerbyProduct() As Boolean
         For Each derbyItem As OrderItem In OrderItems
-            If derbyItem.ProductTypeID = 649 Then
+            If derbyItem.ProductTypeID = ProductType.RealTimeDerbyId Then
                 Return True
             End If
         Next

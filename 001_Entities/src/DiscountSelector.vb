@@ -96,33 +96,33 @@ Public Class DiscountSelector
         ' Example: base 4 with add-on 5 gives 761, base 2 with add-on 4 gives -1.
         Select Case baseProductMarketAccessRight.AccessMethodId
             Case 1
-                discountTypeId = 577
+                discountTypeId = ProductType.SecondExpressCountryFreeDiscountId
             Case 2
                 Select Case addOnMarketAccessRight.AccessMethodId
                     Case 1
-                        discountTypeId = 577
+                        discountTypeId = ProductType.SecondExpressCountryFreeDiscountId
                     Case 2
-                        discountTypeId = 576
+                        discountTypeId = ProductType.SecondOnlineCountryFreeDiscountId
                 End Select
             Case 5
                 Select Case addOnMarketAccessRight.AccessMethodId
                     Case 5
                         discountTypeId = _noDiscountProductTypeId
                     Case 2
-                        discountTypeId = 576
+                        discountTypeId = ProductType.SecondOnlineCountryFreeDiscountId
                     Case 1
-                        discountTypeId = 577
+                        discountTypeId = ProductType.SecondExpressCountryFreeDiscountId
                 End Select
             Case 4
                 Select Case addOnMarketAccessRight.AccessMethodId
                     Case 4
                         discountTypeId = _noDiscountProductTypeId
                     Case 5
-                        discountTypeId = 761
+                        discountTypeId = ProductType.SecondIntradayCountryFreeDiscountId
                     Case 2
-                        discountTypeId = 576
+                        discountTypeId = ProductType.SecondOnlineCountryFreeDiscountId
                     Case 1
-                        discountTypeId = 577
+                        discountTypeId = ProductType.SecondExpressCountryFreeDiscountId
                 End Select
         End Select
 
@@ -135,9 +135,9 @@ Public Class DiscountSelector
     ''' </summary>
     Public Shared Function IsSecondCountryDiscountInList(ByVal queryList As IEnumerable(Of Integer)) As Boolean
 
-        Dim discountValues As IEnumerable(Of Integer) = {577, _
-               576, _
-               761}
+        Dim discountValues As IEnumerable(Of Integer) = {ProductType.SecondExpressCountryFreeDiscountId, _
+               ProductType.SecondOnlineCountryFreeDiscountId, _
+               ProductType.SecondIntradayCountryFreeDiscountId}
 
         Return (From d In discountValues, i In queryList Where d = i _
                  Select d).Any
@@ -149,9 +149,9 @@ Public Class DiscountSelector
     ''' </summary>
     Public Shared Function IsSecondCountryDiscount(ByVal productTypeId As Integer) As Boolean
 
-        Dim discountValues As IEnumerable(Of Integer) = {577, _
-               576, _
-                761}
+        Dim discountValues As IEnumerable(Of Integer) = {ProductType.SecondExpressCountryFreeDiscountId, _
+               ProductType.SecondOnlineCountryFreeDiscountId, _
+                ProductType.SecondIntradayCountryFreeDiscountId}
 
         Return discountValues.Contains(productTypeId)
 

@@ -880,14 +880,14 @@ Public Class SubscriptionBuilder
 
         Dim toAdd As New cSubscriptionRow
         ' Each call adds another item with no duplicate check. A missing catalog row throws.
-        Dim AddonRow As CustCatalog.NewSubscriptionAddOnChoicesRow = GetAddOnRowProdAndFreq(253, p_FreqID)
+        Dim AddonRow As CustCatalog.NewSubscriptionAddOnChoicesRow = GetAddOnRowProdAndFreq(ProductType.IntradayTimingSystem, p_FreqID)
         Dim newSubItem As SubInfo.SubscriptionItemsRow
 
         If AddonRow IsNot Nothing Then
 
             With toAdd
                 .ProductName = "VVITS"
-                .ProductTypeID = 253
+                .ProductTypeID = ProductType.IntradayTimingSystem
                 .PaymentFrequencyID = p_FreqID
                 .SubItemPrice = AddonRow.price
                 .SubItemPriceID = AddonRow.SubItemPriceID
@@ -913,7 +913,7 @@ Public Class SubscriptionBuilder
 
         Dim toAdd As New cSubscriptionRow
         Dim newSubItem As SubInfo.SubscriptionItemsRow
-        Dim AddonRow As CustCatalog.NewSubscriptionAddOnChoicesRow = GetAddOnRowProdAndFreq(649, PayFreq)
+        Dim AddonRow As CustCatalog.NewSubscriptionAddOnChoicesRow = GetAddOnRowProdAndFreq(ProductType.RealTimeDerbyId, PayFreq)
 
 
         ' If the item is already present, or the catalog has no row for this frequency, nothing is
@@ -923,7 +923,7 @@ Public Class SubscriptionBuilder
             If AddonRow IsNot Nothing Then
                 With toAdd
                     .ProductName = "RealTime Derby"
-                    .ProductTypeID = 649
+                    .ProductTypeID = ProductType.RealTimeDerbyId
                     .PaymentFrequencyID = PayFreq
                     .SubItemPrice = AddonRow.price
                     .SubItemPriceID = AddonRow.SubItemPriceID

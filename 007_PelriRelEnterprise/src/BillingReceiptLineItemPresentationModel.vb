@@ -136,7 +136,7 @@ Public Class BillingReceiptLineItemPresentationModel
     ''' </summary>
     Public Function GetIsShippingRow() As Boolean
 
-        Return Me.ProductTypeId = 23
+        Return Me.ProductTypeId = Entities.enStaticProductTypes.Shipping
 
     End Function
 
@@ -146,7 +146,7 @@ Public Class BillingReceiptLineItemPresentationModel
     ''' </summary>
     Public Function GetIsTaxRow() As Boolean
 
-        Return Me.ProductTypeId = 125
+        Return Me.ProductTypeId = Entities.enStaticProductTypes.SalesTax
 
     End Function
 

@@ -96,9 +96,9 @@ Public Class ExchangeFeeProcessor
                 ' The billing country, not the product, decides which of the two Canadian fee ids
                 ' applies.
                 If countryId = _caCountryCode Then
-                    exchangeFees.Add(817)
+                    exchangeFees.Add(Entities.ProductType.CaRealTimeExchangeFee)
                 Else
-                    exchangeFees.Add(820)
+                    exchangeFees.Add(Entities.ProductType.CaRealTimeNonResidentExchangeFee)
                 End If
             End If
         End If
