@@ -323,9 +323,9 @@ Public Class BuildOrderRules
                             ' discount found
                             eliteDiscountInfo = DirectCast(eliteDiscounts.Select(whereStatement)(0), CustCatalog.Elite_CurrentDiscountsRow)
                             discount = New OrderItem
-                            CatalogUtility.ConfigureOrderItem(discount, ProductType.EliteDiscountProductTypeId, productCatalog, 4, _
+                            CatalogUtility.ConfigureOrderItem(discount, ProductType.EliteDiscountProductTypeId, productCatalog, PaymentFrequency.OneTimeCharge, _
                                                               custInfo.BillingPrefs.CurrencyID)
-                            discount.PaymentFrequencyID = 4
+                            discount.PaymentFrequencyID = PaymentFrequency.OneTimeCharge
                             If TypeOf curOrderItem Is SeminarOrderItem Then
                                 discountAmount = GetEliteSeminarDiscount(CType(curOrderItem, SeminarOrderItem), _
                                                                          eliteDiscountInfo, custServer)
@@ -424,9 +424,9 @@ Public Class BuildOrderRules
                         ' discount found
                         eliteDiscountInfo = DirectCast(eliteDiscounts.Select("ProductTypeID=" & processedORderItem.ProductTypeID)(0), CustCatalog.Elite_CurrentDiscountsRow)
                         discount = New OrderItem
-                        CatalogUtility.ConfigureOrderItem(discount, ProductType.EliteDiscountProductTypeId, p_Catalog, 4, p_Custinfo.BillingPrefs.CurrencyID)
+                        CatalogUtility.ConfigureOrderItem(discount, ProductType.EliteDiscountProductTypeId, p_Catalog, PaymentFrequency.OneTimeCharge, p_Custinfo.BillingPrefs.CurrencyID)
 
-                        discount.PaymentFrequencyID = 4
+                        discount.PaymentFrequencyID = PaymentFrequency.OneTimeCharge
 
                         If TypeOf processedORderItem Is SeminarOrderItem Then
                             discountAmount = GetEliteSeminarDiscount(CType(processedORderItem, SeminarOrderItem), eliteDiscountInfo, custServer)
@@ -1180,9 +1180,9 @@ Public Class BuildOrderRules
         ' The credit goes into billing item actions only when the order already has actions.
         Dim credit As New OrderItem(ProductType.AnnualRenewalDiscount)
 
-        CatalogUtility.ConfigureOrderItem(credit, ProductType.AnnualRenewalDiscount, catalog, 4, customer.BillingPrefs.CurrencyID)
+        CatalogUtility.ConfigureOrderItem(credit, ProductType.AnnualRenewalDiscount, catalog, PaymentFrequency.OneTimeCharge, customer.BillingPrefs.CurrencyID)
         With credit
-            .PaymentFrequencyID = 4
+            .PaymentFrequencyID = PaymentFrequency.OneTimeCharge
             .ListPrice = 100
             .Discount = 0
             .AccessRightsValue = 0 'Zero out the OPTi Access Rights when adding OPTi renewal to matrix.
