@@ -1055,7 +1055,7 @@ Public Class BuildOrderRules
     ''' 150, so True. With no 587 line the result is False.
     ''' </summary>
     Public Shared Function AdHocDiscountTooHigh(ByRef p_Orderinfo As CustomerOrder) As Boolean
-        Dim bafflewads As Boolean = False
+        Dim hasAdHocDiscount As Boolean = False
         Dim totalAdHocDiscount As Decimal
         Dim totalNormalDiscount As Decimal
         Dim lineItem As OrderItem
@@ -1064,7 +1064,7 @@ Public Class BuildOrderRules
             lineItem = p_Orderinfo.OrderItems(i)
             If lineItem.ProductTypeID = 587 Then
                 ' ad hoc discount
-                bafflewads = True
+                hasAdHocDiscount = True
                 totalAdHocDiscount = Math.Abs(lineItem.FinalPrice)
             Else
                 If lineItem.CategoryID = enProductCategories.Discounts Then
@@ -1077,7 +1077,7 @@ Public Class BuildOrderRules
             End If
         Next
 
-        If bafflewads Then
+        If hasAdHocDiscount Then
             Return totalAdHocDiscount > totalNormalDiscount
         Else
             Return False

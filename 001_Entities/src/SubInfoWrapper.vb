@@ -1215,13 +1215,13 @@ Public Class SubInfoWrapper
     End Function
 
     Public Function GetAutoConversionForTrialID(p_iTrialID As Integer) As SubInfo.AutoConversionInfoRow
-        Dim autoconversionow As SubInfo.AutoConversionInfoRow = Nothing
+        Dim autoConversionRow As SubInfo.AutoConversionInfoRow = Nothing
         If Not _subInfo Is Nothing Then
             If _subInfo.TrialInfo.Select("TrialID = " & p_iTrialID).GetUpperBound(0) >= 0 Then
-                autoconversionow = CType(_subInfo.TrialInfo.Select("TrialID = " & p_iTrialID)(0), SubInfo.AutoConversionInfoRow)
+                autoConversionRow = CType(_subInfo.TrialInfo.Select("TrialID = " & p_iTrialID)(0), SubInfo.AutoConversionInfoRow)
             End If
         End If
-        Return autoconversionow
+        Return autoConversionRow
     End Function
     Public Sub AddPlugin(ByRef p_PluginRow As SubInfo.PluginInfoRow)
         _subInfo.PluginInfo.AddPluginInfoRow(p_PluginRow)

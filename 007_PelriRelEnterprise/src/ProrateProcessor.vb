@@ -18,9 +18,7 @@ Public Class ProrateProcessor
 
     Public Function GetProrateResultExtendingEndDate(originalAmountBilled As Decimal, originalPaidStartDate As Date, originalPaidEndDate As Date, originalExtendedEndDate As Date, newStartDate As Date, newAmountToBill As Decimal, newPaymentFrequency As PaymentFrequency) As ProrateResult Implements IProrateProcessor.GetProrateResultExtendingEndDate
 
-        ' Despite its name, this is the unused money credit, since it is later divided by a daily
-        ' price.
-        Dim daysProratedRemaining As Decimal = _prorateCalculator.CalculateProrateRemaining(originalPaidStartDate, originalPaidEndDate, originalAmountBilled, newStartDate, _prorateIntervalToUse)
+        Dim unusedCreditAmount As Decimal = _prorateCalculator.CalculateProrateRemaining(originalPaidStartDate, originalPaidEndDate, originalAmountBilled, newStartDate, _prorateIntervalToUse)
 
         Dim numberOfTotalDaysForPaymentFrequency As Integer = GetNumberOfDaysFromPaymentFrequency(newPaymentFrequency)
         ' The year always has more than zero days, but a zero newAmountToBill makes dailyNewAmount
@@ -29,7 +27,7 @@ Public Class ProrateProcessor
 
         ' Turns the credit into days at the new price. For example, 365 billed over 365 days is 1
         ' a day, so a credit of 30 adds 30 days to the 365-day term.
-        Dim prorateDaysForNewAmount As Decimal = daysProratedRemaining / dailyNewAmount
+        Dim prorateDaysForNewAmount As Decimal = unusedCreditAmount / dailyNewAmount
         Dim totalNewPaidDays As Decimal = prorateDaysForNewAmount + numberOfTotalDaysForPaymentFrequency
         Dim paidEndDate As Date = DateAdd(DateInterval.Day, totalNewPaidDays, newStartDate)
 
