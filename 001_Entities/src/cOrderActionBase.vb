@@ -69,7 +69,7 @@ Public MustInherit Class cOrderActionBase
 
 #End Region
 
-#Region " XXX "
+#Region " Public Methods "
 
     Public Function BuildXML() As String Implements iOrderAction.BuildXML
 
