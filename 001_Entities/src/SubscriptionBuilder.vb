@@ -105,7 +105,6 @@ Public Class SubscriptionBuilder
         '//  1) Can search for simple Masks
 
         '/////////////////////
-        '//  Bug 7151
         '//  if searching for annual MSN, VVWEB and ATP accesses then enterprise currency is involved
         '//
         '//  if searching for RT Sofware with MSN, and ATP accesses
