@@ -1,4 +1,4 @@
-''' <summary>B2: fields, data types and field menus from the menu data.</summary>
+''' <summary>Fields, data types and field menus from the menu data.</summary>
 Public Class FieldMenuTests
 
     Private Const DayAndWeek As Integer = 2 Or 4

@@ -3,7 +3,7 @@ Imports System.IO
 Imports System.Runtime.Serialization
 Imports PelriRel
 
-''' <summary>B6 colour and number helpers, and B7 product access and program records.</summary>
+''' <summary>Colour and number helpers, and product access and program records.</summary>
 Public Class HelperAndProductTests
 
     <Fact>

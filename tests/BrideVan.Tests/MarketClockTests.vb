@@ -1,4 +1,4 @@
-''' <summary>B1: Eastern time, trading days and market hours.</summary>
+''' <summary>Eastern time, trading days and market hours.</summary>
 Public Class MarketClockTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>B3: stocks, sectors, industries and watchlists.</summary>
+''' <summary>Stocks, sectors, industries and watchlists.</summary>
 Public Class StockTests
 
     <Fact>

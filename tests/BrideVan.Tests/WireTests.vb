@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Runtime.Remoting
 Imports System.Runtime.Serialization
 
-''' <summary>B4 and B5: DataSets over the wire and remote objects.</summary>
+''' <summary>DataSets over the wire and remote objects.</summary>
 Public Class WireTests
 
     <Fact>

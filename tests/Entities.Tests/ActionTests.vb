@@ -10,7 +10,7 @@ Public Class ActionTests
         Return read
     End Function
 
-    ' E10: the steps an order writes are read back as the same kinds with their values.
+    ' The steps an order writes are read back as the same kinds with their values.
     <Fact>
     Public Sub OrderStepsAreReadBackFromTheirXml()
         Dim registration As New cAddSeminarRegistrationAction With {.OrderID = 77, .SeminarID = 12, .CustomerID = 5001}

@@ -12,7 +12,7 @@ Public Class BinaryContactTests
         End Sub
     End Class
 
-    ' E14: a contact's bytes are fetched by its id from the data service and saved back.
+    ' A contact's bytes are fetched by its id from the data service and saved back.
     <Fact>
     Public Sub ContactBytesComeFromAndGoToTheDataService()
         Dim store As New MemoryContacts

@@ -2,7 +2,7 @@ Imports Entities.DatasetAdapters
 
 Public Class CatalogTests
 
-    ' E8: end dates, frequency classes and the catalog adapter over the same catalog.
+    ' End dates, frequency classes and the catalog adapter over the same catalog.
     <Fact>
     Public Sub CatalogGivesEndDatesFrequencyClassesAndProductTypes()
         Dim catalog = TestData.Catalog()
@@ -16,7 +16,7 @@ Public Class CatalogTests
         Assert.Equal(12, adapter.GetProductTypes().Single(Function(p) p.ProductTypeId = 301).CategoryId)
     End Sub
 
-    ' E3: a discount item is one of category 12, and the second-country discounts are the three
+    ' A discount item is one of category 12, and the second-country discounts are the three
     ' listed types.
     <Fact>
     Public Sub DiscountSelectorKnowsDiscountItems()
@@ -28,7 +28,7 @@ Public Class CatalogTests
         Assert.False(DiscountSelector.IsSecondCountryDiscount(101))
     End Sub
 
-    ' E3: a customer outside the USA with a base and an add-on market gets the free country.
+    ' A customer outside the USA with a base and an add-on market gets the free country.
     <Fact>
     Public Sub AutomaticDiscountDependsOnCountryAndAccessMethods()
         Dim products = {New MarketAccessProduct(101, MarketAccessProductKinds.BaseSubscriptionProduct, New MarketAccessRight(1, 4)),
@@ -42,7 +42,7 @@ Public Class CatalogTests
         Assert.Equal(-1, selector.GetAutomaticDiscountForOrder(customer, {101}))
     End Sub
 
-    ' E8: the prodbit joins the access masks of the ordered products.
+    ' The prodbit joins the access masks of the ordered products.
     <Fact>
     Public Sub ProdbitJoinsAccessMasks()
         Dim calc As New ProdbitCalculator({New ProductAccessRight(1, 101, 7), New ProductAccessRight(2, 201, 8)},

@@ -1,6 +1,6 @@
 Public Class CustomerTests
 
-    ' E9: the customer record wraps its rows: contact, addresses by type, payment and type.
+    ' The customer record wraps its rows: contact, addresses by type, payment and type.
     <Fact>
     Public Sub CustomerRecordWrapsItsRows()
         Dim customer = TestData.Customer()

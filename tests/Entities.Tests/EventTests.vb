@@ -8,7 +8,7 @@ Public Class EventTests
         Return t
     End Function
 
-    ' E12: guest discounts follow the seminar's rule until its deadline.
+    ' Guest discounts follow the seminar's rule until its deadline.
     <Fact>
     Public Sub GuestDiscountsFollowTheSeminarRule()
         Assert.Equal(1, SeminarGuestPricingRules.getNumDiscountsToApply(3, Rules(1, Today.AddDays(5))))
@@ -18,7 +18,7 @@ Public Class EventTests
         Assert.Equal(0, SeminarGuestPricingRules.getNumDiscountsToApply(3, New Data.DataTable))
     End Sub
 
-    ' E12: the guest step of a registration keeps its guest through its XML.
+    ' The guest step of a registration keeps its guest through its XML.
     <Fact>
     Public Sub GuestStepRoundTrips()
         Dim node As New Xml.XmlDocument

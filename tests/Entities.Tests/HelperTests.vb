@@ -1,6 +1,6 @@
 Public Class HelperTests
 
-    ' E13: an order's type comes from its first listed kind of step, and a customer record is
+    ' An order's type comes from its first listed kind of step, and a customer record is
     ' built from an order's contact.
     <Fact>
     Public Sub OrderTypeAndCustomerFromOrder()

@@ -1,6 +1,6 @@
 Public Class OrderTests
 
-    ' E1: an order is totalled, turned into actions and rebuilt from them with the same items.
+    ' An order is totalled, turned into actions and rebuilt from them with the same items.
     <Fact>
     Public Sub OrderRebuiltFromItsActionsKeepsItemsAndTotal()
         Dim catalog = TestData.Catalog()
@@ -17,7 +17,7 @@ Public Class OrderTests
         Assert.NotNull(rebuilt.OrderActionList.GetActionOfType(GetType(cPurchaseSubscriptionAction)))
     End Sub
 
-    ' E1, E10: an order holding a subscription purchase, a plugin trial conversion, a
+    ' An order holding a subscription purchase, a plugin trial conversion, a
     ' subscription change, an e-mail and a cancelled trial is rebuilt from its XML, and the steps
     ' read back write the same XML again.
     <Fact>
@@ -46,7 +46,7 @@ Public Class OrderTests
         Assert.Equal("No time", CType(rebuilt.OrderActionList.GetActionOfType(GetType(cCancelTrialAction)), cCancelTrialAction).SelectedReason)
     End Sub
 
-    ' E2: tax is added as a sales tax item and as a billing item of the built actions.
+    ' Tax is added as a sales tax item and as a billing item of the built actions.
     <Fact>
     Public Sub TaxAddedAfterActionsReachesTheBillingItems()
         Dim catalog = TestData.Catalog()
@@ -63,7 +63,7 @@ Public Class OrderTests
         Assert.Equal(218.9D, CType(order.OrderActionList.GetActionOfType(GetType(cBillingAction)), cBillingAction).OrderAmount)
     End Sub
 
-    ' E11: a shippable item is packed into a shipment that is not yet sent, and its shipping
+    ' A shippable item is packed into a shipment that is not yet sent, and its shipping
     ' steps come back when the order is rebuilt from its actions.
     <Fact>
     Public Sub ShippableItemIsPackedAndItsShippingStepsReadBack()
@@ -85,7 +85,7 @@ Public Class OrderTests
         Assert.Equal(CInt(cQueuePrintAction.enumLetter.Shipping_Label), CType(actions.GetActionOfType(GetType(cQueuePrintAction)), cQueuePrintAction).LetterID)
     End Sub
 
-    ' E11: two packages on one shipment are two package rows, and the order rebuilt from its
+    ' Two packages on one shipment are two package rows, and the order rebuilt from its
     ' actions ships by the method of the catalog's rule.
     <Fact>
     Public Sub TwoPackagesShipByTheCatalogRule()
@@ -137,7 +137,7 @@ Public Class OrderTests
         Assert.Equal(-50D, item.FinalPrice)
     End Sub
 
-    ' E1: after the customer changes, the order is rebuilt from its actions with its deals and
+    ' After the customer changes, the order is rebuilt from its actions with its deals and
     ' shipping redone.
     <Fact>
     Public Sub OrderIsRebuiltForTheCustomerWithShipping()
@@ -154,7 +154,7 @@ Public Class OrderTests
         Assert.Equal(1, rebuilt.CustomerShipment.ShippingItems.Count)
     End Sub
 
-    ' E2: the deals of a plain order leave its items and add the tax.
+    ' The deals of a plain order leave its items and add the tax.
     <Fact>
     Public Sub DealsOfAPlainOrderAddOnlyTax()
         Dim catalog = TestData.Catalog()
@@ -166,7 +166,7 @@ Public Class OrderTests
         Assert.Equal(273.85, order.OrderTotal, 2)
     End Sub
 
-    ' E2: an Elite customer gets the catalog's Elite discount on an item whose payment frequency
+    ' An Elite customer gets the catalog's Elite discount on an item whose payment frequency
     ' the discount row allows.
     <Fact>
     Public Sub EliteDealDiscountsEligibleItems()
@@ -210,7 +210,7 @@ Public Class OrderTests
         Assert.Equal("Call first", order.GetBillingComments().Trim())
     End Sub
 
-    ' E2: a cash payment above or below the order adds an over- or underpayment line, with the
+    ' A cash payment above or below the order adds an over- or underpayment line, with the
     ' product ids from the settings.
     <Fact>
     Public Sub CashPaymentsOffTheTotalAddBalancingLines()
@@ -230,7 +230,7 @@ Public Class OrderTests
         Assert.Equal(-49D, order.OrderItems.Single(Function(i) i.ProductTypeID = 582).ListPrice)
     End Sub
 
-    ' E2: a login is needed for a subscription bought without one, and an ad hoc discount may not
+    ' A login is needed for a subscription bought without one, and an ad hoc discount may not
     ' exceed the rest of the order.
     <Fact>
     Public Sub LoginAndAdHocDiscountRules()

@@ -23,7 +23,7 @@ Public Class PluginTrialTests
         Return New SubInfoWrapper(data)
     End Function
 
-    ' E7: a subscriber's plugin trial converts into adding the plugin, stopping the trial and
+    ' A subscriber's plugin trial converts into adding the plugin, stopping the trial and
     ' billing the plugin's one-time price.
     <Fact>
     Public Sub PluginTrialConvertsToPaidPlugin()

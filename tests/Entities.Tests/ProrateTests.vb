@@ -1,6 +1,6 @@
 Public Class ProrateTests
 
-    ' E6: the remaining share of a bill, counted in calendar months and in days.
+    ' The remaining share of a bill, counted in calendar months and in days.
     <Fact>
     Public Sub ProrateRemainingByCalendarMonthAndByDay()
         Dim calc As New ProrateCalculator

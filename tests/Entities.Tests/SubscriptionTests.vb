@@ -1,6 +1,6 @@
 Public Class SubscriptionTests
 
-    ' E5: converting a subscription trial stops the trial as converted, creates the
+    ' Converting a subscription trial stops the trial as converted, creates the
     ' subscription and bills its items in full; the step reads back from its XML.
     <Fact>
     Public Sub TrialConversionBuildsStopCreateAndBillingSteps()
@@ -24,7 +24,7 @@ Public Class SubscriptionTests
         Assert.Equal(33, CType(read.Items(0), cConvertSubscriptionTrialAction).StopTrialAction.TrialID)
     End Sub
 
-    ' E5: an active subscription gives subscription access, an expired one none.
+    ' An active subscription gives subscription access, an expired one none.
     <Fact>
     Public Sub AccessTypeFollowsSubscriptionStatus()
         Assert.Equal(enSubAccessType.Subscription, New SubInfoWrapper(TestData.Subscription(enSubscriptionStatus.Active, 1)).AccessType())
@@ -32,7 +32,7 @@ Public Class SubscriptionTests
         Assert.True(New SubInfoWrapper(TestData.Subscription(enSubscriptionStatus.Active, 1)).IsActiveSubscriber())
     End Sub
 
-    ' E5: a customer with no subscription has no access, and one on a live trial has trial access.
+    ' A customer with no subscription has no access, and one on a live trial has trial access.
     <Fact>
     Public Sub CustomerWithoutSubscriptionIsNoSubscriber()
         Assert.Equal(enSubAccessType.None, New SubInfoWrapper(New SubInfo).AccessType())
@@ -41,7 +41,7 @@ Public Class SubscriptionTests
         Assert.Equal(enSubAccessType.Trial, New SubInfoWrapper(onTrial).AccessType())
     End Sub
 
-    ' E5: the refund step carries the sum of the refunded billing items.
+    ' The refund step carries the sum of the refunded billing items.
     <Fact>
     Public Sub RefundActionCarriesTheRefundedAmount()
         Dim catalog = TestData.Catalog()

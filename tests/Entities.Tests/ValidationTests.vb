@@ -1,6 +1,6 @@
 Public Class ValidationTests
 
-    ' E4: an order with the customer's full addresses and card passes every check but shipping,
+    ' An order with the customer's full addresses and card passes every check but shipping,
     ' and a missing billing state is reported.
     <Fact>
     Public Sub OrderValidationChecksBillingAddressAndShipping()
@@ -13,7 +13,7 @@ Public Class ValidationTests
         Assert.Contains(results, Function(m) m.Message = "You must provide State/Province")
     End Sub
 
-    ' E4: the customer record's contact and primary address are validated together.
+    ' The customer record's contact and primary address are validated together.
     <Fact>
     Public Sub CustomerInfoValidationReportsContactAndAddress()
         Dim customer = TestData.Customer()
