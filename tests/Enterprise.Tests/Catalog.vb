@@ -1,5 +1,8 @@
 Imports Entities
 
+' Mono's type loader has been seen to crash when test classes load types in parallel.
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' The catalog rows the tests share: market access products, pricing groups and prices as the
 ''' catalog tables hold them.

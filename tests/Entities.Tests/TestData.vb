@@ -1,3 +1,6 @@
+' Mono's type loader has been seen to crash when test classes load types in parallel.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' The example's catalog and customer, loaded fresh for each test.
 ''' </summary>

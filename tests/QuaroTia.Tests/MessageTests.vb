@@ -1,6 +1,9 @@
 Imports QuaroTia
 Imports Xunit
 
+' Mono's type loader has been seen to crash when test classes load types in parallel.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class MessageTests
 
     <Fact>
