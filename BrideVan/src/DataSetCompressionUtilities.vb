@@ -67,7 +67,7 @@ Public Class DataSetCompressionUtilities
                 d.Close()
                 Using unCompressedStream As MemoryStream = New MemoryStream(unCompressed)
                     unCompressedStream.Seek(0, SeekOrigin.Begin)
-                    Dim bf As BinaryFormatter = New BinaryFormatter
+                    Dim bf As BinaryFormatter = New BinaryFormatter With {.Binder = New DataSetBinder()}
                     Dim deserializedObj As DataSet = CType(bf.Deserialize(unCompressedStream, Nothing), DataSet)
                     deserializedObj.RemotingFormat = SerializationFormat.Binary
 
@@ -97,6 +97,25 @@ Public Class DataSetCompressionUtilities
 
         End Using
     End Function
+
+    ''' <summary>
+    ''' The types that a DataSet's binary form names besides the DataSet itself; its columns' values
+    ''' travel as arrays that the formatter reads without naming a type.
+    ''' </summary>
+    Private Shared ReadOnly DataSetPartTypes As Type() = {GetType(ArrayList), GetType(BitArray), GetType(Hashtable), GetType(PropertyCollection), GetType(SerializationFormat), GetType(Guid), GetType(Version)}
+
+    ''' <summary>
+    ''' Refuses any other type in a payload before the formatter builds it.
+    ''' </summary>
+    Private Class DataSetBinder
+        Inherits Runtime.Serialization.SerializationBinder
+
+        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+            Dim named As Type = Type.GetType(typeName & ", " & assemblyName)
+            If named IsNot Nothing AndAlso (GetType(DataSet).IsAssignableFrom(named) OrElse Array.IndexOf(DataSetPartTypes, named) >= 0) Then Return named
+            Throw New Runtime.Serialization.SerializationException(typeName & " is not part of a DataSet.")
+        End Function
+    End Class
 
 
 End Class

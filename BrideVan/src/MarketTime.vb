@@ -289,11 +289,8 @@ Imports PelriRel
     ''' </summary>
     ''' <returns>A hash code for this market time.</returns>
     ''' <remarks>
-    ''' Based on the properties of the market time object.
-    ''' This includes the EasternTradingTime, EasternTradingDate,
-    ''' IsEndOfMonth, IsEndOfWeek, IsExtendedHours, IsMarketClose, 
-    ''' IsMarketOpen, LocalTradingDate, LocalTradingTime, MarketTimeType,
-    ''' MinuteId, and TimeId.
+    ''' Based on the MinuteId and TimeId, the properties that Equals compares, so equal market
+    ''' times share a hash code.
     ''' </remarks>
     Public Overrides Function GetHashCode() As Integer
         ' Fix to stop overflow
@@ -301,17 +298,7 @@ Imports PelriRel
 
         ' The Int64 accumulator is masked to 31 bits after every step, so hash * 23 cannot
         ' overflow and the result fits a non-negative Integer. Example: the first step starts from
-        ' 17 * 23 = 391 plus the date's hash.
-        hash = ((hash * 23) + Me.EasternTradingDate.GetHashCode()) And &H7FFFFFFF
-        hash = ((hash * 23) + Me.EasternTradingTime.GetHashCode()) And &H7FFFFFFF
-        hash = ((hash * 23) + Me.IsEndOfMonth.GetHashCode()) And &H7FFFFFFF
-        hash = ((hash * 23) + Me.IsEndOfWeek.GetHashCode()) And &H7FFFFFFF
-        hash = ((hash * 23) + Me.IsExtendedHours.GetHashCode()) And &H7FFFFFFF
-        hash = ((hash * 23) + Me.IsMarketClose.GetHashCode()) And &H7FFFFFFF
-        hash = ((hash * 23) + Me.IsMarketOpen.GetHashCode()) And &H7FFFFFFF
-        hash = ((hash * 23) + Me.LocalTradingDate.GetHashCode()) And &H7FFFFFFF
-        hash = ((hash * 23) + Me.LocalTradingTime.GetHashCode()) And &H7FFFFFFF
-        hash = ((hash * 23) + Me.MarketTimeType.GetHashCode()) And &H7FFFFFFF
+        ' 17 * 23 = 391 plus the minute's hash.
         hash = ((hash * 23) + Me.MinuteId.GetHashCode()) And &H7FFFFFFF
         hash = ((hash * 23) + Me.TimeId.GetHashCode()) And &H7FFFFFFF
 

@@ -18,7 +18,7 @@ Public Class SubPriceComboItem
         ' Default constractor
     End Sub
 
-    Public Sub New(ByVal p_ProdTypeID As Integer, ByVal p_PayFreqID As Integer, ByVal p_ItemPriceID As Integer, ByVal p_ItemPrice As Integer)
+    Public Sub New(ByVal p_ProdTypeID As Integer, ByVal p_PayFreqID As Integer, ByVal p_ItemPriceID As Integer, ByVal p_ItemPrice As Decimal)
         Me.m_ProductTypeID = p_ProdTypeID
         Me.m_PaymentFreqID = p_PayFreqID
         Me.m_SubItemPriceID = p_ItemPriceID

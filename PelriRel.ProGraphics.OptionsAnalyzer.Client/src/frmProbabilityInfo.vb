@@ -22,12 +22,12 @@ Partial Public Class frmProbabilityInfo
 
     ''' <summary>
     ''' Each Value set below raises that control's ValueChanged, and so DataChanged, when the value
-    ''' differs. Values outside Minimum..Maximum throw. A low at or above the old high waits for the
-    ''' new high, so it isn't clamped below the old one.
+    ''' differs. Values outside Minimum..Maximum throw. A low within 0.5 of the old high, or above it,
+    ''' waits for the new high, so it isn't clamped below the old one.
     ''' </summary>
     Public Sub ChangeDisplay(ByVal p_decLowPrice As Decimal, ByVal p_decHighPrice As Decimal, ByVal p_decVolatility As Decimal, ByVal p_strBetweenDisplay As String, ByVal p_strCaption As String, ByVal p_decLowerPercent As Decimal, ByVal p_decHighPercent As Decimal)
 
-        If p_decLowPrice >= updnHighPrice.Value Then updnHighPrice.Value = p_decHighPrice
+        If p_decLowPrice >= updnHighPrice.Value - 0.5 Then updnHighPrice.Value = p_decHighPrice
         updnLowPrice.Value = p_decLowPrice
         updnHighPrice.Value = p_decHighPrice
         updnVol.Value = p_decVolatility
@@ -45,8 +45,9 @@ Partial Public Class frmProbabilityInfo
 
     Private Sub updnLowPrice_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles updnLowPrice.ValueChanged
 
-        ' Setting Value here re-enters this handler, so the owner gets DataChanged twice.
-        If updnLowPrice.Value >= updnHighPrice.Value + 0.5 Then
+        ' Keeps low at least 0.5 below high. Setting Value here re-enters this handler, so the owner
+        ' gets DataChanged twice.
+        If updnLowPrice.Value >= updnHighPrice.Value - 0.5 Then
             updnLowPrice.Value = updnHighPrice.Value - 0.5
         End If
 
@@ -156,7 +157,7 @@ Partial Public Class frmProbabilityInfo
     End Sub
 
     ''' <summary>
-    ''' Setting Checked here raises no Click, so UseCurrentDate is not updated and no DataChanged is
+    ''' Setting Checked here raises no Click, so UseCurrentDate is set here and no DataChanged is
     ''' raised.
     ''' </summary>
     Public Sub DisableCurrentDate(ByVal p_bDisable As Boolean)
@@ -166,6 +167,7 @@ Partial Public Class frmProbabilityInfo
         rbCurrentDate.Checked = Not p_bDisable
         rbCurrentDate.Enabled = Not p_bDisable
         rbTradeDate.Checked = p_bDisable
+        m_bUseCurrentDate = Not p_bDisable
 
     End Sub
 

@@ -55,6 +55,15 @@ Public Class MarketClockTests
     End Sub
 
     <Fact>
+    Public Sub AMarketTimeIsFoundByItsIdsWhateverItsKind()
+        Dim endOfDay As New MarketTime(9004, #10/29/2026 4:00:00 PM#, False, False)
+        Dim intraday As New MarketTime(9004, 0, #10/29/2026 9:30:00 AM#, #10/29/2026#, False, False, True, False, False, MarketTimeType.Intraday)
+
+        Assert.Equal(endOfDay, intraday)
+        Assert.Contains(intraday, New HashSet(Of MarketTime) From {endOfDay})
+    End Sub
+
+    <Fact>
     Public Sub MarketModesAroundTheSession()
         Dim hours As New MarketHours(9000, 240, 570, 960, 1200, #10/26/2026#)
 

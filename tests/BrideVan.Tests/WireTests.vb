@@ -16,6 +16,10 @@ Public Class WireTests
         Assert.Equal(times.Time.FindByTime_ID(9004).Trading_Date, restored.Time.FindByTime_ID(9004).Trading_Date)
         Assert.Equal(960, restored.Market_Hours.FindByTime_ID(9004).Market_End_Minute_ID)
         Assert.ThrowsAny(Of Exception)(Function() DataSetCompressionUtilities.DecompressDataSet(Enumerable.Repeat(CByte(7), 5000).ToArray()))
+        ' A payload of another type is refused before it is built, not built and then cast.
+        Dim quote As Object = New TickerQuote("ACME", 10.5, 11)
+        Dim notADataSet As Byte() = DataSetCompressionUtilities.DecompressToByteArray(cSerializer.PerformSerialization(quote))
+        Assert.Throws(Of SerializationException)(Function() DataSetCompressionUtilities.DecompressDataSet(notADataSet))
     End Sub
 
     <Fact>

@@ -16,6 +16,15 @@ Public Class CatalogTests
         Assert.Equal(12, adapter.GetProductTypes().Single(Function(p) p.ProductTypeId = 301).CategoryId)
     End Sub
 
+    ' A price combo item keeps the cents of its price and shows them.
+    <Fact>
+    Public Sub APriceComboItemKeepsTheCentsOfItsPrice()
+        Dim item As New SubPriceComboItem(301, 1, 5, 12.5D)
+
+        Assert.Equal(12.5D, item.Itemprice)
+        Assert.Equal(FormatCurrency(12.5D, 2), item.ToString())
+    End Sub
+
     ' A discount item is one of category 12, and the second-country discounts are the three
     ' listed types.
     <Fact>

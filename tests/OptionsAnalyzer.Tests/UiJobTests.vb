@@ -507,6 +507,31 @@ Public Class UiJobTests
     End Sub
 
     <Fact>
+    Public Sub ASampleTradesProbabilityIsTakenOnItsTradeDate()
+        Using host As New UiHost(UserId)
+            host.ClickTrade("Long Call")
+
+            Dim probabilityForm = DirectCast(host.GetField("_probabilityForm"), frmProbabilityInfo)
+            Assert.True(probabilityForm.rbTradeDate.Checked)
+            Assert.False(probabilityForm.UseCurrentDate)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheProbabilityLowStaysHalfADollarBelowTheHigh()
+        Using probabilityForm As New frmProbabilityInfo()
+            probabilityForm.ChangeDisplay(50D, 55D, 0.3D, "", "", 0.1D, 0.1D)
+
+            probabilityForm.updnLowPrice.Value = 55D
+            Assert.Equal(54.5D, probabilityForm.updnLowPrice.Value)
+
+            probabilityForm.ChangeDisplay(54.8D, 60D, 0.3D, "", "", 0.1D, 0.1D)
+            Assert.Equal(54.8D, probabilityForm.updnLowPrice.Value)
+            Assert.Equal(60D, probabilityForm.updnHighPrice.Value)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LeavingBacksUpTheSavedTradesAndSavesTheGridLayouts()
         Dim tradeName = "Kept " & Guid.NewGuid().ToString("N")
         Dim folder = FileIO.SpecialDirectories.CurrentUserApplicationData
